@@ -1,0 +1,4 @@
+Partial Class Multiplebetsadv
+    Inherits System.Windows.Forms.Form
+
+End Class

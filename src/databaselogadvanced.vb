@@ -1,0 +1,74 @@
+Imports System.Data.SQLite
+
+Module databaselogadvanced
+
+    ''' <summary>
+    ''' This returns False only on an SQLiteException; other exceptions reach the caller. It returns
+    ''' True even when no row matches betref.
+    ''' </summary>
+    Public Function editbetadvanced(betref As String, system As String, selection As String, odds As Double, result As String, connectionstring As String) As Boolean
+        Dim operationsuccesful As Boolean = True
+
+
+        Dim m_dbconn = New SQLite.SQLiteConnection("Data Source=" + connectionstring + ";Version=3;")
+
+        ' Every row sharing this Betref is updated, not just the first.
+        Dim sql As String = "UPDATE log SET Selection=@selection, Odds=@odds, Result=@result WHERE Betref =@betref"
+        Dim command As SQLite.SQLiteCommand = New SQLite.SQLiteCommand(sql, m_dbconn)
+        command.Parameters.AddWithValue("@selection", selection)
+        ' CStr formats with the current culture, so 2.5 may be stored as "2,5" on some systems.
+        command.Parameters.AddWithValue("@odds", CStr(odds))
+        command.Parameters.AddWithValue("@result", result)
+        command.Parameters.AddWithValue("@betref", betref)
+
+        Try
+            m_dbconn.Open()
+            command.ExecuteReader()
+            ' The log holds the SQL with placeholders, not the edited values.
+            logging.savelog("Bet Edited in database - query = " & sql)
+
+        Catch ex As SQLite.SQLiteException
+            ' Handle the error
+            operationsuccesful = False
+            logging.savelog("Update Result Error - ErrorCode = " & ex.ErrorCode & " - Message = " & ex.Message & " - Inner Exception = " & ex.Message & " - Query - " & sql)
+        Finally
+            ' Finally closes the connection on both success and failure.
+            m_dbconn.Close()
+        End Try
+
+        m_dbconn.Close()
+
+        Return operationsuccesful
+    End Function
+
+    ''' <summary>
+    ''' This deletes every row with this Betref and returns True even if none existed.
+    ''' </summary>
+    Public Function deleterowadvanced(betref As String, connectionstring As String) As Boolean
+        Dim operationsuccesful As Boolean = True
+
+
+        Dim m_dbconn = New SQLite.SQLiteConnection("Data Source=" + connectionstring + ";Version=3;")
+
+        Dim sql As String = "delete from log where Betref = @betref"
+        Dim command As SQLite.SQLiteCommand = New SQLite.SQLiteCommand(sql, m_dbconn)
+        command.Parameters.AddWithValue("@betref", betref)
+
+        Try
+            m_dbconn.Open()
+            command.ExecuteReader()
+            logging.savelog("Bet Deleted from database - query = " & sql)
+        Catch ex As SQLite.SQLiteException
+            ' Handle the error
+            operationsuccesful = False
+            logging.savelog("Delete Row Error - ErrorCode = " & ex.ErrorCode & " - Message = " & ex.Message & " - Inner Exception = " & ex.Message & " - Query - " & sql)
+        Finally
+            m_dbconn.Close()
+        End Try
+
+        m_dbconn.Close()
+
+        Return operationsuccesful
+    End Function
+
+End Module

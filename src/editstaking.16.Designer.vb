@@ -1,0 +1,4 @@
+Partial Class editstaking
+    Inherits System.Windows.Forms.Form
+
+End Class

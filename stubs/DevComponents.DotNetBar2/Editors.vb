@@ -15,6 +15,7 @@ Namespace DevComponents.Editors
 
     Public Class InputButtonSettings
         Public Property Visible As Boolean
+        Public Property Shortcut As eShortcut
     End Class
 
     Public Class DoubleInput

@@ -4,9 +4,58 @@ Imports System.ComponentModel
 
 Namespace DevComponents.DotNetBar
     Public Class ElementStyle
+        Public Property [Class] As String = ""
+        Public Property BackColor As Color
+        Public Property BackColor2 As Color
+        Public Property BackColorGradientAngle As Integer
+        Public Property BackgroundImage As Image
+        Public Property BackgroundImagePosition As eStyleBackgroundImage
+        Public Property BorderBottom As eStyleBorderType
+        Public Property BorderBottomColor As Color
+        Public Property BorderBottomWidth As Integer
+        Public Property BorderColor As Color
+        Public Property BorderLeft As eStyleBorderType
+        Public Property BorderLeftColor As Color
+        Public Property BorderLeftWidth As Integer
+        Public Property BorderRight As eStyleBorderType
+        Public Property BorderRightColor As Color
+        Public Property BorderRightWidth As Integer
+        Public Property BorderTop As eStyleBorderType
+        Public Property BorderTopColor As Color
+        Public Property BorderTopWidth As Integer
+        Public Property CornerDiameter As Integer
+        Public Property CornerType As eCornerType
+        Public Property CornerTypeBottomLeft As eCornerType
+        Public Property Font As Font
+        Public Property MarginBottom As Integer
+        Public Property TextAlignment As eStyleTextAlignment
+        Public Property TextColor As Color
+        Public Property TextColorSchemePart As eColorSchemePart
+        Public Property TextLineAlignment As eStyleTextAlignment
+        Public Property WordWrap As Boolean
+    End Class
+
+    ' A colour given either directly or by a part of the colour scheme.
+    Public Class ColorEx
+        Public Property Color As Color
+        Public Property ColorSchemePart As eColorSchemePart
+        Public Property Alpha As Integer = 255
     End Class
 
     Public Class ItemStyle
+        Public Property Alignment As StringAlignment
+        Public Property BackColor1 As New ColorEx
+        Public Property BackColor2 As New ColorEx
+        Public Property BackgroundImage As Image
+        Public Property BackgroundImageAlpha As Byte = 255
+        Public Property BackgroundImagePosition As eBackgroundImagePosition
+        Public Property Border As eBorderType
+        Public Property BorderColor As New ColorEx
+        Public Property BorderDashStyle As Drawing2D.DashStyle
+        Public Property BorderSide As eBorderSide = eBorderSide.All
+        Public Property BorderWidth As Integer = 1
+        Public Property ForeColor As New ColorEx
+        Public Property GradientAngle As Integer
     End Class
 
     Public Class StyleManager

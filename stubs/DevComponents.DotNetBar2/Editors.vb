@@ -47,7 +47,7 @@ Namespace DevComponents.Editors.DateTimeAdv
         Inherits DateTimePicker
         Public Property BackgroundStyle As New ElementStyle
         Public Property ButtonDropDown As New InputButtonSettings
-        Public ReadOnly Property IsPopupCalendarOpen As Boolean
+        Public Property IsPopupCalendarOpen As Boolean
         Public Property MonthCalendar As New Object
         Public Property Style As eDotNetBarStyle
     End Class

@@ -63,6 +63,11 @@ Namespace DevComponents.DotNetBar
     Public Class TabItem
         Inherits BaseItem
         Public Property AttachedControl As Control
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
     End Class
 
     Public Class TabControlPanel

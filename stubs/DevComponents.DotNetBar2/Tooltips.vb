@@ -20,6 +20,9 @@ Namespace DevComponents.DotNetBar
             Me.FooterImage = footerImage
             Me.Color = color
         End Sub
+        Public Sub New(headerText As String, footerText As String, bodyText As String, bodyImage As Image, footerImage As Image, color As eTooltipColor, headerVisible As Boolean, footerVisible As Boolean, customSize As Size)
+            Me.New(headerText, footerText, bodyText, bodyImage, footerImage, color)
+        End Sub
     End Class
 
     Public Class SuperTooltip

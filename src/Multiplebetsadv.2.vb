@@ -22,7 +22,7 @@ Partial Public Class Multiplebetsadv
     ''' Shows the stored filters of the system chosen in selectedsystemview. Values 1 to 8 pick
     ''' system1variables to system8variables.
     ''' </summary>
-    Private Sub Multiplebetsadv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Multiplebetsadv_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If selectedsystemview is outside 1 to 8, none of the branches match. The form then shows
         ' this fresh stakingvar's default values.
         Dim settings As New stakingvar

@@ -40,11 +40,7 @@ Partial Public Class history
     Friend WithEvents mastersystemtext As DevComponents.DotNetBar.LabelX
     Friend WithEvents PanelEx35 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents reportgo As DevComponents.DotNetBar.ButtonX
-    ''' <summary>
-    ''' Starts as Nothing, like the arrays below, because no initializer is given. Any read of its
-    ''' rows or columns before it is assigned throws a NullReferenceException.
-    ''' </summary>
-    Private historytable As DataTable
+    Private historytable As New DataTable
     ''' <summary>
     ''' Both arrays start as Nothing with no length. Reading Length or an element before they are
     ''' assigned throws rather than giving zero.
@@ -56,5 +52,5 @@ Partial Public Class history
     ''' handler for this column has to be attached with AddHandler. It is also Public rather than
     ''' Friend, so code outside this assembly can reach it.
     ''' </summary>
-    Public column1 As DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn
+    Public column1 As New DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn
 End Class

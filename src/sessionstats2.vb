@@ -5,7 +5,7 @@ Partial Public Class sessionstats2
     ''' <summary>
     ''' Fills the controls from the selected system before selecting the first side navigation item.
     ''' </summary>
-    Private Sub sessionstats2_Load(sender As Object, e As EventArgs)
+    Private Sub sessionstats2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         loadup()
         SideNavItem3.Checked = True
     End Sub

@@ -1,0 +1,222 @@
+Imports System.Data.SQLite
+''' <summary>
+''' The rest of hunterdatabasework: the schedule tables the hunter's auto schedule runs from, and the
+''' greyhound hunter's tables, kept in the same uhunter.db3 as `hunterdogs` (saved queries: no t
+''' columns, greyhound queries have no true/false slots) and `scheduledogs`.
+''' </summary>
+Partial Module hunterdatabasework
+
+    ''' <summary>
+    ''' Rows of the `schedule` table, filled by loadinitialschedules and run by
+    ''' autoschedulemodule.checkforautoschedule.
+    ''' </summary>
+    Public scheduletable As New DataTable
+    Public scheduletabledogs As New DataTable
+
+    Public createhuntertabledogs As String = "CREATE TABLE IF NOT EXISTS `hunterdogs` (
+    `uniquename`	VARCHAR DEFAULT 'Default1'	PRIMARY KEY,
+    `name`	VARCHAR DEFAULT 'Default',
+    `subname`	VARCHAR DEFAULT '1',
+    `f1` TEXT DEFAULT TRUE,
+    `f2` TEXT DEFAULT FALSE,
+    `f3` TEXT DEFAULT FALSE,
+    `f4` TEXT DEFAULT FALSE,
+    `f5` TEXT DEFAULT FALSE,
+    `f6` TEXT DEFAULT FALSE,
+    `f7` TEXT DEFAULT FALSE,
+    `f8` TEXT DEFAULT FALSE,
+    `f9` TEXT DEFAULT FALSE,
+    `f10` TEXT DEFAULT FALSE,
+    `c1` TEXT DEFAULT 'Race Trap',
+    `c2` TEXT DEFAULT 'Race Trap',
+    `c3` TEXT DEFAULT 'Race Trap',
+    `c4` TEXT DEFAULT 'Race Trap',
+    `c5` TEXT DEFAULT 'Race Trap',
+    `c6` TEXT DEFAULT 'Race Trap',
+    `c7` TEXT DEFAULT 'Race Trap',
+    `c8` TEXT DEFAULT 'Race Trap',
+    `c9` TEXT DEFAULT 'Race Trap',
+    `c10` TEXT DEFAULT 'Race Trap',
+    `o1` TEXT DEFAULT '>',
+    `o2` TEXT DEFAULT '>',
+    `o3` TEXT DEFAULT '>',
+    `o4` TEXT DEFAULT '>',
+    `o5` TEXT DEFAULT '>',
+    `o6` TEXT DEFAULT '>',
+    `o7` TEXT DEFAULT '>',
+    `o8` TEXT DEFAULT '>',
+    `o9` TEXT DEFAULT '>',
+    `o10` TEXT DEFAULT '>',
+    `s1` TEXT DEFAULT 'LIKE',
+    `s2` TEXT DEFAULT 'LIKE',
+    `s3` TEXT DEFAULT 'LIKE',
+    `s4` TEXT DEFAULT 'LIKE',
+    `s5` TEXT DEFAULT 'LIKE',
+    `s6` TEXT DEFAULT 'LIKE',
+    `s7` TEXT DEFAULT 'LIKE',
+    `s8` TEXT DEFAULT 'LIKE',
+    `s9` TEXT DEFAULT 'LIKE',
+    `s10` TEXT DEFAULT 'LIKE',
+    `v1` TEXT DEFAULT '',
+    `v2` TEXT DEFAULT '',
+    `v3` TEXT DEFAULT '',
+    `v4` TEXT DEFAULT '',
+    `v5` TEXT DEFAULT '',
+    `v6` TEXT DEFAULT '',
+    `v7` TEXT DEFAULT '',
+    `v8` TEXT DEFAULT '',
+    `v9` TEXT DEFAULT '',
+    `v10` TEXT DEFAULT '',
+    `si1` INTEGER DEFAULT 0,
+    `si2` INTEGER DEFAULT 0,
+    `si3` INTEGER DEFAULT 0,
+    `si4` INTEGER DEFAULT 0,
+    `si5` INTEGER DEFAULT 0,
+    `ss1` TEXT DEFAULT 'None',
+    `ss2` TEXT DEFAULT 'None',
+    `ss3` TEXT DEFAULT 'None',
+    `ss4` TEXT DEFAULT 'None',
+    `ss5` TEXT DEFAULT 'None'
+   );"
+
+    Public createhunterscheduledogs As String = "CREATE TABLE IF NOT EXISTS `scheduledogs` (
+    `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
+    `Active` VARCHAR DEFAULT FALSE,
+    `Profile` VARCHAR DEFAULT 'Default',
+    `_Group`	VARCHAR DEFAULT 'Default',
+    `Hours` INTEGER DEFAULT 0,
+    `Minutes` INTEGER DEFAULT 0,
+    `System1` TEXT DEFAULT FALSE,
+    `System2` TEXT DEFAULT FALSE,
+    `System3` TEXT DEFAULT FALSE,
+    `System4` TEXT DEFAULT FALSE,
+    `System5` TEXT DEFAULT FALSE,
+    `System6` TEXT DEFAULT FALSE,
+    `System7` TEXT DEFAULT FALSE,
+    `System8` TEXT DEFAULT FALSE
+     );"
+
+    Public Sub createhuntertableifnotexistdogs()
+
+        Dim conn As SQLiteConnection
+
+        conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
+
+        Dim stm As String = createhuntertabledogs
+
+        Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
+
+        Try
+            conn.Open()
+
+            cmd.ExecuteNonQuery()
+            conn.Close()
+
+        Catch ex As SQLiteException
+
+            MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+
+            conn.Close()
+
+        End Try
+
+    End Sub
+    Public Sub createhunterscheduletableifnotexistdogs()
+
+        Dim conn As SQLiteConnection
+
+        conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
+
+        Dim stm As String = createhunterscheduledogs
+
+        Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
+
+        Try
+            conn.Open()
+
+            cmd.ExecuteNonQuery()
+            conn.Close()
+
+        Catch ex As SQLiteException
+
+            MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+
+            conn.Close()
+
+        End Try
+
+    End Sub
+    Public Sub addhunterdefaultrowstartdogs(ByVal uniquename As String, ByVal name As String, ByVal subname As String)
+        Dim conn As SQLiteConnection
+        conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
+        Dim count As Integer = 0
+        Dim cmd As SQLiteCommand
+        Dim stm As String = "Select COUNT(*)" & " " & "As count" & " " & "FROM hunterdogs"
+        cmd = New SQLiteCommand(stm, conn)
+        Try
+            conn.Open()
+            count = Convert.ToInt32(cmd.ExecuteScalar())
+            conn.Close()
+        Catch ex As SQLiteException
+            MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            conn.Close()
+        End Try
+
+        If count = 0 Then
+
+            Dim stmi As String = "INSERT OR IGNORE INTO hunterdogs (uniquename,name,subname) VALUES (@uniquename,@name,@subname)"
+            Dim cmdi As SQLiteCommand = New SQLiteCommand(stmi, conn)
+            cmdi.Parameters.AddWithValue("@uniquename", uniquename)
+            cmdi.Parameters.AddWithValue("@name", name)
+            cmdi.Parameters.AddWithValue("@subname", subname)
+            Try
+                conn.Open()
+                cmdi.ExecuteNonQuery()
+                conn.Close()
+
+            Catch ex As SQLiteException
+
+                MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+
+                conn.Close()
+
+            End Try
+        End If
+
+    End Sub
+
+    Public Sub loadinitialschedulesdogs()
+
+        Dim conn As SQLiteConnection
+
+        conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
+
+        Dim stm As String = "SELECT * FROM scheduledogs "
+        stm = stm + "ORDER by ID ASC"
+        Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
+        Dim da As SQLiteDataAdapter = New SQLiteDataAdapter
+        scheduletabledogs.Clear()
+        Try
+            conn.Open()
+            cmd.ExecuteNonQuery()
+
+            da.SelectCommand = cmd
+
+            da.Fill(scheduletabledogs)
+
+        Catch ex As SQLiteException
+
+            MessageBox.Show(ex.ToString)
+
+        Finally
+
+            conn.Close()
+
+        End Try
+
+    End Sub
+End Module

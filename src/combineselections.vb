@@ -1,6 +1,5 @@
 Module combineselections
     ' adds together the selections the user has chosen within each system and builds the array to use with the bet code
-    Public combinedtable As DataTable = New DataTable
     ''' <summary>
     ''' Only the system in selectedsystemview is read. A value outside 1 to 8 leaves every source
     ''' empty, so combinedtable ends up with no rows. A source whose autosystem flag is off stays an

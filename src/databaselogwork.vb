@@ -1,4 +1,8 @@
 Module databaselogwork
+    ''' <summary>
+    ''' Each selection bet on, with the market's runner names at the time (selectarray).
+    ''' </summary>
+    Public allbetsplaced As New Dictionary(Of String, String())
 
 
     ''' <summary>

@@ -13,7 +13,6 @@ Imports BettingAssistantCom
 
 Imports System.IO.File
 Imports OfficeOpenXml
-Imports OfficeOpenXml.FormulaParsing.Excel.Functions
 Imports DevComponents.DotNetBar.Controls
 
 Partial Public Class hunter

@@ -63,7 +63,7 @@ Partial Public Class mainscreen
         createdatatableifnotexist()
         databasecreates.createdatatablearchiveifnotexist()
         createdatabasefolderifnotexist2()
-        createdatatableifnotexist2()
+        createnewautosettingstable()
         addsettingsdefaultrow("Default")
         createusertableifnotexist()
         adduserfirstrow()

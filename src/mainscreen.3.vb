@@ -292,7 +292,7 @@ Partial Public Class mainscreen
     Private Sub SwitchButton4_ValueChanged(sender As Object, e As EventArgs) Handles switch8.ValueChanged
         If switch8.Value = False Then
             system8 = False
-            If TimeZoneInfo.ConvertTimeBySystemTimeZoneId(Date.UtcNow, "GMT Standard Time").Hour = 11 Then resumerefresh7done = True
+            If TimeZoneInfo.ConvertTimeBySystemTimeZoneId(Date.UtcNow, "GMT Standard Time").Hour = 11 Then resumerefresh8done = True
             system8status.Text = "OFF"
             savelog("System 8 Switched Off")
             system8l.BackgroundStyle.BackgroundImage = Nothing

@@ -8,6 +8,7 @@ Imports Newtonsoft.Json.Linq
 Imports System.Data.OleDb
 Imports BettingAssistantCom
 Imports BettingAssistantBetdaqCom
+Imports Application = System.Windows.Forms.Application
 Imports ZedGraph
 Imports AutoUpdaterDotNET
 Imports DevComponents.DotNetBar

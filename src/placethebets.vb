@@ -20,6 +20,21 @@ Module placethebets
     Public selectionsplaced7b As New ArrayList
     Public selectionsplaced8 As New ArrayList
     Public selectionsplaced8b As New ArrayList
+    ''' <summary>
+    ''' The runners of the current market that each system's sources select, read by combineslave.
+    ''' </summary>
+    Public suitable1 As New ArrayList
+    Public suitable2 As New ArrayList
+    Public suitable3 As New ArrayList
+    Public suitable4 As New ArrayList
+    Public suitable5 As New ArrayList
+    Public suitable6 As New ArrayList
+    Public suitable7 As New ArrayList
+    Public suitable8 As New ArrayList
+    ''' <summary>
+    ''' Set once a bet has been placed and recorded.
+    ''' </summary>
+    Public betplaced As Boolean = False
 
     ''' <summary>
     ''' Empties all sixteen placed-runner lists at once. After this, every system can bet again on

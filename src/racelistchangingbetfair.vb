@@ -39,7 +39,7 @@ Module racelistchangingbetfair
         Else
             ' Only the first returned event is read, so an empty array throws here, outside the
             ' Try.
-            Dim eventsdata() = ba.getEvents(CDbl(tsmid))
+            Dim eventsdata As Object() = ba.getEvents(CDbl(tsmid))
             winmarket = eventsdata(0)
             ' The market is opened only when that first event's eventId is 0. Otherwise the stored
             ' globals keep their previous values.
@@ -58,7 +58,7 @@ Module racelistchangingbetfair
                     Dim ba_price As BettingAssistantCom.Application.Price
                     ' Prices read straight after openMarket can still belong to the previous
                     ' market, so the first price's marketId is compared with the requested id.
-                    Dim bettingsdata() = ba.getPrices()
+                    Dim bettingsdata As Object() = ba.getPrices()
                     ba_price = Nothing
                     ba_price = bettingsdata(0)
                     If ba_price.marketId = tsmmarketid Then
@@ -145,7 +145,7 @@ Module racelistchangingbetfair
             isbsp = bsp
             mainscreen.winlabel.Text = "Win Market - NONE"
         Else
-            Dim eventsdata() = ba.getEvents(CDbl(tsmid))
+            Dim eventsdata As Object() = ba.getEvents(CDbl(tsmid))
             winmarket = eventsdata(0)
             If winmarket.eventId = 0 Then
                 Try
@@ -197,7 +197,7 @@ Module racelistchangingbetfair
             isbsp2 = bsp
             mainscreen.placelabel.Text = "Place Market - NONE"
         Else
-            Dim eventsdata() = ba.getEvents(CDbl(tsmid))
+            Dim eventsdata As Object() = ba.getEvents(CDbl(tsmid))
             winmarket = eventsdata(0)
             If winmarket.eventId = 0 Then
                 Try
@@ -210,7 +210,7 @@ Module racelistchangingbetfair
                     ba.tabIndex = tab2
                     ba.openMarket(CInt(tsmmarketid2), marketexchangeid2)
                     Dim ba_price As BettingAssistantCom.Application.Price
-                    Dim bettingsdata() = ba.getPrices()
+                    Dim bettingsdata As Object() = ba.getPrices()
                     ba_price = Nothing
                     ba_price = bettingsdata(0)
                     If ba_price.marketId = tsmmarketid2 Then
@@ -278,7 +278,7 @@ Module racelistchangingbetfair
             isbsp3 = bsp
             mainscreen.extraplacelabel.Text = "Extra Market - NONE"
         Else
-            Dim eventsdata() = ba.getEvents(CDbl(tsmid))
+            Dim eventsdata As Object() = ba.getEvents(CDbl(tsmid))
             winmarket = eventsdata(0)
             If winmarket.eventId = 0 Then
                 Try
@@ -291,7 +291,7 @@ Module racelistchangingbetfair
                     ba.tabIndex = tab3
                     ba.openMarket(CInt(tsmmarketid3), marketexchangeid3)
                     Dim ba_price As BettingAssistantCom.Application.Price
-                    Dim bettingsdata() = ba.getPrices()
+                    Dim bettingsdata As Object() = ba.getPrices()
                     ba_price = Nothing
                     ba_price = bettingsdata(0)
                     If ba_price.marketId = tsmmarketid3 Then

@@ -1,0 +1,14 @@
+Imports Microsoft.AspNet.SignalR.Client
+
+''' <summary>
+''' State of the Fast Results SignalR client (mainscreen.10.vb) shared with the FastResults form.
+''' </summary>
+Module FastResultsVariables
+    Public url As String = "https://www.fastresults.example/"
+    Public _signalRConnection As HubConnection
+    Public _hubProxy As IHubProxy
+    Public hasbeenconnected As Boolean = False
+    Public hasbeendisconnected As Boolean = False
+    Public fastresultstable As New DataTable
+    Public latestupdate As String = ""
+End Module

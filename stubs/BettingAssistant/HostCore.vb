@@ -76,7 +76,7 @@ Namespace BettingAssistantStandIn
                     ' A file caught half written keeps the last good read until the next call.
                 End Try
             End If
-            If p <> betsPath Then LoadBets(Path.ChangeExtension(p, ".bets.xml"))
+            If Path.ChangeExtension(p, ".bets.xml") <> betsPath Then LoadBets(Path.ChangeExtension(p, ".bets.xml"))
             Dim ex As Exchange = Nothing
             exchanges.TryGetValue(section, ex)
             Return ex

@@ -8,6 +8,9 @@ Namespace DevComponents.DotNetBar
         Public Property BackColor As Color
         Public Property BackColor2 As Color
         Public Property BackColorGradientAngle As Integer
+        Public Property BackColorSchemePart As eColorSchemePart
+        Public Property BackColor2SchemePart As eColorSchemePart
+        Public Property BorderTopColorSchemePart As eColorSchemePart
         Public Property BackgroundImage As Image
         Public Property BackgroundImagePosition As eStyleBackgroundImage
         Public Property BorderBottom As eStyleBorderType

@@ -6,12 +6,7 @@ need=""
 for p in mono-complete xvfb libgdiplus libsqlite3-0 ca-certificates-mono; do dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"; done
 if [ -n "$need" ]; then apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null; fi
 dotnet build tests/LANTAVAN.Tests.vbproj -c Release -nologo -v q
-if [ -z "${DISPLAY:-}" ]; then
-  export DISPLAY=:77
-  Xvfb :77 -screen 0 1600x1000x24 >/dev/null 2>&1 &
-  xvfb=$!; trap 'kill $xvfb 2>/dev/null || true' EXIT; sleep 2
-fi
-export MONO_IOMAP=all
+. ./env.sh
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 cd tests/bin/Release/net48
 status=0

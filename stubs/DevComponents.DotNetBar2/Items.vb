@@ -259,6 +259,7 @@ Namespace DevComponents.DotNetBar
             Else
                 b.Text = item.Text
                 b.Checked = item Is _selected
+                b.BackColor = If(b.Checked, SystemColors.Window, SystemColors.Control)
             End If
         End Sub
     End Class

@@ -9,10 +9,91 @@ Partial Public Class huntercourse
     Friend WithEvents combo As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents export As DevComponents.DotNetBar.PanelEx
     Friend WithEvents info As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents TableLayoutPanel14 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents PanelEx15 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents TableLayoutPanel19 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel11 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonX18 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX15 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ComboItem1 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem2 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem3 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem4 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem5 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem6 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem7 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem8 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem9 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem10 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem11 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem12 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem13 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem14 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem15 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem16 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem17 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem18 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem19 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem20 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem21 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem22 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem23 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem24 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem25 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem26 As DevComponents.Editors.ComboItem
+    Friend WithEvents TableLayoutPanel9 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents comm As DevComponents.Editors.DoubleInput
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelEx17 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PanelEx18 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents maxprofitv As DevComponents.Editors.IntegerInput
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents maxstrikev As DevComponents.Editors.DoubleInput
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ButtonX1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents minstrikev As DevComponents.Editors.DoubleInput
+    Friend WithEvents minbetsv As DevComponents.Editors.IntegerInput
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents minprofitv As DevComponents.Editors.IntegerInput
+    Friend WithEvents TableLayoutPanel7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents nobets As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ButtonX11 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
 
     Dim highestprofit As Double
     Dim lowestprofit As Double
     Dim firstrun As Boolean
+    Dim courselist As New List(Of String)
+    Dim temptableback As New DataTable
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the groups of temptableback whose Bets, StrikeRate and Profit lie within the filter
+    ''' boxes, and their number in nobets.
+    ''' </summary>
+    Public Sub runfilters()
+        Dim dv As New DataView(temptableback)
+        If temptableback.Columns.Contains("Bets") Then
+            Dim inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+            dv.RowFilter = "Bets >= " & minbetsv.Value.ToString(inv) &
+                " AND StrikeRate >= " & minstrikev.Value.ToString(inv) & " AND StrikeRate <= " & maxstrikev.Value.ToString(inv) &
+                " AND Profit >= " & minprofitv.Value.ToString(inv) & " AND Profit <= " & maxprofitv.Value.ToString(inv)
+        End If
+        resultsgrid.DataSource = dv
+        nobets.Text = dv.Count
+    End Sub
 
     Private Sub resultsgrid_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
 

@@ -80,6 +80,45 @@ Partial Public Class masterselections
         End If
     End Sub
     ''' <summary>
+    ''' Copies the Excel cell/range and dynamic flag into the variables of the system now shown and
+    ''' saves them, as savexmlsettings does for the tipster feed.
+    ''' </summary>
+    Public Sub saveexcelsettings()
+        If selectedsystemview = 1 Then
+            system1variables.cellno = owncell.Text
+            system1variables.exceldynamic = exceldyn1.Checked
+            saveexcel("System1", system1variables, profile)
+        ElseIf selectedsystemview = 2 Then
+            system2variables.cellno = owncell.Text
+            system2variables.exceldynamic = exceldyn1.Checked
+            saveexcel("System2", system2variables, profile)
+        ElseIf selectedsystemview = 3 Then
+            system3variables.cellno = owncell.Text
+            system3variables.exceldynamic = exceldyn1.Checked
+            saveexcel("System3", system3variables, profile)
+        ElseIf selectedsystemview = 4 Then
+            system4variables.cellno = owncell.Text
+            system4variables.exceldynamic = exceldyn1.Checked
+            saveexcel("System4", system4variables, profile)
+        ElseIf selectedsystemview = 5 Then
+            system5variables.cellno = owncell.Text
+            system5variables.exceldynamic = exceldyn1.Checked
+            saveexcel("System5", system5variables, profile)
+        ElseIf selectedsystemview = 6 Then
+            system6variables.cellno = owncell.Text
+            system6variables.exceldynamic = exceldyn1.Checked
+            saveexcel("System6", system6variables, profile)
+        ElseIf selectedsystemview = 7 Then
+            system7variables.cellno = owncell.Text
+            system7variables.exceldynamic = exceldyn1.Checked
+            saveexcel("System7", system7variables, profile)
+        ElseIf selectedsystemview = 8 Then
+            system8variables.cellno = owncell.Text
+            system8variables.exceldynamic = exceldyn1.Checked
+            saveexcel("System8", system8variables, profile)
+        End If
+    End Sub
+    ''' <summary>
     ''' Saves the feed settings, fetches the selected system's feed, and updates that system's
     ''' selection list from the result. It then redraws the selection views and shows a toast.
     ''' </summary>

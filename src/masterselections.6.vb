@@ -200,6 +200,72 @@ Partial Public Class masterselections
         ' fails, it is empty.
         Return connectiontable
     End Function
+
+    ''' <summary>
+    ''' Re-reads the subscriptions and the tipster list, then shows them (after an hour, or after
+    ''' registering).
+    ''' </summary>
+    Public Sub refreshtipstertable()
+        checksubscribed()
+        loadxmltable()
+        loadtipsters()
+    End Sub
+
+    ''' <summary>
+    ''' Downloads the list of tipster services into othervariables.xmltable.
+    ''' </summary>
+    Public Sub loadxmltable()
+        othervariables.xmltable = getxmldata("https://www.tipsterservice.example/app/tipsters/gettipsters.php")
+        lasttipsterrefresh = Date.Now
+    End Sub
+
+    ''' <summary>
+    ''' Marks each tipster of the list with the user's subscription flag (column Number 1 to 20
+    ''' gives usetipster1 to usetipster20) and shows the list.
+    ''' </summary>
+    Public Sub loadtipsters()
+        Dim subscribed() As Boolean = {usetipster1, usetipster2, usetipster3, usetipster4, usetipster5, usetipster6, usetipster7, usetipster8, usetipster9, usetipster10,
+            usetipster11, usetipster12, usetipster13, usetipster14, usetipster15, usetipster16, usetipster17, usetipster18, usetipster19, usetipster20}
+        If othervariables.xmltable.Columns.Contains("Number") Then
+            If Not othervariables.xmltable.Columns.Contains("Subscribed") Then
+                othervariables.xmltable.Columns.Add("Subscribed", GetType(String))
+            End If
+            For Each row As DataRow In othervariables.xmltable.Rows
+                Dim number As Integer = Val(row("Number").ToString)
+                If number >= 1 And number <= 20 AndAlso subscribed(number - 1) Then
+                    row("Subscribed") = "Yes"
+                Else
+                    row("Subscribed") = "No"
+                End If
+            Next
+        End If
+        finalrecorddisplay()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the tipster list in displaytipsters, filtered by Sport (filter1) and Country (filter2).
+    ''' </summary>
+    Sub finalrecorddisplay()
+        Dim dv As New DataView(othervariables.xmltable)
+        Dim rowfilter As String = ""
+        If filter1.Text <> "All" And othervariables.xmltable.Columns.Contains("Sport") Then
+            rowfilter = "Sport = '" & filter1.Text.Replace("'", "''") & "'"
+        End If
+        If filter2.Text <> "All" And othervariables.xmltable.Columns.Contains("Country") Then
+            If rowfilter <> "" Then rowfilter &= " AND "
+            rowfilter &= "Country = '" & filter2.Text.Replace("'", "''") & "'"
+        End If
+        dv.RowFilter = rowfilter
+        displaytipsters.DataSource = dv
+
+        For Each column As DataGridViewColumn In displaytipsters.Columns
+            column.SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
+        Try
+            displaytipsters.CurrentCell = Nothing
+        Catch
+        End Try
+    End Sub
     Private Sub ButtonX11_Click_1(sender As Object, e As EventArgs)
         ' Settings are saved before the count label and the box are refreshed from
         ' xmlselectionsarray.

@@ -589,12 +589,43 @@ Partial Class editstaking
         '
         'SuperTabControlPanel34
         '
+        Me.SuperTabControlPanel34.Controls.Add(Me.Panel35)
+        Me.SuperTabControlPanel34.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SuperTabControlPanel34.Location = New System.Drawing.Point(0, 0)
+        Me.SuperTabControlPanel34.Name = "SuperTabControlPanel34"
+        Me.SuperTabControlPanel34.Size = New System.Drawing.Size(722, 321)
+        Me.SuperTabControlPanel34.TabIndex = 0
+        Me.SuperTabControlPanel34.TabItem = Me.SuperTabItem34
         '
         'Panel35
         '
+        Me.Panel35.BackColor = System.Drawing.Color.White
+        Me.Panel35.Controls.Add(Me.TableLayoutPanel54)
+        Me.Panel35.Controls.Add(Me.TableLayoutPanel57)
+        Me.Panel35.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Panel35.Location = New System.Drawing.Point(0, 0)
+        Me.Panel35.Margin = New System.Windows.Forms.Padding(0)
+        Me.Panel35.Name = "Panel35"
+        Me.Panel35.Size = New System.Drawing.Size(722, 321)
+        Me.Panel35.TabIndex = 5
         '
         'TableLayoutPanel54
         '
+        Me.TableLayoutPanel54.ColumnCount = 1
+        Me.TableLayoutPanel54.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel54.Controls.Add(Me.layrecoverystake, 0, 0)
+        Me.TableLayoutPanel54.Controls.Add(Me.layrecoverytreatlossc, 0, 3)
+        Me.TableLayoutPanel54.Controls.Add(Me.layrecoverycom, 0, 2)
+        Me.TableLayoutPanel54.Controls.Add(Me.layrecoverylink, 0, 1)
+        Me.TableLayoutPanel54.Location = New System.Drawing.Point(375, 17)
+        Me.TableLayoutPanel54.Name = "TableLayoutPanel54"
+        Me.TableLayoutPanel54.RowCount = 4
+        Me.TableLayoutPanel54.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel54.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel54.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel54.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel54.Size = New System.Drawing.Size(334, 197)
+        Me.TableLayoutPanel54.TabIndex = 33
         '
         'layrecoverytreatlossc
         '
@@ -610,6 +641,15 @@ Partial Class editstaking
         '
         'layrecoverystake
         '
+        Me.layrecoverystake.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.layrecoverystake.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.layrecoverystake.Location = New System.Drawing.Point(5, 5)
+        Me.layrecoverystake.Margin = New System.Windows.Forms.Padding(5)
+        Me.layrecoverystake.Name = "layrecoverystake"
+        Me.layrecoverystake.Size = New System.Drawing.Size(324, 39)
+        Me.layrecoverystake.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.layrecoverystake.TabIndex = 5
+        Me.layrecoverystake.Text = "Recover Initial Stake For Every Bet"
         '
         'layrecoverylink
         '

@@ -120,6 +120,16 @@ Partial Class editstaking
         '
         'x13
         '
+        Me.x13.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x13.Increment = 0.01R
+        Me.x13.Location = New System.Drawing.Point(291, 41)
+        Me.x13.Margin = New System.Windows.Forms.Padding(5)
+        Me.x13.MaxValue = 1000000R
+        Me.x13.MinValue = 0.01R
+        Me.x13.Name = "x13"
+        Me.x13.Size = New System.Drawing.Size(46, 22)
+        Me.x13.TabIndex = 20
+        Me.x13.Value = 1R
         Me.x13.BackgroundStyle.Class = "DateTimeInputBackground"
         Me.x13.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
         Me.x13.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
@@ -127,39 +137,207 @@ Partial Class editstaking
         '
         'x12
         '
+        Me.x12.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x12.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x12.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x12.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x12.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x12.Increment = 0.01R
+        Me.x12.Location = New System.Drawing.Point(234, 41)
+        Me.x12.Margin = New System.Windows.Forms.Padding(5)
+        Me.x12.MaxValue = 1000000R
+        Me.x12.MinValue = 0.01R
+        Me.x12.Name = "x12"
+        Me.x12.Size = New System.Drawing.Size(46, 22)
+        Me.x12.TabIndex = 19
+        Me.x12.Value = 1R
         '
         'x11
         '
+        Me.x11.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x11.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x11.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x11.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x11.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x11.Increment = 0.01R
+        Me.x11.Location = New System.Drawing.Point(177, 41)
+        Me.x11.Margin = New System.Windows.Forms.Padding(5)
+        Me.x11.MaxValue = 1000000R
+        Me.x11.MinValue = 0.01R
+        Me.x11.Name = "x11"
+        Me.x11.Size = New System.Drawing.Size(46, 22)
+        Me.x11.TabIndex = 18
+        Me.x11.Value = 1R
         '
         'x10
         '
+        Me.x10.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x10.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x10.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x10.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x10.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x10.Increment = 0.01R
+        Me.x10.Location = New System.Drawing.Point(120, 41)
+        Me.x10.Margin = New System.Windows.Forms.Padding(5)
+        Me.x10.MaxValue = 1000000R
+        Me.x10.MinValue = 0.01R
+        Me.x10.Name = "x10"
+        Me.x10.Size = New System.Drawing.Size(46, 22)
+        Me.x10.TabIndex = 17
+        Me.x10.Value = 1R
         '
         'x9
         '
+        Me.x9.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x9.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x9.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x9.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x9.Increment = 0.01R
+        Me.x9.Location = New System.Drawing.Point(63, 41)
+        Me.x9.Margin = New System.Windows.Forms.Padding(5)
+        Me.x9.MaxValue = 1000000R
+        Me.x9.MinValue = 0.01R
+        Me.x9.Name = "x9"
+        Me.x9.Size = New System.Drawing.Size(46, 22)
+        Me.x9.TabIndex = 16
+        Me.x9.Value = 1R
         '
         'x8
         '
+        Me.x8.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x8.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x8.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x8.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x8.Increment = 0.01R
+        Me.x8.Location = New System.Drawing.Point(6, 41)
+        Me.x8.Margin = New System.Windows.Forms.Padding(5)
+        Me.x8.MaxValue = 1000000R
+        Me.x8.MinValue = 0.01R
+        Me.x8.Name = "x8"
+        Me.x8.Size = New System.Drawing.Size(46, 22)
+        Me.x8.TabIndex = 15
+        Me.x8.Value = 1R
         '
         'x7
         '
+        Me.x7.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x7.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x7.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x7.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x7.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x7.Increment = 0.01R
+        Me.x7.Location = New System.Drawing.Point(348, 6)
+        Me.x7.Margin = New System.Windows.Forms.Padding(5)
+        Me.x7.MaxValue = 1000000R
+        Me.x7.MinValue = 0.01R
+        Me.x7.Name = "x7"
+        Me.x7.Size = New System.Drawing.Size(47, 22)
+        Me.x7.TabIndex = 14
+        Me.x7.Value = 1R
         '
         'x6
         '
+        Me.x6.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x6.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x6.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x6.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x6.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x6.Increment = 0.01R
+        Me.x6.Location = New System.Drawing.Point(291, 6)
+        Me.x6.Margin = New System.Windows.Forms.Padding(5)
+        Me.x6.MaxValue = 1000000R
+        Me.x6.MinValue = 0.01R
+        Me.x6.Name = "x6"
+        Me.x6.Size = New System.Drawing.Size(46, 22)
+        Me.x6.TabIndex = 13
+        Me.x6.Value = 1R
         '
         'x5
         '
+        Me.x5.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x5.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x5.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x5.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x5.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x5.Increment = 0.01R
+        Me.x5.Location = New System.Drawing.Point(234, 6)
+        Me.x5.Margin = New System.Windows.Forms.Padding(5)
+        Me.x5.MaxValue = 1000000R
+        Me.x5.MinValue = 0.01R
+        Me.x5.Name = "x5"
+        Me.x5.Size = New System.Drawing.Size(46, 22)
+        Me.x5.TabIndex = 12
+        Me.x5.Value = 1R
         '
         'x4
         '
+        Me.x4.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x4.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x4.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x4.Increment = 0.01R
+        Me.x4.Location = New System.Drawing.Point(177, 6)
+        Me.x4.Margin = New System.Windows.Forms.Padding(5)
+        Me.x4.MaxValue = 1000000R
+        Me.x4.MinValue = 0.01R
+        Me.x4.Name = "x4"
+        Me.x4.Size = New System.Drawing.Size(46, 22)
+        Me.x4.TabIndex = 11
+        Me.x4.Value = 1R
         '
         'x3
         '
+        Me.x3.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x3.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x3.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x3.Increment = 0.01R
+        Me.x3.Location = New System.Drawing.Point(120, 6)
+        Me.x3.Margin = New System.Windows.Forms.Padding(5)
+        Me.x3.MaxValue = 1000000R
+        Me.x3.MinValue = 0.01R
+        Me.x3.Name = "x3"
+        Me.x3.Size = New System.Drawing.Size(46, 22)
+        Me.x3.TabIndex = 10
+        Me.x3.Value = 1R
         '
         'x2
         '
+        Me.x2.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x2.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x2.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x2.Increment = 0.01R
+        Me.x2.Location = New System.Drawing.Point(63, 6)
+        Me.x2.Margin = New System.Windows.Forms.Padding(5)
+        Me.x2.MaxValue = 1000000R
+        Me.x2.MinValue = 0.01R
+        Me.x2.Name = "x2"
+        Me.x2.Size = New System.Drawing.Size(46, 22)
+        Me.x2.TabIndex = 9
+        Me.x2.Value = 1R
         '
         'x1
         '
+        Me.x1.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.x1.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.x1.ButtonFreeText.Shortcut = DevComponents.DotNetBar.eShortcut.F2
+        Me.x1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.x1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.x1.Increment = 0.01R
+        Me.x1.Location = New System.Drawing.Point(6, 6)
+        Me.x1.Margin = New System.Windows.Forms.Padding(5)
+        Me.x1.MaxValue = 1000000R
+        Me.x1.MinValue = 0.01R
+        Me.x1.Name = "x1"
+        Me.x1.Size = New System.Drawing.Size(46, 22)
+        Me.x1.TabIndex = 8
+        Me.x1.Value = 1R
         '
         'SuperTabItem25
         '

@@ -483,7 +483,9 @@ Partial Public Class masterselections
         Try
             If workbox1.Text <> "" And workbox2.Text <> "" Then
                 ' Excel prompts are turned off before the workbook is linked.
+                excelselections.oExcelApp = CreateObject("Excel.Application")
                 excelselections.oExcelApp.DisplayAlerts = False
+                excelselections.oWorkbook = excelselections.oExcelApp.Workbooks.Open(workbox1.Text)
                 excelselections.linkbook = excelselections.oWorkbook
                 ' Worksheets throws if no sheet has this name. Because the flag is set only after
                 ' the lookup succeeds, the catch then leaves isexcellinked as it was.

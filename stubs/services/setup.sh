@@ -16,9 +16,9 @@ DIR=/etc/lantavan-stubs
 CA_NAME=lantavan-stubs-ca
 
 if [ "$(id -u)" != 0 ]; then echo "setup.sh: run as root" >&2; exit 1; fi
-for tool in openssl update-ca-certificates cert-sync; do
-  command -v $tool >/dev/null || { echo "setup.sh: $tool is missing (packages openssl, ca-certificates, mono-devel)" >&2; exit 1; }
-done
+need=""
+for p in openssl ca-certificates ca-certificates-mono curl; do dpkg -s $p >/dev/null 2>&1 || need="$need $p"; done
+if [ -n "$need" ]; then apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null; fi
 
 # /etc/hosts: replace the marked block in place (the file may be a mount that cannot be renamed).
 begin="# BEGIN LANTAVAN stand-in services"; end="# END LANTAVAN stand-in services"

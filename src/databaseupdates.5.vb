@@ -46,11 +46,11 @@ Partial Module databaseupdates
         Else
             Dim profiles As New ArrayList
 
-            ' Any exception, whether from getliveprofiles or from one profile, ends the loop.
+            ' Any exception, whether from getallprofiles or from one profile, ends the loop.
             ' Profiles handled before it keep their rows, and the user sees one generic message
             ' without the error text.
             Try
-                profiles = getliveprofiles()
+                profiles = getallprofiles()
                 Dim loop8 As Integer
 
                 For loop8 = 0 To profiles.Count - 1

@@ -271,9 +271,10 @@ Partial Module loadmarketsbetdaq
     End Sub
     ''' <summary>
     ''' Same load as loadgreyhoundRaces1betdaq, except that top-level events are picked by "Daily
-    ''' Cards" or "UK Greyhound Racing" in their name.
+    ''' Cards" or "UK Greyhound Racing" in their name. Meetings are kept by tracks, SIStracks when
+    ''' none is given (loadgreyhoundRaces3betdaq gives TRPtracks).
     ''' </summary>
-    Public Sub loadgreyhoundRaces2betdaq()
+    Public Sub loadgreyhoundRaces2betdaq(Optional tracks As String() = Nothing)
 
         Dim greyhoundse As String = "UK Dogs"
         'pass these in to try and stop markets going in
@@ -338,7 +339,7 @@ Partial Module loadmarketsbetdaq
                     End Try
 
 
-                    If checkarray(q3.eventName, globallaodmarkets.SIStracks) = True Then
+                    If checkarray(q3.eventName, If(tracks, globallaodmarkets.SIStracks)) = True Then
 
 
                     Else

@@ -3,9 +3,10 @@ Partial Module loadmarketsbetdaq
     ''' <summary>
     ''' Builds one row per distinct race time for each selected UK meeting, keeping only rows that
     ''' have a "Forecast Market". A meeting must be in TRPtracks, on the include list and not on the
-    ''' exclude list.
+    ''' exclude list. The SIS and RPGTV loaders pass SIStracks as tracks, and RPGTV also the parent
+    ''' event name "RPTV" in place of "Daily Cards" and "UK Greyhound Racing".
     ''' </summary>
-    Public Sub loadukforecastgreyhoundbetdaqtrp()
+    Public Sub loadukforecastgreyhoundbetdaqtrp(Optional tracks As String() = Nothing, Optional parent As String = Nothing)
 
 
         Dim sport As String = "UK Dogs"
@@ -35,7 +36,7 @@ Partial Module loadmarketsbetdaq
 
                 Dim cs As BettingAssistantBetdaqCom.Application.BfEvent
 
-                If item.eventName.Contains("Daily Cards") = True Or item.eventName.Contains("UK Greyhound Racing") = True Then
+                If item.eventName.Contains(If(parent, "Daily Cards")) = True Or item.eventName.Contains(If(parent, "UK Greyhound Racing")) = True Then
 
                     basketmatchbetdaq_ = grussconnection.ba.getEvents(item.eventId)
                 Else
@@ -86,7 +87,7 @@ Partial Module loadmarketsbetdaq
                     End Try
 
 
-                    If checkarray(cs.eventName, TRPtracks) = True Then
+                    If checkarray(cs.eventName, If(tracks, TRPtracks)) = True Then
 
 
                         ' The include list is checked first, then the exclude list. A course on

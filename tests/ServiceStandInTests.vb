@@ -1,0 +1,126 @@
+' Tests of the stand-ins for the outside web services (stubs/services, started by its start.sh)
+' and for the Excel application (stubs/Excel), through the program's own callers where they can
+' run without a form.
+Imports System.Net
+Imports Microsoft.AspNet.SignalR.Client
+Imports OfficeOpenXml
+
+Public Class ServiceStandInTests
+    Private Shared ReadOnly started As New Lazy(Of Boolean)(AddressOf StartServices)
+
+    ''' <summary>Runs stubs/services/start.sh (setup as root, build, start; quick when running).</summary>
+    Private Shared Function StartServices() As Boolean
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(dir, "stubs", "services", "start.sh"))
+            dir = Path.GetDirectoryName(dir.TrimEnd("/"c))
+            If String.IsNullOrEmpty(dir) OrElse dir = "/" Then Return False
+        Loop
+        Using p = Process.Start(New ProcessStartInfo("bash", Path.Combine(dir, "stubs", "services", "start.sh")) With {.UseShellExecute = False})
+            p.WaitForExit()
+            Return p.ExitCode = 0
+        End Using
+    End Function
+
+    Private Shared Function GetText(url As String) As String
+        Assert.True(started.Value, "stubs/services/start.sh failed")
+        ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
+        Dim request = WebRequest.Create(url)
+        request.Timeout = 5000
+        Using reader As New StreamReader(request.GetResponse().GetResponseStream())
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub LicenceServerRefusesEveryCheckAndUnlock()
+        Assert.True(started.Value)
+        appvariables.serialid = "1234567890"
+        appvariables.email = "someone@example.com"
+        Assert.False(globalfunctions.merlin("1000000008"))
+        Assert.False(globalfunctions.merlin2("1000000008"))
+        Assert.False(globalfunctions.merlin3("1000000008"))
+        Dim unlock = System.Xml.Linq.XElement.Parse(GetText("https://licensing.example/LANTAVAN/unlock/unlock.php?email=someone%40example.com&userid=1000000008"))
+        Assert.DoesNotContain(unlock.Descendants(), Function(n) n.Name = "serialid" OrElse n.Value = "OK")
+    End Sub
+
+    <Fact>
+    Public Sub MailRelayRecordsTheMessageAndAnswersSent()
+        Assert.True(started.Value)
+        appvariables.email = "someone@example.com"
+        Dim subject As String = "Tipster Access Request " & Guid.NewGuid().ToString()
+        Assert.Contains("Email sent!", emailstuff.sendemail(subject, "Tipster - Example & Co"))
+        Dim log As String = File.ReadAllText(Path.Combine(If(Environment.GetEnvironmentVariable("LANTAVAN_STUB_OUT"), "/tmp/lantavan-services"), "mail.log"))
+        Assert.Contains("Subject: " & subject & vbLf & "Comments:" & vbLf & "Tipster - Example & Co", log)
+    End Sub
+
+    <Fact>
+    Public Sub PresetListLeavesOutDiscardedAndOnePresetCarriesItsSettings()
+        Dim list As New DataSet
+        list.ReadXml(New StringReader(GetText("https://www.presetserver.example/LANTAVAN/presets/showall2.php")), XmlReadMode.Auto)
+        Assert.Equal({"1", "2"}, list.Tables("Preset").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Number"))).ToArray())
+        Assert.False(list.Tables("Preset").Columns.Contains("Settings"))
+        Dim one As New DataSet
+        one.ReadXml(New StringReader(GetText("https://www.presetserver.example/LANTAVAN/presets/showone.php?number=2")), XmlReadMode.Auto)
+        Dim system As New DataSet
+        system.ReadXml(New StringReader(CStr(one.Tables("Preset").Rows(0)("System_Settings"))))
+        Assert.Equal("Level/Perc.", system.Tables("System").Rows(0)("selectedplan"))
+    End Sub
+
+    <Fact>
+    Public Sub RaceCardApiEvaluatesFiltersOrderAndSize()
+        Dim url As String = "https://www.racecards.example/RaceCards/api.php/records/daily?filter=RaceDate,eq,2025-06-14" &
+            "&filter=RPR,ge,85&filter=TS,nis&filter1=RaceName,cs,Handicap&filter2=RaceMeet,eq,Kempton&order=PriceD,desc&size=3&include=Horse,PriceD"
+        Dim records = Newtonsoft.Json.Linq.JObject.Parse(GetText(url))("records")
+        Assert.Equal({"Third Example", "Fifth Example", "Example Runner"}, records.Select(Function(r) CStr(r("Horse"))).ToArray())
+        Assert.Equal({"Horse", "PriceD"}, CType(records(0), Newtonsoft.Json.Linq.JObject).Properties().Select(Function(p) p.Name).OrderBy(Function(n) n).ToArray())
+        Dim others = Newtonsoft.Json.Linq.JObject.Parse(GetText("https://www.racecards.example/RaceCards/api.php/records/daily?filter=Trainer,nin,A%20Trainer,B%20Trainer&filter=PriceD,bt,2,12"))("records")
+        Assert.Equal({"Fourth Example", "Sixth Example"}, others.Select(Function(r) CStr(r("Horse"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub HubPushesResultsAndMessagesToTheProgramsClient()
+        Assert.True(started.Value)
+        Dim got As New System.Collections.Concurrent.BlockingCollection(Of String)
+        Using connection As New HubConnection(FastResultsVariables.url)
+            Dim proxy = connection.CreateHubProxy("SimpleHub")
+            proxy.On(Of String)("AddResult", Sub(s) got.Add("R:" & s))
+            proxy.On(Of String)("AddMessage", Sub(s) got.Add("M:" & s))
+            connection.Start().Wait(TimeSpan.FromSeconds(20))
+            Assert.Equal(Microsoft.AspNet.SignalR.Client.ConnectionState.Connected, connection.State)
+            Using client As New WebClient
+                client.UploadString("https://www.fastresults.example/push/AddResult", "Ascot 14:30 Example Runner 1")
+                client.UploadString("https://www.fastresults.example/push/AddMessage", "Going changed")
+            End Using
+            Dim first As String = Nothing, second As String = Nothing
+            Assert.True(got.TryTake(first, 15000) AndAlso got.TryTake(second, 15000))
+            Assert.Equal({"R:Ascot 14:30 Example Runner 1", "M:Going changed"}, {first, second})
+            connection.Stop()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ExcelStandInServesTheLinkedCellAndRangeAsSavedLast()
+        Dim book As String = Path.Combine(Path.GetTempPath(), "lantavan-excel-" & Guid.NewGuid().ToString() & ".xlsx")
+        Dim save = Sub(a1 As String)
+                       Using p As New ExcelPackage()
+                           Dim ws = p.Workbook.Worksheets.Add("Selections")
+                           ws.Cells("A1").Value = a1
+                           ws.Cells("A2").Value = "Second Runner"
+                           ws.Cells("B2").Value = 4.5
+                           p.SaveAs(New FileInfo(book))
+                       End Using
+                   End Sub
+        save("First Runner")
+        Dim app As Object = CreateObject("Excel.Application")
+        app.DisplayAlerts = False
+        Dim workbook As Object = app.Workbooks.Open(book)
+        Dim sheet As Object = workbook.Worksheets("Selections")
+        Assert.ThrowsAny(Of Exception)(Function() workbook.Worksheets("Missing"))
+        Assert.Equal({"FIRST RUNNER"}, excelselections.checksheet(app, workbook, Nothing, workbook, sheet, True, "A1", New ArrayList, True).ToArray())
+        Assert.Equal({"FIRST RUNNER", "SECOND RUNNER", "4.5"}, excelselections.checksheet(app, workbook, Nothing, workbook, sheet, True, "A1:B3", New ArrayList, True).ToArray())
+        File.SetLastWriteTimeUtc(book, DateTime.UtcNow.AddSeconds(-10))
+        save("Changed Runner")
+        Assert.Equal({"FIRST RUNNER", "CHANGED RUNNER"}, excelselections.checksheet(app, workbook, Nothing, workbook, sheet, True, "A1", New ArrayList From {"FIRST RUNNER"}, False).ToArray())
+        File.Delete(book)
+    End Sub
+End Class

@@ -5,7 +5,7 @@
 '   filterN=Col,op,value  numbered filters hold together per number, and one number must hold;
 '   op: eq lt le ge gt cs in bt is, each negated with a leading "n" (nis, ncs, nin, ...);
 '       bt takes "low,high", in takes "a,b,c"; a null value matches only "is";
-'   order=Col,asc|desc (repeatable), size=N, include=Col1,Col2 (columns to return).
+'   order=Col,asc|desc (repeatable), size=N, include=Col1,Col2 (columns to return, repeatable).
 ' Values compare as numbers when both are numbers, as dates when both are dates, else as text
 ' without regard to case.
 Imports System.Globalization
@@ -46,8 +46,8 @@ Module RaceCardApi
         Dim size As String = Lookup(q, "size")
         If size IsNot Nothing Then selected = selected.Take(CInt(size))
 
-        Dim include As String = Lookup(q, "include")
-        Dim columns As String() = If(include Is Nothing, Nothing, include.Split(","c))
+        Dim includes = q.Where(Function(kv) kv.Key = "include").SelectMany(Function(kv) kv.Value.Split(","c)).ToArray()
+        Dim columns As String() = If(includes.Length = 0, Nothing, includes)
         Dim result As New JsonArray
         For Each r In selected
             Dim copy As New JsonObject

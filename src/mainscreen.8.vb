@@ -243,15 +243,15 @@ Partial Public Class mainscreen
         ' left untouched.
         If system2 = True Then
 
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim clickedbutton As System.Drawing.Point = Me.system2button.PointToScreen(Point.Empty)
             ' The lockdown dialog sits 135 px left of the button and 5 px below its bottom. For a
             ' button at screen (500, 300) with height 23, it opens at (365, 328).
             Dim newx As Integer = clickedbutton.X - 135
             Dim diffh As Integer = Me.system2button.Height + 5
             Dim newy As Integer = clickedbutton.Y
-            lockdown.Location = New Point(newx, newy + diffh)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(newx, newy + diffh)
+            lockdownlink.ShowDialog()
         Else
 
             Dim clickedbutton As System.Drawing.Point = Me.system2button.PointToScreen(Point.Empty)
@@ -280,13 +280,13 @@ Partial Public Class mainscreen
         selectedsystemview = 3
         If system3 = True Then
 
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim clickedbutton As System.Drawing.Point = Me.system3button.PointToScreen(Point.Empty)
             Dim newx As Integer = clickedbutton.X - 135
             Dim diffh As Integer = Me.system3button.Height + 5
             Dim newy As Integer = clickedbutton.Y
-            lockdown.Location = New Point(newx, newy + diffh)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(newx, newy + diffh)
+            lockdownlink.ShowDialog()
         Else
 
             Dim clickedbutton As System.Drawing.Point = Me.system3button.PointToScreen(Point.Empty)
@@ -309,13 +309,13 @@ Partial Public Class mainscreen
         selectedsystemview = 4
         If system4 = True Then
 
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim clickedbutton As System.Drawing.Point = Me.system4button.PointToScreen(Point.Empty)
             Dim newx As Integer = clickedbutton.X - 135
             Dim diffh As Integer = Me.system4button.Height + 5
             Dim newy As Integer = clickedbutton.Y
-            lockdown.Location = New Point(newx, newy + diffh)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(newx, newy + diffh)
+            lockdownlink.ShowDialog()
         Else
 
             Dim clickedbutton As System.Drawing.Point = Me.system4button.PointToScreen(Point.Empty)
@@ -338,13 +338,13 @@ Partial Public Class mainscreen
         selectedsystemview = 5
         If system5 = True Then
 
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim clickedbutton As System.Drawing.Point = Me.system5button.PointToScreen(Point.Empty)
             Dim newx As Integer = clickedbutton.X - 135
             Dim diffh As Integer = Me.system5button.Height + 5
             Dim newy As Integer = clickedbutton.Y
-            lockdown.Location = New Point(newx, newy + diffh)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(newx, newy + diffh)
+            lockdownlink.ShowDialog()
         Else
 
             Dim clickedbutton As System.Drawing.Point = Me.system5button.PointToScreen(Point.Empty)
@@ -367,13 +367,13 @@ Partial Public Class mainscreen
         selectedsystemview = 6
         If system6 = True Then
 
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim clickedbutton As System.Drawing.Point = Me.system6button.PointToScreen(Point.Empty)
             Dim newx As Integer = clickedbutton.X - 135
             Dim diffh As Integer = Me.system6button.Height + 5
             Dim newy As Integer = clickedbutton.Y
-            lockdown.Location = New Point(newx, newy + diffh)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(newx, newy + diffh)
+            lockdownlink.ShowDialog()
         Else
 
             Dim clickedbutton As System.Drawing.Point = Me.system6button.PointToScreen(Point.Empty)
@@ -396,13 +396,13 @@ Partial Public Class mainscreen
         selectedsystemview = 7
         If system7 = True Then
 
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim clickedbutton As System.Drawing.Point = Me.system7button.PointToScreen(Point.Empty)
             Dim newx As Integer = clickedbutton.X - 135
             Dim diffh As Integer = Me.system7button.Height + 5
             Dim newy As Integer = clickedbutton.Y
-            lockdown.Location = New Point(newx, newy + diffh)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(newx, newy + diffh)
+            lockdownlink.ShowDialog()
         Else
 
             Dim clickedbutton As System.Drawing.Point = Me.system7button.PointToScreen(Point.Empty)
@@ -425,13 +425,13 @@ Partial Public Class mainscreen
         selectedsystemview = 8
         If system8 = True Then
 
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim clickedbutton As System.Drawing.Point = Me.system8button.PointToScreen(Point.Empty)
             Dim newx As Integer = clickedbutton.X - 135
             Dim diffh As Integer = Me.system8button.Height + 5
             Dim newy As Integer = clickedbutton.Y
-            lockdown.Location = New Point(newx, newy + diffh)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(newx, newy + diffh)
+            lockdownlink.ShowDialog()
         Else
 
             Dim clickedbutton As System.Drawing.Point = Me.system8button.PointToScreen(Point.Empty)
@@ -457,13 +457,13 @@ Partial Public Class mainscreen
         ' While System 1 is on, only the lockdown notice is shown.
         If system1 = True Then
 
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim clickedbutton As System.Drawing.Point = Me.system1button.PointToScreen(Point.Empty)
             Dim newx As Integer = clickedbutton.X - 135
             Dim diffh As Integer = Me.system1button.Height + 5
             Dim newy As Integer = clickedbutton.Y
-            lockdown.Location = New Point(newx, newy + diffh)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(newx, newy + diffh)
+            lockdownlink.ShowDialog()
         Else
 
             Dim clickedbutton As System.Drawing.Point = Me.system1button.PointToScreen(Point.Empty)

@@ -110,65 +110,65 @@ Partial Public Class universal
         ' "And" evaluates both sides. Only the flag of the system being viewed matters, so other
         ' running systems do not block this one.
         If selectedsystemview = 1 And system1 = True Then
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             ' The warning opens 120 pixels left of the button and 5 pixels below its bottom edge.
             ' For a button at screen (500, 300) that is 30 high, it lands at (380, 335).
             Dim pointx As Integer = p.X - 120
             Dim pointheigth As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdown.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
             ' This is modal, so nothing changes until the user closes the warning. The plan, grid
             ' and labels stay as they were.
-            lockdown.ShowDialog()
+            lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 2 And system2 = True Then
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
             Dim pointheigth As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdown.Location = New Point(pointx, pointy + pointheigth)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 3 And system3 = True Then
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
             Dim pointheigth As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdown.Location = New Point(pointx, pointy + pointheigth)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 4 And system4 = True Then
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
             Dim pointheigth As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdown.Location = New Point(pointx, pointy + pointheigth)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 5 And system5 = True Then
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
             Dim pointheigth As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdown.Location = New Point(pointx, pointy + pointheigth)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 6 And system6 = True Then
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
             Dim pointheigth As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdown.Location = New Point(pointx, pointy + pointheigth)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 7 And system7 = True Then
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
             Dim pointheigth As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdown.Location = New Point(pointx, pointy + pointheigth)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 8 And system8 = True Then
-            lockdown.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
+            lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
             Dim pointheigth As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdown.Location = New Point(pointx, pointy + pointheigth)
-            lockdown.ShowDialog()
+            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.ShowDialog()
         Else
             ' The system is off, or the view number is outside 1 to 8, so the plan picker opens.
             ' It sits 47 pixels left of the button with the same 5-pixel gap below. For the same

@@ -4,6 +4,10 @@ Imports Microsoft.AspNet.SignalR.Client
 ''' State of the Fast Results SignalR client (mainscreen.10.vb) shared with the FastResults form.
 ''' </summary>
 Module FastResultsVariables
+    ''' <summary>
+    ''' The Fast Results server. New HubConnection(url) adds the default "signalr/" path, so the
+    ''' hub is reached at https://www.fastresults.example/signalr/.
+    ''' </summary>
     Public url As String = "https://www.fastresults.example/"
     Public _signalRConnection As HubConnection
     Public _hubProxy As IHubProxy

@@ -15,4 +15,6 @@ Module FastResultsVariables
     Public hasbeendisconnected As Boolean = False
     Public fastresultstable As New DataTable
     Public latestupdate As String = ""
+    ''' <summary>The day's results already received (selection in upper case to position), cleared at midnight.</summary>
+    Public fastresultsdictionary As New Dictionary(Of String, Integer)
 End Module

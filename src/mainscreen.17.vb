@@ -346,6 +346,7 @@ Partial Public Class mainscreen
     ''' </summary>
     Public Sub clearfastresultsdictionary()
         fastresultstable.Rows.Clear()
+        fastresultsdictionary.Clear()
     End Sub
 
 End Class

@@ -1,8 +1,8 @@
 Module grussconnection
     ''' <summary>
-    ''' All three names are Integer, because one As clause covers every name in the list.
+    ''' The host's tabs that hold the win, place and extra-place markets of the current race.
     ''' </summary>
-    Public tab1, tab2, tab3 As Integer
+    Public tab1 As Integer = 0, tab2 As Integer = 1, tab3 As Integer = 2
     ''' <summary>
     ''' 0 selects BettingAssistantCom and the ip and port settings. Any other value selects
     ''' BettingAssistantBetdaqCom and the ipbetdaq and portbetdaq settings.

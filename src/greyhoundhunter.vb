@@ -122,6 +122,52 @@ Module greyhoundhunter
     End Function
 
     ''' <summary>
+    ''' Shows today's greyhound runners on the form's results grid, with the Add tick column first
+    ''' as finaldisplay has it for horses.
+    ''' </summary>
+    Public Sub showdogs(form As hunter, dt As DataTable)
+        form.resultsgrid.DataSource = Nothing
+        If form.resultsgrid.Columns.Count > 0 Then form.resultsgrid.Columns.Clear()
+        form.resultsgrid.DataSource = dt.DefaultView
+        form.count.Text = CStr(form.resultsgrid.Rows.Count)
+        If form.resultsgrid.Rows.Count <= 0 Then Exit Sub
+        Dim checkBoxColumn As New DataGridViewCheckBoxColumn()
+        form.resultsgrid.Columns.Add(checkBoxColumn)
+        checkBoxColumn.HeaderText = "Add"
+        checkBoxColumn.Name = "chk"
+        checkBoxColumn.DisplayIndex = 0
+        checkBoxColumn.Width = 35
+    End Sub
+
+    ''' <summary>
+    ''' Shows a greyhound back-test as finaldisplayback does for horses: win and place profit,
+    ''' strike rate (rows with a positive win profit), the cumulative profit graph and the grid.
+    ''' </summary>
+    Public Sub showbacktestdogs(form As hunter, dt As DataTable)
+        Dim profitlist As New List(Of Double)
+        Dim profitcum, profitcumplace As Double
+        Dim strikecount As Integer = 0
+        For Each row As DataRow In dt.Rows
+            profitcum += row("£1_Profit")
+            profitcumplace += row("£1_Profit Place")
+            If row("£1_Profit") > 0 Then strikecount += 1
+            profitlist.Add(profitcum)
+        Next
+        form.winprofit.Text = Math.Round(profitcum, 2)
+        form.placeprofitl.Text = Math.Round(profitcumplace, 2)
+        form.strike.Text = Math.Round(100 / dt.Rows.Count * strikecount, 2) & "%"
+        Try
+            form.populategraph(profitlist.ToArray)
+        Catch
+            form.zg2.Visible = False
+        End Try
+        form.resultsgridback.DataSource = Nothing
+        If form.resultsgridback.Columns.Count > 0 Then form.resultsgridback.Columns.Clear()
+        form.resultsgridback.DataSource = dt.DefaultView
+        form.countback.Text = form.resultsgridback.Rows.Count
+    End Sub
+
+    ''' <summary>
     ''' A £1 bet at the price: the winnings less the commission percentage when the result is 1,
     ''' -1 for any other result, 0 with no price or no result.
     ''' </summary>

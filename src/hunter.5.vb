@@ -13,7 +13,7 @@ Partial Public Class hunter
     ''' name used below must exist in the table whenever it has rows. A missing name makes the
     ''' property assignment throw, and the rest of the layout is then skipped.
     ''' </summary>
-    Public Sub finaldisplay(ByVal temptable As DataTable)
+    Public Overridable Sub finaldisplay(ByVal temptable As DataTable)
         ' Detaching first means the grid drops the columns generated for the previous binding, and
         ' Clear then removes anything left, such as the hand-added chk column. The new binding
         ' regenerates one column per table column.

@@ -13,7 +13,7 @@ Partial Public Class hunter
     ''' of the selected runners. Each row of temptable must have "£1_Profit" and "£1_Profit Place"
     ''' columns that convert to Double.
     ''' </summary>
-    Public Sub finaldisplayback(ByVal temptable As DataTable)
+    Public Overridable Sub finaldisplayback(ByVal temptable As DataTable)
         ' This is declared outside the Try so the graph step still gets the points added before
         ' any failure in the loop. If the loop stops partway, the graph shows the rows up to that
         ' point.

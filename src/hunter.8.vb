@@ -16,7 +16,7 @@ Partial Public Class hunter
     ''' Slots are appended in order 1 to 10, and a disabled slot adds nothing, so with no slot
     ''' enabled only the date filter is sent.
     ''' </summary>
-    Public Function runquery(usedisplay As Boolean) As DataTable
+    Public Overridable Function runquery(usedisplay As Boolean) As DataTable
         ' All filters are appended to this address as query parameters. The URL therefore grows
         ' with every enabled slot and, for the list operators, with every listed value.
         Dim url As String = "https://www.racecards.example/RaceCards/api.php/records/daily"

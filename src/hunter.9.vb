@@ -28,7 +28,7 @@ Partial Public Class hunter
     ''' without the controls. On any exception a toast is shown and racecardsdt is returned as it
     ''' stood. If the request itself failed, that is the empty table created here.
     ''' </summary>
-    Function runqueryback(usedisplay As Boolean) As DataTable
+    Overridable Function runqueryback(usedisplay As Boolean) As DataTable
         Dim parameterstring As String
         ' The first filter is appended with "?", so mainurl must not already carry a query string.
         parameterstring = mainurl

@@ -5,4 +5,26 @@
 ''' </summary>
 Public Class hunterdogs
     Inherits hunter
+
+    ' Greyhound criteria, cards and back-test in place of the horse ones (greyhoundhunter.vb).
+    Private Sub hunterdogs_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        adddogcriteria(Me)
+        whichdata.Enabled = False
+    End Sub
+
+    Public Overrides Function runquery(usedisplay As Boolean) As DataTable
+        Return runquerydogs(Me, usedisplay)
+    End Function
+
+    Public Overrides Function runqueryback(usedisplay As Boolean) As DataTable
+        Return runquerybackdogs(Me, usedisplay)
+    End Function
+
+    Public Overrides Sub finaldisplay(temptable As DataTable)
+        showdogs(Me, temptable)
+    End Sub
+
+    Public Overrides Sub finaldisplayback(temptable As DataTable)
+        showbacktestdogs(Me, temptable)
+    End Sub
 End Class

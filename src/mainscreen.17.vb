@@ -135,7 +135,8 @@ Partial Public Class mainscreen
     ''' works out each bet's profit with the day commission, the day's totals (daysprofit, and
     ''' daysprofitminusawaits, which also takes off what the bets still awaiting a result can lose),
     ''' each system's running total for the day (system1cumtotal to system8cumtotal) and the per-system
-    ''' summary in record2.
+    ''' summary in record2. The record, the number of bets, strike rate and profit/loss show the system
+    ''' chosen in ComboBoxEx1.
     ''' </summary>
     Public Sub updaterec()
         Dim dat As New DataTable
@@ -219,6 +220,22 @@ Partial Public Class mainscreen
         daysprofittext.Text = total.ToString("0.00")
         daysprofittext.ForeColor = If(total < 0, Color.Maroon, Color.Navy)
 
+        ' The record and its totals show the system chosen in ComboBoxEx1, or every system.
+        Dim shown As Integer = If(ComboBoxEx1.SelectedIndex > 0, CInt(Val(ComboBoxEx1.Text.Replace("System", ""))), 0)
+        CType(record.DataSource, DataView).RowFilter = If(shown = 0, "", "System = 'System" & shown & "'")
+        Dim betcount, wincount As Integer
+        Dim shownprofit As Double = 0
+        For n As Integer = 0 To 7
+            If shown = 0 Or shown = n + 1 Then
+                betcount += bets(n)
+                wincount += wins(n)
+                shownprofit += cum(n)
+            End If
+        Next
+        betno.Text = betcount.ToString
+        strike.Text = If(betcount = 0, "0", Math.Round(wincount / betcount * 100, 2) & "%")
+        proloss.Text = Math.Round(shownprofit, 2).ToString("0.00")
+
         recordtablebreak.Rows.Clear()
         For n As Integer = 0 To 7
             recordtablebreak.Rows.Add("System " & (n + 1), bets(n), wins(n),
@@ -230,8 +247,12 @@ Partial Public Class mainscreen
         If record.RowCount > 0 Then record.FirstDisplayedScrollingRowIndex = record.RowCount - 1
     End Sub
 
+    Private Sub ComboBoxEx1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBoxEx1.SelectedIndexChanged
+        If recordtable.Columns.Count > 0 Then updaterec()
+    End Sub
+
     ''' <summary>
-    ''' The grids' backgrounds, and the colour of the day's profit for the profile's colour choices.
+    ''' The grids' backgrounds.
     ''' </summary>
     Public Sub setcolours()
         marketdata.BackgroundColor = Color.White

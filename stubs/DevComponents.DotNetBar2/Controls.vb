@@ -363,6 +363,9 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class ProgressBarX
         Inherits ProgressBar
         Public Property BackgroundStyle As New ElementStyle
+        Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+        End Sub
         Public Property ChunkColor As Color
         Public Property ChunkColor2 As Color
     End Class

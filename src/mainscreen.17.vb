@@ -169,7 +169,7 @@ Partial Public Class mainscreen
             If result = "Won" Or result = "Assume Won" Then
                 ' A won back earns stake * (odds - 1), a won lay the backer's stake, less commission.
                 profit = If(lay, stake, stake * price - stake)
-                profit = Math.Round(profit / 100 * (100 - daycom.Value), 2)
+                profit = Math.Round(profit / 100 * (100 - profilesettings1.comdaily), 2)
             ElseIf result = "Lost" Or result = "Assume Lost" Then
                 profit = If(lay, -Math.Round(stake * price - stake, 2), -stake)
             End If

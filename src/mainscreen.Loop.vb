@@ -96,6 +96,8 @@ Partial Public Class mainscreen
             checkfordailyselections()
             checkclearselections()
             checkfordailyresume()
+            autoschedulemodule.checkforautoschedule()
+            greyhoundhunter.checkforautoscheduledogs()
             fetchingassumed.checkassumedresults()
             If con And Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
         Catch ex As Exception

@@ -294,7 +294,7 @@ Partial Public Class hunter
         x += 1
         resultsgrid.Columns("SUMPositionalScore_L6_Rank").Width = 80
         resultsgrid.Columns("SUMPositionalScore_L6_Rank").DisplayIndex = x
-        resultsgrid.Columns("SUMPositionalScore_L6_rank").HeaderText = "L6_SUM POS_SC_Rank"
+        resultsgrid.Columns("SUMPositionalScore_L6_Rank").HeaderText = "L6_SUM POS_SC_Rank"
         x += 1
         resultsgrid.Columns("H_14D").Width = 45
         resultsgrid.Columns("H_14D").DisplayIndex = x

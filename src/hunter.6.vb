@@ -384,7 +384,7 @@ Partial Public Class hunter
             cou = cou + 1
             resultsgridback.Columns("SUMPositionalScore_L6_Rank").Width = 80
             resultsgridback.Columns("SUMPositionalScore_L6_Rank").DisplayIndex = cou
-            resultsgridback.Columns("SUMPositionalScore_L6_rank").HeaderText = "L6_SUM POS_SC_Rank"
+            resultsgridback.Columns("SUMPositionalScore_L6_Rank").HeaderText = "L6_SUM POS_SC_Rank"
 
             cou = cou + 1
 

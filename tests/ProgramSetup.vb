@@ -1,0 +1,121 @@
+' Set-up shared by the hunter and Fast Results tests: the program's databases in a folder of their
+' own (made by the program's own start-up routines), and the web-service stand-ins
+' (stubs/services/start.sh) serving a copy of their example data with the race cards these tests
+' write for today.
+Imports System.Data.SQLite
+Imports Newtonsoft.Json.Linq
+
+Friend Module ProgramSetup
+    Private ReadOnly started As New Lazy(Of Boolean)(AddressOf StartServices)
+
+    ''' <summary>The data folder the stand-ins serve to these tests.</summary>
+    Public ReadOnly DataDir As String = Path.Combine(Path.GetTempPath(), "lantavan-tests-hunter-data")
+
+    Private Function RepoDir() As String
+        ' The tests' build folder lies inside the repository, unless LANTAVAN_REPO names it.
+        Dim dir As String = If(Environment.GetEnvironmentVariable("LANTAVAN_REPO"), AppDomain.CurrentDomain.BaseDirectory)
+        Do Until File.Exists(Path.Combine(dir, "stubs", "services", "start.sh"))
+            dir = Path.GetDirectoryName(dir.TrimEnd("/"c))
+        Loop
+        Return dir
+    End Function
+
+    Private Function StartServices() As Boolean
+        Dim example As String = Path.Combine(RepoDir(), "stubs", "services", "data")
+        For Each file As String In Directory.GetFiles(example, "*", SearchOption.AllDirectories)
+            Dim target As String = Path.Combine(DataDir, file.Substring(example.Length + 1))
+            Directory.CreateDirectory(Path.GetDirectoryName(target))
+            IO.File.Copy(file, target, True)
+        Next
+        Dim info As New ProcessStartInfo("bash", Path.Combine(RepoDir(), "stubs", "services", "start.sh")) With {.UseShellExecute = False}
+        info.EnvironmentVariables("LANTAVAN_STUB_DATA") = DataDir
+        Using p = Process.Start(info)
+            p.WaitForExit()
+            Return p.ExitCode = 0
+        End Using
+    End Function
+
+    ''' <summary>Starts the stand-ins (once) with the given race-card tables written as TABLE.json.</summary>
+    Public Sub ServeRecords(tables As Dictionary(Of String, JArray))
+        Directory.CreateDirectory(Path.Combine(DataDir, "records"))
+        For Each t In tables
+            File.WriteAllText(Path.Combine(DataDir, "records", t.Key & ".json"), New JObject From {{"records", t.Value}}.ToString())
+        Next
+        Assert.True(started.Value, "stubs/services/start.sh failed")
+    End Sub
+
+    ''' <summary>Today's date on UK clocks, as the hunter asks for it.</summary>
+    Public Function UkNow() As Date
+        Return TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DateTime.UtcNow, "GMT Standard Time")
+    End Function
+
+    ''' <summary>
+    ''' A race-card record with every column of the given include list (text columns "x", the rest
+    ''' 0), then the given values.
+    ''' </summary>
+    Public Function Card(includes As String, values As Object(,)) As JObject
+        Dim textcolumns As String() = {"Horse", "Dog", "RaceMeet", "DateTime", "RaceDate", "Jockey", "Trainer", "Sex", "Form", "C", "Di", "CD", "BF", "RaceGround", "RaceName", "RaceGrade"}
+        Dim record As New JObject
+        For Each column As String In includes.Substring(includes.IndexOf("include=") + 8).Split(","c)
+            record(column) = If(textcolumns.Contains(column), CType("x", JToken), CType(0, JToken))
+        Next
+        For i As Integer = 0 To values.GetUpperBound(0)
+            record(CStr(values(i, 0))) = JToken.FromObject(values(i, 1))
+        Next
+        Return record
+    End Function
+
+    ''' <summary>
+    ''' Points the program at a new empty folder and makes its databases there as its start-up
+    ''' does (mainscreen.2.vb), and lets it past the licence check as a registered user.
+    ''' </summary>
+    Public Sub FreshProgramFolder()
+        dblink = Path.Combine(Path.GetTempPath(), "lantavan-tests-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dblink)
+        createdatabasefolderifnotexist()
+        createdatatableifnotexist()
+        databasecreates.createdatatablearchiveifnotexist()
+        createdatabasefolderifnotexist2()
+        createnewautosettingstable()
+        addsettingsdefaultrow("Default")
+        createusertableifnotexist()
+        adduserfirstrow()
+        createdatatableifnotexist3()
+        addflagdefaultrow("Default")
+        createdatatableifnotexist4()
+        addstakingdefaultrows("Default")
+        createdatatableifnotexist5()
+        addstakingdefaultrows2("Default")
+        createhuntertableifnotexist()
+        createhunterscheduletableifnotexist()
+        addhunterdefaultrowstart("Default1", "Default", "1")
+        createhuntertableifnotexistdogs()
+        createhunterscheduletableifnotexistdogs()
+        addhunterdefaultrowstartdogs("Default1", "Default", "1")
+        appvariables.isregistered = True
+    End Sub
+
+    ''' <summary>Runs one statement on settings\uhunter.db3 with named values.</summary>
+    Public Sub HunterDb(sql As String, ParamArray values As Object())
+        Using conn As New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
+            conn.Open()
+            Using cmd As New SQLiteCommand(sql, conn)
+                For i As Integer = 0 To values.Length - 1 Step 2
+                    cmd.Parameters.AddWithValue(CStr(values(i)), values(i + 1))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Lets the form's queued events run until the condition holds or the time is up.</summary>
+    Public Function PumpUntil(condition As Func(Of Boolean), seconds As Integer) As Boolean
+        Dim until As DateTime = DateTime.Now.AddSeconds(seconds)
+        Do Until condition()
+            If DateTime.Now > until Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Return True
+    End Function
+End Module

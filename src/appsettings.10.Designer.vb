@@ -300,7 +300,7 @@ Partial Class appsettings
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(540, 40)
         Me.Label8.TabIndex = 0
-        Me.Label8.Text = "Prices for the Steamers & Drifters stats are recorded from the earliest time before the off, at the refresh rate below."
+        Me.Label8.Text = "Prices for the Steamers / Drifters stats are recorded from the earliest time before the off, at the refresh rate below."
         '
         'TableLayoutPanel41
         '

@@ -73,4 +73,32 @@ Public Class StartupDatabaseTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub OldestColumnChecksBringOldTablesUpToTheirCreateStrings()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "lantavan-oldcolumns-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(folder, "history"))
+        Directory.CreateDirectory(Path.Combine(folder, "settings"))
+        databasestrings.dblink = folder
+        Dim data = Path.Combine(folder, "history", "data.db3")
+        Dim user = Path.Combine(folder, "settings", "usersettings.db3")
+        Using conn As New SQLiteConnection("Data Source=" & data & ";Version=3;")
+            conn.Open()
+            Call New SQLiteCommand("CREATE TABLE log (Profile TEXT, Date TEXT, BetRef TEXT); INSERT INTO log VALUES ('Default', '2024-01-01 10:00:00', 'B1');", conn).ExecuteNonQuery()
+        End Using
+        Using conn As New SQLiteConnection("Data Source=" & user & ";Version=3;")
+            conn.Open()
+            Call New SQLiteCommand("CREATE TABLE Uuser (profile TEXT PRIMARY KEY); INSERT INTO Uuser VALUES ('Default');", conn).ExecuteNonQuery()
+        End Using
+
+        checkformissingcolumns3()
+        checkformissingcolumns()
+
+        Assert.Equal(19, Columns(data, "log").Count)
+        Assert.Equal({"profile", "email", "userid", "serialid", "lastrefresh"}, Columns(user, "Uuser").ToArray())
+        Using conn As New SQLiteConnection("Data Source=" & data & ";Version=3;")
+            conn.Open()
+            Assert.Equal(0L, New SQLiteCommand("SELECT Winners FROM log WHERE BetRef='B1';", conn).ExecuteScalar())
+        End Using
+    End Sub
+
 End Class

@@ -83,9 +83,9 @@ Partial Public Class mainscreen
                 If runners Then
                     loopinstructions.updateselections()
                     checksuitable.updatesuitable()
+                    placethebets.checkplacebets()
                 End If
                 showmarketdata(runners)
-                If runners Then placethebets.checkplacebets()
             Catch ex As Exception
                 savelog("Market Loop Error - " & ex.Message)
             End Try

@@ -64,6 +64,8 @@ Module Program
                     If p = "/app/tipsters/getsubscribed.php" Then
                         Await Reply(ctx, Subscribed(Lookup(q, "email")), "text/xml")
                         Return
+                    ElseIf p = "/app/tipsters/gettipsters.php" Then
+                        If Await SendFile(ctx, Path.Combine(DataDir, "tipsters", "tipsters.xml"), "text/xml") Then Return
                     ElseIf p.StartsWith("/app/tipsters/feeds/") Then
                         If Await SendFile(ctx, Path.Combine(DataDir, "tipsters", "feeds", Path.GetFileName(p)), "application/json") Then Return
                     End If

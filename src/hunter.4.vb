@@ -336,7 +336,7 @@ Partial Public Class hunter
     ''' <summary>
     ''' Runs the search. Only registered users get past the first check.
     ''' </summary>
-    Private Sub ButtonX1_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
 
         If appvariables.isregistered = False Then
             MessageBox.Show("This feature is only available to active LANTAVAN subscribers.")

@@ -20,7 +20,8 @@ Module checksuitable
 
     ''' <summary>
     ''' The runners, named as selectarray holds them, whose upper-case name (apostrophes taken out,
-    ''' as the selection lists store them) is in a switched-on source. A runner with conditions is
+    ''' as the selection lists store them) is in a switched-on source and not in the Selections
+    ''' form's blacklist (selections.blacklist). A runner with conditions is
     ''' picked only while its back price is within its "min~max" odds.
     ''' </summary>
     Function getsuitable(settings As stakingvar, user As ArrayList, unnamed As ArrayList, conditions As Dictionary(Of String, String), auto As ArrayList,
@@ -41,7 +42,7 @@ Module checksuitable
                 If settings.autosystem4 And excel.Contains(name) Then picked = True
                 If settings.autosystem5 And (json.Contains(name) Or unnamedjson.Contains(name)) Then picked = True
             Next
-            If picked And Not found.Contains(selectarray(i)) Then found.Add(selectarray(i))
+            If picked And Not found.Contains(selectarray(i)) And Not blacklist.Contains(runner) And Not blacklist.Contains(runner.Replace("'", "")) Then found.Add(selectarray(i))
         Next
         Return found
     End Function

@@ -266,7 +266,7 @@ Partial Public Class masterselections
         Catch
         End Try
     End Sub
-    Private Sub ButtonX11_Click_1(sender As Object, e As EventArgs)
+    Private Sub ButtonX11_Click_1(sender As Object, e As EventArgs) Handles ButtonX11.Click
         ' Settings are saved before the count label and the box are refreshed from
         ' xmlselectionsarray.
         savexmlsettings()
@@ -280,7 +280,7 @@ Partial Public Class masterselections
     ''' Saves the conditions grid into userconditionsarray, then reloads the box and refreshes the
     ''' selections.
     ''' </summary>
-    Private Sub ButtonX12_Click_1(sender As Object, e As EventArgs)
+    Private Sub ButtonX12_Click_1(sender As Object, e As EventArgs) Handles ButtonX12.Click
         ' The dictionary is rebuilt from the grid rather than merged. With zero grid rows it is
         ' still cleared, but the box is not reloaded and nothing is refreshed.
         userconditionsarray.Clear()
@@ -349,7 +349,7 @@ Partial Public Class masterselections
     End Sub
 
 
-    Private Sub ButtonX19_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX19_Click(sender As Object, e As EventArgs) Handles ButtonX19.Click
         Dim locationX As Integer
         Dim locationY As Integer
         Dim location As Point = ButtonX19.PointToScreen(Point.Empty)
@@ -363,7 +363,7 @@ Partial Public Class masterselections
     ''' <summary>
     ''' Adds conditions pasted from Excel as CSV to userconditionsarray.
     ''' </summary>
-    Private Sub ButtonX18_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX18_Click(sender As Object, e As EventArgs) Handles ButtonX18.Click
         ' Columns are cleared as well as rows, so the next code that fills this table must add its
         ' columns again.
         secondrytemp.Columns.Clear()

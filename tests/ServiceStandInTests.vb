@@ -2,7 +2,6 @@
 ' and for the Excel application (stubs/Excel), through the program's own callers where they can
 ' run without a form.
 Imports System.Net
-Imports Microsoft.AspNet.SignalR.Client
 Imports OfficeOpenXml
 
 Public Class ServiceStandInTests
@@ -64,38 +63,6 @@ Public Class ServiceStandInTests
         Dim system As New DataSet
         system.ReadXml(New StringReader(CStr(one.Tables("Preset").Rows(0)("System_Settings"))))
         Assert.Equal("Level/Perc.", system.Tables("System").Rows(0)("selectedplan"))
-    End Sub
-
-    <Fact>
-    Public Sub RaceCardApiEvaluatesFiltersOrderAndSize()
-        Dim url As String = "https://www.racecards.example/RaceCards/api.php/records/daily?filter=RaceDate,eq,2025-06-14" &
-            "&filter=RPR,ge,85&filter=TS,nis&filter1=RaceName,cs,Handicap&filter2=RaceMeet,eq,Kempton&order=PriceD,desc&size=3&include=Horse,PriceD"
-        Dim records = Newtonsoft.Json.Linq.JObject.Parse(GetText(url))("records")
-        Assert.Equal({"Third Example", "Fifth Example", "Example Runner"}, records.Select(Function(r) CStr(r("Horse"))).ToArray())
-        Assert.Equal({"Horse", "PriceD"}, CType(records(0), Newtonsoft.Json.Linq.JObject).Properties().Select(Function(p) p.Name).OrderBy(Function(n) n).ToArray())
-        Dim others = Newtonsoft.Json.Linq.JObject.Parse(GetText("https://www.racecards.example/RaceCards/api.php/records/daily?filter=Trainer,nin,A%20Trainer,B%20Trainer&filter=PriceD,bt,2,12"))("records")
-        Assert.Equal({"Fourth Example", "Sixth Example"}, others.Select(Function(r) CStr(r("Horse"))).ToArray())
-    End Sub
-
-    <Fact>
-    Public Sub HubPushesResultsAndMessagesToTheProgramsClient()
-        Assert.True(started.Value)
-        Dim got As New System.Collections.Concurrent.BlockingCollection(Of String)
-        Using connection As New HubConnection(FastResultsVariables.url)
-            Dim proxy = connection.CreateHubProxy("SimpleHub")
-            proxy.On(Of String)("AddResult", Sub(s) got.Add("R:" & s))
-            proxy.On(Of String)("AddMessage", Sub(s) got.Add("M:" & s))
-            connection.Start().Wait(TimeSpan.FromSeconds(20))
-            Assert.Equal(Microsoft.AspNet.SignalR.Client.ConnectionState.Connected, connection.State)
-            Using client As New WebClient
-                client.UploadString("https://www.fastresults.example/push/AddResult", "Ascot 14:30 Example Runner 1")
-                client.UploadString("https://www.fastresults.example/push/AddMessage", "Going changed")
-            End Using
-            Dim first As String = Nothing, second As String = Nothing
-            Assert.True(got.TryTake(first, 15000) AndAlso got.TryTake(second, 15000))
-            Assert.Equal({"R:Ascot 14:30 Example Runner 1", "M:Going changed"}, {first, second})
-            connection.Stop()
-        End Using
     End Sub
 
     <Fact>

@@ -153,6 +153,10 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public ReadOnly Property MonthCalendar As New MonthCalendarItem
         Public Property Style As eDotNetBarStyle
 
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

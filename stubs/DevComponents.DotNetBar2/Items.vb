@@ -8,7 +8,6 @@ Namespace DevComponents.DotNetBar
         Inherits Component
         Private _text As String = ""
         Private _visible As Boolean = True
-        Private _enabled As Boolean = True
         Public Property Name As String = ""
         Public Property Tooltip As String = ""
         Public Property BeginGroup As Boolean
@@ -35,15 +34,6 @@ Namespace DevComponents.DotNetBar
             End Get
             Set(value As Boolean)
                 _visible = value
-                NotifyChanged()
-            End Set
-        End Property
-        Public Property Enabled As Boolean
-            Get
-                Return _enabled
-            End Get
-            Set(value As Boolean)
-                _enabled = value
                 NotifyChanged()
             End Set
         End Property
@@ -162,7 +152,7 @@ Namespace DevComponents.DotNetBar
             For Each item In items
                 If Not item.Visible Then Continue For
                 If item.BeginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator)
-                Dim mi As New ToolStripMenuItem(item.Text) With {.Enabled = item.Enabled, .ToolTipText = item.Tooltip}
+                Dim mi As New ToolStripMenuItem(item.Text) With {.ToolTipText = item.Tooltip}
                 If TypeOf item Is ButtonItem Then mi.Image = DirectCast(item, ButtonItem).Image
                 If TypeOf item Is CheckBoxItem Then mi.Checked = DirectCast(item, CheckBoxItem).Checked
                 If TypeOf item Is SwitchButtonItem Then mi.Checked = DirectCast(item, SwitchButtonItem).Value
@@ -248,7 +238,6 @@ Namespace DevComponents.DotNetBar
         Private Sub ShowState(item As BaseItem)
             Dim b = DirectCast(shown(item), CheckBox)
             b.Visible = item.Visible
-            b.Enabled = item.Enabled
             If TypeOf item Is SwitchButtonItem Then
                 Dim sw = DirectCast(item, SwitchButtonItem)
                 b.Text = (item.Text & " " & If(sw.Value, "ON", "OFF")).Trim

@@ -42,7 +42,6 @@ Namespace DevComponents.DotNetBar
     Public Class ColorEx
         Public Property Color As Color
         Public Property ColorSchemePart As eColorSchemePart
-        Public Property Alpha As Integer = 255
     End Class
 
     Public Class ItemStyle
@@ -117,11 +116,6 @@ Namespace DevComponents.DotNetBar.Rendering
         Public Property AdaptiveGradient As Boolean?
         Public Property Colors As Color()
         Public Property Positions As Single()
-        Public Sub New()
-        End Sub
-        Public Sub New(ParamArray colors As Color())
-            Me.Colors = colors
-        End Sub
     End Class
     Public Class SuperTabPanelColorTable
         Public Property [Default] As New SuperTabPanelItemColorTable

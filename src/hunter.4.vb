@@ -50,7 +50,7 @@ Partial Public Class hunter
         Dim connection As SQLiteConnection = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
         ' A name can have several subname rows, so DISTINCT lists each set once. UPPER gives a
         ' case-insensitive order, so "alpha" sorts next to "Alpha".
-        Dim sql As String = "SELECT DISTINCT name FROM hunter ORDER BY UPPER(name) ASC"
+        Dim sql As String = "SELECT DISTINCT name FROM " & querytable & " ORDER BY UPPER(name) ASC"
 
         sql = sql & ";"
 
@@ -95,14 +95,14 @@ Partial Public Class hunter
     ''' <summary>
     ''' Lists the sub-settings saved under the selected filter-set name and selects the first one.
     ''' </summary>
-    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         Dim cursetting As String = ListBox1.SelectedItem
 
         ListBox2.Items.Clear()
 
         Dim connection As SQLiteConnection =
             New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
-        Dim sql As String = "SELECT subname FROM hunter WHERE name=@name ORDER BY UPPER(subname) ASC"
+        Dim sql As String = "SELECT subname FROM " & querytable & " WHERE name=@name ORDER BY UPPER(subname) ASC"
 
         sql = sql & ";"
 

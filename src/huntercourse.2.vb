@@ -95,7 +95,7 @@ Partial Public Class huntercourse
         nobets.Text = dv.Count
     End Sub
 
-    Private Sub resultsgrid_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+    Private Sub resultsgrid_CellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs) Handles resultsgrid.CellPainting
 
         If e.ColumnIndex = resultsgrid.Columns("Profit").Index And e.RowIndex > -1 Then
 
@@ -183,7 +183,7 @@ Partial Public Class huntercourse
 
     End Sub
 
-    Private Sub ButtonX18_Click(sender As Object, e As System.EventArgs)
+    Private Sub ButtonX18_Click(sender As Object, e As System.EventArgs) Handles ButtonX18.Click
         'save as excel
         If resultsgrid.RowCount = 0 Then
             MessageBox.Show("No Data to Save")
@@ -233,7 +233,7 @@ Partial Public Class huntercourse
 
     End Sub
 
-    Private Sub ButtonX15_Click(sender As Object, e As System.EventArgs)
+    Private Sub ButtonX15_Click(sender As Object, e As System.EventArgs) Handles ButtonX15.Click
 
         'save as csv
         If resultsgrid.RowCount = 0 Then
@@ -303,7 +303,7 @@ Partial Public Class huntercourse
 
     End Sub
 
-    Private Sub ComboBoxEx1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBoxEx1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combo.SelectedIndexChanged
 
         ' This skips the refresh while the form is still being set up.
         If firstrun = True Then
@@ -328,13 +328,13 @@ Partial Public Class huntercourse
 
     End Sub
 
-    Private Sub ButtonX1_Click(sender As Object, e As System.EventArgs)
+    Private Sub ButtonX1_Click(sender As Object, e As System.EventArgs) Handles ButtonX1.Click
         runupdates()
         runfilters()
     End Sub
 
 
-    Private Sub ButtonX11_Click(sender As Object, e As System.EventArgs)
+    Private Sub ButtonX11_Click(sender As Object, e As System.EventArgs) Handles ButtonX11.Click
         Try
             Dim holddata As String = ""
             For lp = 0 To resultsgrid.Rows.Count - 1

@@ -255,14 +255,14 @@ Module hunterdatabasework
     ''' A plain INSERT, so a duplicate uniquename fails the primary key and returns False. Errors
     ''' here are only logged, not shown, so callers must check the result.
     ''' </summary>
-    Public Function addhunter(ByVal uniquename As String, ByVal name As String, ByVal subname As String) As Boolean
+    Public Function addhunter(ByVal uniquename As String, ByVal name As String, ByVal subname As String, Optional table As String = "hunter") As Boolean
 
         Dim returner As Boolean = True
         Dim conn As SQLiteConnection
 
         conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
 
-        Dim stm As String = "INSERT INTO hunter (uniquename,name,subname) values(@uniquename,@name,@subname)"
+        Dim stm As String = "INSERT INTO " & table & " (uniquename,name,subname) values(@uniquename,@name,@subname)"
 
         Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
         cmd.Parameters.AddWithValue("@uniquename", uniquename)
@@ -293,14 +293,14 @@ Module hunterdatabasework
     ''' as it was. If newuniquename is already taken, the primary key rejects the update and False
     ''' is returned. If no row matches uniquename, nothing changes and True is still returned.
     ''' </summary>
-    Public Function renamehunter(ByVal uniquename As String, ByVal name As String, subname As String, newuniquename As String, newname As String) As Boolean
+    Public Function renamehunter(ByVal uniquename As String, ByVal name As String, subname As String, newuniquename As String, newname As String, Optional table As String = "hunter") As Boolean
 
         Dim returner As Boolean = True
         Dim conn As SQLiteConnection
 
         conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
 
-        Dim stm As String = "UPDATE hunter SET uniquename =@newuniquename, subname=@newname WHERE uniquename =@uniquename"
+        Dim stm As String = "UPDATE " & table & " SET uniquename =@newuniquename, subname=@newname WHERE uniquename =@uniquename"
 
         Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
         cmd.Parameters.AddWithValue("@newuniquename", newuniquename)
@@ -331,14 +331,14 @@ Module hunterdatabasework
     ''' <summary>
     ''' Returns True even when no row matched, so True does not prove a row was removed.
     ''' </summary>
-    Public Function deletehunter(ByVal uniquename As String) As Boolean
+    Public Function deletehunter(ByVal uniquename As String, Optional table As String = "hunter") As Boolean
 
         Dim returner As Boolean = True
         Dim conn As SQLiteConnection
 
         conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
 
-        Dim stm As String = "delete from hunter where uniquename = @uniquename"
+        Dim stm As String = "delete from " & table & " where uniquename = @uniquename"
 
         Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
         cmd.Parameters.AddWithValue("@uniquename", uniquename)
@@ -370,14 +370,14 @@ Module hunterdatabasework
     ''' Removes every profile whose name equals group. The column has no collation, so the match is
     ''' case-sensitive.
     ''' </summary>
-    Public Function deletegroup(ByVal group As String) As Boolean
+    Public Function deletegroup(ByVal group As String, Optional table As String = "hunter") As Boolean
 
         Dim returner As Boolean = True
         Dim conn As SQLiteConnection
 
         conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
 
-        Dim stm As String = "delete from hunter where name = @group"
+        Dim stm As String = "delete from " & table & " where name = @group"
 
         Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
         cmd.Parameters.AddWithValue("@group", group)

@@ -268,7 +268,7 @@ Partial Public Class masterselections
         rowselected = e.RowIndex
     End Sub
 
-    Private Sub showblacklist(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub masterselections_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         loadblacklist()
     End Sub
 

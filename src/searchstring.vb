@@ -314,7 +314,7 @@ Partial Public Class searchstring
 
     End Sub
 
-    Private Sub searchstring_Load(sender As Object, e As EventArgs)
+    Private Sub searchstring_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

@@ -37,11 +37,12 @@ Friend Module ProgramSetup
 
     ''' <summary>Starts the stand-ins (once) with the given race-card tables written as TABLE.json.</summary>
     Public Sub ServeRecords(tables As Dictionary(Of String, JArray))
+        ' Started first: starting copies the example data over the folder.
+        Assert.True(started.Value, "stubs/services/start.sh failed")
         Directory.CreateDirectory(Path.Combine(DataDir, "records"))
         For Each t In tables
             File.WriteAllText(Path.Combine(DataDir, "records", t.Key & ".json"), New JObject From {{"records", t.Value}}.ToString())
         Next
-        Assert.True(started.Value, "stubs/services/start.sh failed")
     End Sub
 
     ''' <summary>Today's date on UK clocks, as the hunter asks for it.</summary>

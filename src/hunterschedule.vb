@@ -62,8 +62,11 @@ Public Class hunterschedule
 
     Private Sub save_Click(sender As Object, e As EventArgs) Handles save.Click
         grid.EndEdit()
+        ' Rows naming neither a group nor a query are left out.
+        For Each row As DataRow In schedule.Select("ISNULL(_Group, '') = '' AND ISNULL(Profile, '') = ''")
+            schedule.Rows.Remove(row)
+        Next
         For Each row As DataRow In schedule.Rows
-            If row.RowState = DataRowState.Deleted Then Continue For
             If row("_Group").ToString = "" Or row("Profile").ToString = "" Or CInt(row("Hours")) < 0 Or CInt(row("Hours")) > 23 Or CInt(row("Minutes")) < 0 Or CInt(row("Minutes")) > 59 Then
                 MessageBox.Show("Each schedule needs a group, a query, an hour from 0 to 23 and a minute from 0 to 59.")
                 Exit Sub
@@ -75,7 +78,6 @@ Public Class hunterschedule
                 Using tr As SQLiteTransaction = conn.BeginTransaction
                     Call New SQLiteCommand("DELETE FROM " & tablename, conn, tr).ExecuteNonQuery()
                     For Each row As DataRow In schedule.Rows
-                        If row.RowState = DataRowState.Deleted Then Continue For
                         Dim cmd As New SQLiteCommand("INSERT INTO " & tablename & " (Active, _Group, Profile, Hours, Minutes, System1, System2, System3, System4, System5, System6, System7, System8) " &
                                                      "VALUES (@Active, @_Group, @Profile, @Hours, @Minutes, @System1, @System2, @System3, @System4, @System5, @System6, @System7, @System8)", conn, tr)
                         For Each c As DataColumn In schedule.Columns

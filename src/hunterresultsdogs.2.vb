@@ -24,9 +24,12 @@ Partial Public Class hunterresultsdogs
         refreshresults()
     End Sub
 
-    ' A radio box raises CheckedChanged for the one cleared too; the one checked refreshes.
+    ' The radio box checked refreshes, once the others of its group are cleared.
     Private Sub options_CheckedChanged(sender As Object, e As EventArgs) Handles option1.CheckedChanged, option2.CheckedChanged, option3.CheckedChanged, win1.CheckedChanged, place1.CheckedChanged
         If firstload Or Not CType(sender, CheckBox).Checked Then Exit Sub
+        For Each box As CheckBox In If(sender Is win1 Or sender Is place1, {win1, place1}, {option1, option2, option3})
+            If box IsNot sender Then box.Checked = False
+        Next
         refreshresults()
     End Sub
 

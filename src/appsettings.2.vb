@@ -8,10 +8,9 @@ Partial Public Class appsettings
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' There is no Handles clause, so this runs only for a control that is attached to it with
-    ''' AddHandler. Declaring it does not wire it to any button.
+    ''' Cancel: closes without saving.
     ''' </summary>
-    Private Sub ButtonX1_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
         ' A form shown with Show is disposed when it closes, so its controls cannot be read
         ' afterwards. A form shown with ShowDialog is only hidden and stays readable until it is
         ' disposed.

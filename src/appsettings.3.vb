@@ -7,7 +7,7 @@ Partial Public Class appsettings
     ''' Runs on every load, so the reset flags and the progress bar start fresh each time the screen
     ''' opens.
     ''' </summary>
-    Private Sub appsettings_Load(sender As Object, e As EventArgs)
+    Private Sub appsettings_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         closingscreen = False
         displayviewed = False
         ProgressBar1.Value = 0

@@ -26,7 +26,7 @@ Partial Public Class appsettings
         End If
 
         Dim dialog As New OpenFileDialog
-        dialog.Filter = "Profile files (*.xml)|*.xml"
+        dialog.Filter = "Profile files (*.PROF)|*.PROF"
         If dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim ds As New DataSet
         Try

@@ -2,7 +2,7 @@ Public Class highlow
 
     Private Sub ButtonX8_Click(sender As Object, e As EventArgs) Handles ButtonX8.Click
         ' Checked before ShowDialog so the settings dialog opens on this page.
-        appsettings.SideNavItem10.Checked = True
+        appsettings.SideNavItem12.Checked = True
         appsettings.ShowDialog()
     End Sub
 

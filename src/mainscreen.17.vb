@@ -38,6 +38,15 @@ Partial Public Class mainscreen
             names(i).Text = name
             linkednames(i).Text = name
         Next
+        ' The series window (universal.loadup) shows the aliases kept in othervariables.
+        system1alias = system1variables.systemalias
+        system2alias = system2variables.systemalias
+        system3alias = system3variables.systemalias
+        system4alias = system4variables.systemalias
+        system5alias = system5variables.systemalias
+        system6alias = system6variables.systemalias
+        system7alias = system7variables.systemalias
+        system8alias = system8variables.systemalias
     End Sub
 
     ''' <summary>

@@ -330,7 +330,7 @@ Partial Public Class mainscreen
         masterstatusupdates.checkmasterstatus(system8, "System8")
     End Sub
 
-    Private Sub ButtonItem11_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem11_Click(sender As Object, e As EventArgs) Handles ButtonItem11.Click
         Try
             ' Starting a process on a folder path opens it in Explorer. Any failure, such as the
             ' betlogs folder not existing yet, falls through to the message below.
@@ -344,10 +344,10 @@ Partial Public Class mainscreen
             Exit Sub
         End Try
     End Sub
-    Private Sub ButtonX1_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
         history.ShowDialog()
     End Sub
-    Private Sub ButtonX22_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX22_Click(sender As Object, e As EventArgs) Handles ButtonX22.Click
         ' The race list can only be fetched while connected to the betting assistant. Otherwise
         ' nothing is reloaded and the user is told to connect.
         If con Then

@@ -79,7 +79,7 @@ Partial Public Class mainscreen
         End Try
     End Sub
 
-    Private Sub ButtonItem10_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonItem10_Click(sender As Object, e As EventArgs) Handles ButtonItem10.Click
         ' The help path is rebuilt from dblink on every click, so it follows the current dblink.
         HelpProvider1.HelpNamespace = dblink & "\LANTAVANHelp.chm"
         Try
@@ -704,7 +704,7 @@ Partial Public Class mainscreen
 
     End Sub
 
-    Private Sub ButtonX21_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX21_Click(sender As Object, e As EventArgs) Handles ButtonX21.Click
 
         Dim clickedbutton As System.Drawing.Point = Me.ButtonX21.PointToScreen(Point.Empty)
         ' The builder opens 55 px right of the button. Its top is placed 180 px above the button's

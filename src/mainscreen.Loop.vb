@@ -224,11 +224,11 @@ Partial Public Class mainscreen
     End Sub
 
     ''' <summary>
-    ''' The link button on a linked system's panel unlinks it: the system is its own master again,
+    ''' The Unlink button on a linked system's panel unlinks it: the system is its own master again,
     ''' its panel comes back and its stake follows its own series.
     ''' </summary>
-    Private Sub unlink_Click(sender As Object, e As EventArgs) Handles l1.Click, l2.Click, l3.Click, l4.Click, l5.Click, l6.Click, l7.Click, l8.Click
-        Dim name As String = "System" & CType(sender, Control).Name.Substring(1)
+    Private Sub unlink_Click(sender As Object, e As EventArgs) Handles ButtonX50.Click, ButtonX35.Click, ButtonX36.Click, ButtonX37.Click, ButtonX38.Click, ButtonX39.Click, ButtonX40.Click, ButtonX41.Click
+        Dim name As String = "System" & (Array.IndexOf(New Object() {ButtonX50, ButtonX35, ButtonX36, ButtonX37, ButtonX38, ButtonX39, ButtonX40, ButtonX41}, sender) + 1)
         Dim settings As stakingvar = systemsettings(name)
         settings.mastersystem = name
         savelinked(name, name)

@@ -102,7 +102,7 @@ Partial Public Class universal
     ''' A plan change is refused while the selected system is switched on. Swapping plans mid-run
     ''' can change the next stake that system has already calculated.
     ''' </summary>
-    Private Sub currentplanbutton_Click(sender As Object, e As EventArgs)
+    Private Sub currentplanbutton_Click(sender As Object, e As EventArgs) Handles currentplanbutton.Click
         Dim p As Point
         ' Screen coordinates of the button's top-left corner. Both popups are placed relative to
         ' this point because they open as separate windows.
@@ -291,7 +291,7 @@ Partial Public Class universal
     ''' Resets the session of the system being viewed. Unlike a plan change, there is no check on
     ''' whether that system is switched on.
     ''' </summary>
-    Private Sub ButtonX7_Click_1(sender As Object, e As EventArgs)
+    Private Sub ButtonX7_Click_1(sender As Object, e As EventArgs) Handles ButtonX7.Click
         If selectedsystemview = 1 Then
             ' The reset runs before the log entry and the stake rebuild. The log entry therefore
             ' records a completed reset, and the new stakes are calculated from the system's

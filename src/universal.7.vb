@@ -555,7 +555,7 @@ Partial Public Class universal
     ''' outside 1 to 8 matches no branch: nothing is saved, systembets keeps its previous table and
     ''' the confirmation still shows.
     ''' </summary>
-    Private Sub ButtonX22_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX22_Click(sender As Object, e As EventArgs) Handles ButtonX22.Click
         ' Every branch replaces this new instance. It stays in use only when no branch matches.
         Dim s1 As New stakingvar
         If selectedsystemview = 1 Then
@@ -646,7 +646,7 @@ Partial Public Class universal
   DevComponents.DotNetBar.eToastPosition.TopCenter)
     End Sub
 
-    Private Sub ButtonX14_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX14_Click(sender As Object, e As EventArgs) Handles ButtonX14.Click
         ' ShowDialog is modal, so this handler returns only after the templates dialog is closed.
         templates.ShowDialog()
     End Sub

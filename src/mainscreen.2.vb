@@ -365,9 +365,17 @@ Partial Public Class mainscreen
         master6l.Text = system6variables.mastersystem
         master7l.Text = system7variables.mastersystem
         master8l.Text = system8variables.mastersystem
-        ' A SplitContainer cannot have both panels collapsed. Collapsing Panel1 below therefore
-        ' brings back Panel2 only for linked systems, which is why every Panel2 is collapsed
-        ' first.
+        ' Every system shows its own panel (Panel1) first, and a linked system then shows its
+        ' linked panel (Panel2) instead. Both panels are set, since under Mono a SplitContainer
+        ' can have both collapsed.
+        NonFlickerSplitContainer1.Panel1Collapsed = False
+        NonFlickerSplitContainer2.Panel1Collapsed = False
+        NonFlickerSplitContainer3.Panel1Collapsed = False
+        NonFlickerSplitContainer4.Panel1Collapsed = False
+        NonFlickerSplitContainer5.Panel1Collapsed = False
+        NonFlickerSplitContainer6.Panel1Collapsed = False
+        NonFlickerSplitContainer7.Panel1Collapsed = False
+        NonFlickerSplitContainer8.Panel1Collapsed = False
         NonFlickerSplitContainer1.Panel2Collapsed = True
         NonFlickerSplitContainer2.Panel2Collapsed = True
         NonFlickerSplitContainer3.Panel2Collapsed = True
@@ -378,27 +386,35 @@ Partial Public Class mainscreen
         NonFlickerSplitContainer8.Panel2Collapsed = True
         If system1variables.mastersystem <> "System1" Then
             NonFlickerSplitContainer1.Panel1Collapsed = True
+            NonFlickerSplitContainer1.Panel2Collapsed = False
         End If
         If system2variables.mastersystem <> "System2" Then
             NonFlickerSplitContainer2.Panel1Collapsed = True
+            NonFlickerSplitContainer2.Panel2Collapsed = False
         End If
         If system3variables.mastersystem <> "System3" Then
             NonFlickerSplitContainer3.Panel1Collapsed = True
+            NonFlickerSplitContainer3.Panel2Collapsed = False
         End If
         If system4variables.mastersystem <> "System4" Then
             NonFlickerSplitContainer4.Panel1Collapsed = True
+            NonFlickerSplitContainer4.Panel2Collapsed = False
         End If
         If system5variables.mastersystem <> "System5" Then
             NonFlickerSplitContainer5.Panel1Collapsed = True
+            NonFlickerSplitContainer5.Panel2Collapsed = False
         End If
         If system6variables.mastersystem <> "System6" Then
             NonFlickerSplitContainer6.Panel1Collapsed = True
+            NonFlickerSplitContainer6.Panel2Collapsed = False
         End If
         If system7variables.mastersystem <> "System7" Then
             NonFlickerSplitContainer7.Panel1Collapsed = True
+            NonFlickerSplitContainer7.Panel2Collapsed = False
         End If
         If system8variables.mastersystem <> "System8" Then
             NonFlickerSplitContainer8.Panel1Collapsed = True
+            NonFlickerSplitContainer8.Panel2Collapsed = False
         End If
         ' All buttons are enabled first so a call after a link is removed re-enables that button.
         ' Only the lines below disable any.

@@ -188,13 +188,17 @@ Module hunterresultsview
             MessageBox.Show("Save Cancelled")
             Exit Sub
         End If
-        Using sw As New IO.StreamWriter(dialog.FileName)
-            sw.WriteLine(String.Join(separator, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)) & separator)
-            For Each row As DataRow In table.Rows
-                sw.WriteLine(String.Join(separator, row.ItemArray.Select(Function(v) If(IsDBNull(v), "", v.ToString))) & separator)
-            Next
-        End Using
-        MessageBox.Show("Back Test Data Saved Succesfully !")
+        Try
+            Using sw As New IO.StreamWriter(dialog.FileName)
+                sw.WriteLine(String.Join(separator, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)) & separator)
+                For Each row As DataRow In table.Rows
+                    sw.WriteLine(String.Join(separator, row.ItemArray.Select(Function(v) If(IsDBNull(v), "", v.ToString))) & separator)
+                Next
+            End Using
+            MessageBox.Show("Back Test Data Saved Succesfully !")
+        Catch ex As Exception
+            MessageBox.Show("There was an error saving the file !")
+        End Try
     End Sub
 
     ''' <summary>

@@ -309,6 +309,12 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property Border As New ElementStyle
         Public Property PreventEnterBeep As Boolean
         Public Property WatermarkText As String = ""
+
+        ' A right-click shows the ContextMenuStrip the form gives the box, not Mono's own edit menu.
+        Protected Overrides Sub OnContextMenuStripChanged(e As EventArgs)
+            MyBase.OnContextMenuStripChanged(e)
+            If ContextMenuStrip IsNot Nothing Then ContextMenu = Nothing
+        End Sub
     End Class
 
     Public Class DataGridViewX

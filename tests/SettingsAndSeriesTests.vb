@@ -1,0 +1,212 @@
+' The main screen's menus and link buttons, the global settings and profiles, the series & settings
+' window and the staking-plan editor, through their controls, on a fresh program folder as a
+' registered user.
+Imports System.Data.SQLite
+Imports System.Reflection
+
+Public Class SettingsAndSeriesTests
+
+    Private ReadOnly screen As mainscreen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
+
+    Public Sub New()
+        FreshProgramFolder()
+        screen.Show()
+        changeprof("Default")
+    End Sub
+
+    ''' <summary>Clicks a DotNetBar menu item (its PerformClick is the stand-in's own).</summary>
+    Private Shared Sub ClickItem(item As DevComponents.DotNetBar.BaseItem)
+        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Handles the next modal windows in turn as a user would: each is given to the next action
+    ''' (which closes it), and its title is kept.
+    ''' </summary>
+    Private Shared Function Answer(ParamArray actions As Action(Of Form)()) As List(Of String)
+        Dim titles As New List(Of String)
+        Dim queue As New Queue(Of Action(Of Form))(actions)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal And f.Visible)
+                If dialog Is Nothing OrElse queue.Count = 0 Then Exit Sub
+                titles.Add(dialog.Text.Trim)
+                queue.Dequeue()(dialog)
+                If queue.Count = 0 Then timer.Dispose()
+            End Sub
+        timer.Start()
+        Return titles
+    End Function
+
+    Private Shared ReadOnly CloseIt As Action(Of Form) = Sub(f) f.Close()
+
+    Private Shared Function SayYes() As Action(Of Form)
+        Return Sub(f) f.DialogResult = DialogResult.Yes
+    End Function
+
+    Private Shared Function Stored(sql As String) As Object
+        Using conn As New SQLiteConnection("Data Source=" & dblink & "\settings\ustaking.db3;Version=3;")
+            conn.Open()
+            Return New SQLiteCommand(sql, conn).ExecuteScalar()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub MainScreenMenusOpenTheirWindowsAndKeepTheDatabases()
+        Dim titles As List(Of String) = Answer(CloseIt)
+        screen.ButtonX1.PerformClick()
+        Assert.Equal({"Historical Bet Ledger"}, titles)
+        ClickItem(screen.ButtonItem17)
+        Assert.True(Global.LANTAVAN.My.MyProject.Forms.FastResults.Visible)
+        ClickItem(screen.ButtonItem27)
+        Assert.True(Global.LANTAVAN.My.MyProject.Forms.highlow.Visible)
+        Global.LANTAVAN.My.MyProject.Forms.FastResults.Close()
+        Global.LANTAVAN.My.MyProject.Forms.highlow.Close()
+        screen.ButtonX24.PerformClick()
+        Assert.Equal(1, screen.TabControl1.SelectedTabIndex)
+        screen.ButtonX23.PerformClick()
+        Assert.Equal(0, screen.TabControl1.SelectedTabIndex)
+
+        ' Database Management: each backup is a dated copy beside its database, and Reset ALL puts
+        ' every profile's systems back to their defaults.
+        ClickItem(screen.ButtonItem1)
+        ClickItem(screen.ButtonItem2)
+        ClickItem(screen.ButtonItem26)
+        For Each name In {"settings\ustaking", "history\data", "history\dataarchive", "settings\uhunter"}
+            Assert.Single(Directory.GetFiles(Path.Combine(dblink, Path.GetDirectoryName(name.Replace("\", "/"))), Path.GetFileName(name.Replace("\", "/")) & " backup *.db3"))
+        Next
+        system3variables.systemalias = "Evening"
+        savealias("System3", system3variables, "Default")
+        Answer(SayYes())
+        ClickItem(screen.ButtonItem3)
+        Assert.Equal("None", Stored("SELECT systemalias FROM Ustaking WHERE profile = 'Default' AND system = 'System3'"))
+        Assert.Equal("None", system3variables.systemalias)
+        Assert.Equal("System 3", screen.system3l.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SystemLinksToAnotherAndUnlinks()
+        Dim titles As List(Of String) = Answer(Sub(f)
+                                                   Dim picker As linkselect = DirectCast(f, linkselect)
+                                                   picker.systemlist.SelectedItem = "System3"
+                                                   picker.okbutton.PerformClick()
+                                               End Sub, CloseIt)
+        screen.l2.PerformClick()
+        Assert.Equal("System3", system2variables.mastersystem)
+        Assert.Equal("System3", Stored("SELECT mastersystem FROM Ustaking WHERE profile = 'Default' AND system = 'System2'"))
+        Assert.True(screen.NonFlickerSplitContainer2.Panel1Collapsed)
+        Assert.False(screen.NonFlickerSplitContainer2.Panel2Collapsed)
+        Assert.Equal("System3", screen.master2l.Text)
+        ' The linked panel's Selections opens the linked system's own selections.
+        screen.ButtonX42.PerformClick()
+        Assert.Equal({"Link System 2 To", "Selections for System 2"}, titles)
+
+        screen.ButtonX35.PerformClick()
+        Assert.Equal("System2", Stored("SELECT mastersystem FROM Ustaking WHERE profile = 'Default' AND system = 'System2'"))
+        Assert.False(screen.NonFlickerSplitContainer2.Panel1Collapsed)
+        Assert.True(screen.NonFlickerSplitContainer2.Panel2Collapsed)
+    End Sub
+
+    <Fact>
+    Public Sub GlobalSettingsAreSavedForTheProfile()
+        Using form As New appsettings
+            form.Show()
+            Assert.Equal(profilesettings1.grusstimehours, form.grusshours.Value)
+            form.daily1check.Checked = True
+            form.grusshours.Value = 7
+            form.grussminutes2.Value = 45
+            form.choose2.SelectedIndex = 2
+            Assert.Equal(System.Drawing.Color.LimeGreen, form.targettext.BackColor)
+            form.lselect.SelectedIndex = 1
+            Assert.Equal("€1", form.l3.Text)
+            form.SideNavItem5.Checked = True
+            form.portbox.Text = "1234"
+            form.ButtonX7.PerformClick()
+            form.ButtonX4.PerformClick()
+        End Using
+        Dim saved As profilevariables = getautosettings("Default")
+        Assert.True(saved.grussrefresh)
+        Assert.Equal({7, 45, 2, 1}, {saved.grusstimehours, saved.grusstimeminutes2, saved.targetcolour, saved.currency})
+        Assert.Equal("8000", saved.port)
+    End Sub
+
+    <Fact>
+    Public Sub ProfilesAreCreatedDuplicatedRenamedDeletedAndSwitchedTo()
+        profilesettings1.currency = 3
+        savesettings(profilesettings1, "Default")
+        Using form As New appsettings
+            form.Show()
+            form.SideNavItem3.Checked = True
+            form.ButtonX12.PerformClick()
+            form.TextBox1.Text = "Second"
+            form.ButtonX23.PerformClick()
+            form.ListBox1.SelectedItem = "Default"
+            form.ButtonX18.PerformClick()
+            Assert.False(form.ListBox1.Enabled)
+            form.duplicatename.Text = "Copy"
+            form.ButtonX16.PerformClick()
+            form.ListBox1.SelectedItem = "Second"
+            form.ButtonX6.PerformClick()
+            form.TextBox2.Text = "Renamed"
+            form.ButtonX2.PerformClick()
+            Assert.Equal({"Copy", "Default", "Renamed"}, form.ListBox1.Items.Cast(Of String).ToArray())
+            form.ListBox1.SelectedItem = "Renamed"
+            form.ButtonX15.PerformClick()
+            form.ButtonX11.PerformClick()
+            Assert.Equal({"Copy", "Default"}, form.ListBox1.Items.Cast(Of String).ToArray())
+            Assert.True(form.ListBox1.Enabled)
+            form.ListBox1.SelectedItem = "Copy"
+            form.ButtonX24.PerformClick()
+            form.Close()
+        End Using
+        Assert.Equal("Copy", profile)
+        Assert.Equal(3, profilesettings1.currency)
+        Assert.Equal(8L, Stored("SELECT COUNT(*) FROM Ustaking2 WHERE profile2 = 'Copy'"))
+    End Sub
+
+    <Fact>
+    Public Sub SeriesWindowSavesTheSystemsSettingsAliasAndResetsThem()
+        selectedsystemview = 2
+        Using form As New universal
+            form.Show()
+            form.betplacement.Value = 45
+            form.bspcheck.Checked = True
+            form.day1c.Checked = False
+            form.ButtonX8.PerformClick()
+            Assert.Equal({"45", "True"}, {CStr(Stored("SELECT betplacement FROM Ustaking WHERE profile = 'Default' AND system = 'System2'")), CStr(Stored("SELECT bsp FROM Ustaking WHERE profile = 'Default' AND system = 'System2'"))})
+            Assert.Equal("False", CStr(Stored("SELECT day1 FROM Ustaking2 WHERE profile2 = 'Default' AND system2 = 'System2'")))
+            form.SuperTabControl1.SelectedTab = form.SuperTabItem3
+            form.aliasbox.Text = "Evening"
+            form.ButtonX11.PerformClick()
+            Assert.Equal("Evening", screen.system2l.Text)
+            Assert.Equal("Evening Series and Settings", form.Text)
+
+            ' The tab strip opens the system's own windows.
+            Dim titles As List(Of String) = Answer(CloseIt, CloseIt)
+            ClickItem(form.ButtonItem4)
+            ClickItem(form.ButtonItem2)
+            Assert.Equal({"System 2 Dutch Bets Advanced Settings", "Session Targets & Stop Loss"}, titles)
+
+            Answer(SayYes())
+            form.ButtonX21.PerformClick()
+            Assert.Equal("None", system2variables.systemalias)
+            Assert.Equal(30, system2variables.betplacement)
+            Assert.Equal("System 2", screen.system2l.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlanEditorShowsAndSavesTheSystemsPlan()
+        selectedsystemview = 4
+        system4variables.percentagestart = 150
+        Using form As New editstaking
+            form.Show()
+            Assert.Equal(150.0, form.lpercentagestart.Value)
+            Assert.Equal("Level/Perc.", form.listplans.SelectedItem)
+            form.lpercentagestart.Value = 200
+            form.ButtonX4.PerformClick()
+        End Using
+        Assert.Equal(200.0, getsettings("Default", "System4").percentagestart)
+    End Sub
+End Class

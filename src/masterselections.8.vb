@@ -22,13 +22,10 @@ Partial Public Class masterselections
     ''' <summary>
     ''' The automated, Excel and feed lists are replaced (not changed in place) by the main loop,
     ''' so every tick takes the system's current lists again and redraws them with the live grid.
-    ''' The timer stops once the form is closed (hidden); its Load starts it again.
+    ''' Nothing is redrawn while the form is closed (hidden).
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        If Not Visible Then
-            Timer1.Enabled = False
-            Exit Sub
-        End If
+        If Not Visible Then Exit Sub
         If selectedsystemview < 1 Or selectedsystemview > 8 Then Exit Sub
         Dim n As Integer = selectedsystemview - 1
         autoselectionsarray = {autoselections1, autoselections2, autoselections3, autoselections4, autoselections5, autoselections6, autoselections7, autoselections8}(n)

@@ -150,6 +150,81 @@ Partial Public Class mainscreen
     End Sub
 
     ''' <summary>
+    ''' A Market Placement button shows its system's Dutch bet in the open market: how many runners
+    ''' it selects, their combined odds in the WIN market, and over the markets its advanced
+    ''' settings choose for them by their price rank (as placebetssystem does). The pop-up's button
+    ''' opens those settings; the pop-up closes itself.
+    ''' </summary>
+    Private Sub marketplacement_Click(sender As Object, e As EventArgs) Handles mp1.Click, mp2.Click, mp3.Click, mp4.Click, mp5.Click, mp6.Click, mp7.Click, mp8.Click
+        Dim n As Integer = Array.IndexOf(New Object() {mp1, mp2, mp3, mp4, mp5, mp6, mp7, mp8}, sender) + 1
+        Dim settings As stakingvar = systemsettings("System" & n)
+        Dim suitable As ArrayList = {suitable1, suitable2, suitable3, suitable4, suitable5, suitable6, suitable7, suitable8}(n - 1)
+        Dim names As New List(Of String)
+        Dim winodds As New ArrayList
+        For Each runner As String In suitable
+            Dim i As Integer = If(selectarray Is Nothing, -1, Array.IndexOf(selectarray, runner))
+            If i >= 0 Then
+                names.Add(runner)
+                winodds.Add(backoddsarray(i))
+            End If
+        Next
+        ' Rank by WIN price, an unpriced runner last, as placebetssystem ranks them.
+        Dim ranked() As String = names.ToArray
+        Array.Sort(winodds.Cast(Of Double).Select(Function(o) If(o = 0, 1000, o)).ToArray, ranked)
+        Dim advodds As New ArrayList
+        For k As Integer = 0 To names.Count - 1
+            Dim place As Double = marketodds(selectarray2, backoddsarray2, names(k))
+            Dim extra As Double = marketodds(selectarray3, backoddsarray3, names(k))
+            Dim market As Integer
+            Select Case Array.IndexOf(ranked, names(k))
+                Case 0 : market = checkwhichmarketdutch1(names(k), winodds(k), place, extra, 0, settings)
+                Case 1 : market = checkwhichmarketdutch2(names(k), winodds(k), place, extra, 0, settings)
+                Case 2 : market = checkwhichmarketdutch3(names(k), winodds(k), place, extra, 0, settings)
+                Case 3 : market = checkwhichmarketdutch4(names(k), winodds(k), place, extra, 0, settings)
+                Case Else : market = checkwhichmarketdutch5(names(k), winodds(k), place, extra, 0, settings)
+            End Select
+            advodds.Add(If(market = 1, winodds(k), If(market = 2, place, If(market = 3, extra, 0))))
+        Next
+        betinfo.title.Text = "System " & n & " Selections ="
+        betinfo.number.Text = names.Count
+        betinfo.odds.Text = If(names.Count = 0, 0, calculatecombined(winodds))
+        betinfo.odds2.Text = If(names.Count = 0, 0, calculatecombined(advodds))
+        betinfo.Tag = n
+        Dim clickedbutton As Control = CType(sender, Control)
+        betinfo.Location = clickedbutton.PointToScreen(New Point(0, clickedbutton.Height + 5))
+        betinfo.Show()
+    End Sub
+
+    Private Function marketodds(runners As String(), odds As String(), runner As String) As Double
+        Dim i As Integer = If(runners Is Nothing, -1, Array.IndexOf(runners, runner))
+        Return If(i < 0 OrElse odds Is Nothing OrElse i >= odds.Length, 0, Val(odds(i)))
+    End Function
+
+    ''' <summary>
+    ''' The day commission beside the record is kept for the profile; the record's profit uses it.
+    ''' </summary>
+    Private Sub ButtonX33_Click(sender As Object, e As EventArgs) Handles ButtonX33.Click
+        profilesettings1.comdaily = daycom.Value
+        savesettings(profilesettings1, profile)
+        updaterec()
+    End Sub
+
+    ''' <summary>
+    ''' The time offset shown beside the button is set on its page of the global settings.
+    ''' </summary>
+    Private Sub ButtonX32_Click(sender As Object, e As EventArgs) Handles ButtonX32.Click
+        appsettings.SideNavItem4.Checked = True
+        appsettings.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' A bet placed outside LANTAVAN, recorded for its system's series (manualbet).
+    ''' </summary>
+    Private Sub ButtonItem18_Click(sender As Object, e As EventArgs) Handles ButtonItem18.Click
+        manualbet.ShowDialog()
+    End Sub
+
+    ''' <summary>
     ''' The market grid shows its note until LANTAVAN is connected, then the waiting note until the
     ''' market's runners arrive.
     ''' </summary>

@@ -39,8 +39,8 @@ Partial Public Class universal
     End Sub
 
     ''' <summary>
-    ''' Bet Placement and Daily Refresh: what loadup shows of them goes back into the system in view
-    ''' and is saved (savegeneral, savedaysrefresh).
+    ''' Bet Placement: what loadup shows of it goes back into the system in view and is saved
+    ''' (savegeneral).
     ''' </summary>
     Private Sub ButtonX8_Click(sender As Object, e As EventArgs) Handles ButtonX8.Click
         Dim settings As stakingvar = viewedsettings()
@@ -53,6 +53,18 @@ Partial Public Class universal
         settings.usemaxstakelay = usemaxstakelay.Checked
         settings.maxstakeback = maxstakeback.Value
         settings.maxstakelay = maxstakelay.Value
+        savegeneral("System" & selectedsystemview, settings, profile)
+        mainscreen.updatetestmodedot()
+        ToastNotification.Show(Me, "Settings Saved.", Nothing, 3000, eToastGlowColor.Green, eToastPosition.TopCenter)
+    End Sub
+
+    ''' <summary>
+    ''' Daily Refresh: the daily restart, its time and days, saved for the system in view
+    ''' (savegeneral, savedaysrefresh).
+    ''' </summary>
+    Private Sub ButtonX20_Click(sender As Object, e As EventArgs) Handles ButtonX20.Click
+        Dim settings As stakingvar = viewedsettings()
+        If settings Is Nothing Then Exit Sub
         settings.resumerefresh = resumecheck.Value
         settings.resumearchive = resumearchive.Checked
         settings.resumeupdate = resumeupdate.Checked
@@ -68,8 +80,7 @@ Partial Public Class universal
         settings.day7 = day7c.Checked
         savegeneral("System" & selectedsystemview, settings, profile)
         savedaysrefresh("System" & selectedsystemview, settings, profile)
-        mainscreen.updatetestmodedot()
-        ToastNotification.Show(Me, "Settings Saved.", Nothing, 3000, eToastGlowColor.Green, eToastPosition.TopCenter)
+        ToastNotification.Show(Me, "Daily Refresh Settings Saved.", Nothing, 3000, eToastGlowColor.Green, eToastPosition.TopCenter)
     End Sub
 
     ''' <summary>

@@ -172,9 +172,11 @@ Public Class SettingsAndSeriesTests
             form.Show()
             form.betplacement.Value = 45
             form.bspcheck.Checked = True
-            form.day1c.Checked = False
             form.ButtonX8.PerformClick()
             Assert.Equal({"45", "True"}, {CStr(Stored("SELECT betplacement FROM Ustaking WHERE profile = 'Default' AND system = 'System2'")), CStr(Stored("SELECT bsp FROM Ustaking WHERE profile = 'Default' AND system = 'System2'"))})
+            form.SuperTabControl1.SelectedTab = form.SuperTabItem4
+            form.day1c.Checked = False
+            form.ButtonX20.PerformClick()
             Assert.Equal("False", CStr(Stored("SELECT day1 FROM Ustaking2 WHERE profile2 = 'Default' AND system2 = 'System2'")))
             form.SuperTabControl1.SelectedTab = form.SuperTabItem3
             form.aliasbox.Text = "Evening"
@@ -208,5 +210,40 @@ Public Class SettingsAndSeriesTests
             form.ButtonX4.PerformClick()
         End Using
         Assert.Equal(200.0, getsettings("Default", "System4").percentagestart)
+    End Sub
+
+    <Fact>
+    Public Sub MarketPlacementShowsTheSystemsDutchBetInTheOpenMarket()
+        selectarray = {"Bold Harrier", "Copper Lantern", "Misty Vale"}
+        backoddsarray = {3.2, 4.5, 6.0}
+        suitable1.Clear()
+        suitable1.AddRange({"Copper Lantern", "Bold Harrier"})
+        screen.mp1.PerformClick()
+        Dim info As betinfo = Global.LANTAVAN.My.MyProject.Forms.betinfo
+        Assert.Equal({"System 1 Selections =", "2", "1.87", "1.87"}, {info.title.Text, info.number.Text, info.odds.Text, info.odds2.Text})
+        ' Its button opens the system's Dutch bet settings.
+        Dim titles As List(Of String) = Answer(CloseIt)
+        info.ButtonX2.PerformClick()
+        Assert.Equal({"System 1 Dutch Bets Advanced Settings"}, titles)
+        suitable1.Clear()
+        selectarray = Nothing
+    End Sub
+
+    <Fact>
+    Public Sub ManualBetIsRecordedForItsSystem()
+        Using form As New manualbet
+            form.Show()
+            form.systembox.SelectedItem = "System5"
+            form.selectionbox.Text = "Quiet Storm"
+            form.oddsbox.Value = 4
+            form.stakebox.Value = 2
+            form.resultbox.SelectedItem = "Lost"
+            form.addbutton.PerformClick()
+        End Using
+        Using conn As New SQLiteConnection("Data Source=" & dblink & "\history\data.db3;Version=3;")
+            conn.Open()
+            Assert.Equal("System5|Quiet Storm|4.0|2.0|Lost|System5", New SQLiteCommand("SELECT System || '|' || Selection || '|' || CAST(Odds AS REAL) || '|' || CAST(Stake AS REAL) || '|' || Result || '|' || Mastersystem FROM log", conn).ExecuteScalar())
+        End Using
+        Assert.Contains(recordtable.Rows.Cast(Of DataRow), Function(r) CStr(r("Selection")) = "Quiet Storm" And CDbl(r("Profit")) = -2)
     End Sub
 End Class

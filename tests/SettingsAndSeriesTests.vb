@@ -106,6 +106,14 @@ Public Class SettingsAndSeriesTests
         Assert.Equal("System2", Stored("SELECT mastersystem FROM Ustaking WHERE profile = 'Default' AND system = 'System2'"))
         Assert.False(screen.NonFlickerSplitContainer2.Panel1Collapsed)
         Assert.True(screen.NonFlickerSplitContainer2.Panel2Collapsed)
+
+        ' A system switched on is not linked: only the lockdown notice shows.
+        system2 = True
+        titles = Answer(CloseIt)
+        screen.l2.PerformClick()
+        system2 = False
+        Assert.Equal({"Select Linked Staking Plan"}, titles)
+        Assert.Equal("System2", system2variables.mastersystem)
     End Sub
 
     <Fact>

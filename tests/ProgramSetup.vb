@@ -1,4 +1,4 @@
-' Set-up shared by the hunter and Fast Results tests: the program's databases in a folder of their
+' Set-up shared by the tests: the program's databases in a folder of their
 ' own (made by the program's own start-up routines), and the web-service stand-ins
 ' (stubs/services/start.sh) serving a copy of their example data with the race cards these tests
 ' write for today.
@@ -35,10 +35,15 @@ Friend Module ProgramSetup
         End Using
     End Function
 
+    ''' <summary>Starts the stand-ins (once), serving a copy of their example data.</summary>
+    Public Sub StartStandIns()
+        Assert.True(started.Value, "stubs/services/start.sh failed")
+    End Sub
+
     ''' <summary>Starts the stand-ins (once) with the given race-card tables written as TABLE.json.</summary>
     Public Sub ServeRecords(tables As Dictionary(Of String, JArray))
         ' Started first: starting copies the example data over the folder.
-        Assert.True(started.Value, "stubs/services/start.sh failed")
+        StartStandIns()
         Directory.CreateDirectory(Path.Combine(DataDir, "records"))
         For Each t In tables
             File.WriteAllText(Path.Combine(DataDir, "records", t.Key & ".json"), New JObject From {{"records", t.Value}}.ToString())

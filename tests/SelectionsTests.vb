@@ -56,6 +56,7 @@ Public Class SelectionsTests
     <Fact>
     Public Sub SelectionsFormKeepsItsListsBlacklistAndSettings()
         selectedsystemview = 3
+        userselections3.Clear()
         Using form As New masterselections
             form.Show()
             form.master1.Value = True

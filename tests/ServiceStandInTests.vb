@@ -5,23 +5,8 @@ Imports System.Net
 Imports OfficeOpenXml
 
 Public Class ServiceStandInTests
-    Private Shared ReadOnly started As New Lazy(Of Boolean)(AddressOf StartServices)
-
-    ''' <summary>Runs stubs/services/start.sh (setup as root, build, start; quick when running).</summary>
-    Private Shared Function StartServices() As Boolean
-        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(dir, "stubs", "services", "start.sh"))
-            dir = Path.GetDirectoryName(dir.TrimEnd("/"c))
-            If String.IsNullOrEmpty(dir) OrElse dir = "/" Then Return False
-        Loop
-        Using p = Process.Start(New ProcessStartInfo("bash", Path.Combine(dir, "stubs", "services", "start.sh")) With {.UseShellExecute = False})
-            p.WaitForExit()
-            Return p.ExitCode = 0
-        End Using
-    End Function
-
     Private Shared Function GetText(url As String) As String
-        Assert.True(started.Value, "stubs/services/start.sh failed")
+        StartStandIns()
         ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
         Dim request = WebRequest.Create(url)
         request.Timeout = 5000
@@ -32,7 +17,7 @@ Public Class ServiceStandInTests
 
     <Fact>
     Public Sub LicenceServerRefusesEveryCheckAndUnlock()
-        Assert.True(started.Value)
+        StartStandIns()
         appvariables.serialid = "1234567890"
         appvariables.email = "someone@example.com"
         Assert.False(globalfunctions.merlin("1000000008"))
@@ -44,7 +29,7 @@ Public Class ServiceStandInTests
 
     <Fact>
     Public Sub MailRelayRecordsTheMessageAndAnswersSent()
-        Assert.True(started.Value)
+        StartStandIns()
         appvariables.email = "someone@example.com"
         Dim subject As String = "Tipster Access Request " & Guid.NewGuid().ToString()
         Assert.Contains("Email sent!", emailstuff.sendemail(subject, "Tipster - Example & Co"))

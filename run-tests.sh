@@ -7,7 +7,7 @@ for p in mono-complete xvfb libgdiplus libsqlite3-0 ca-certificates-mono; do dpk
 if [ -n "$need" ]; then apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null; fi
 dotnet build tests/LANTAVAN.Tests.vbproj -c Release -nologo -v q
 . ./env.sh
-trap "bash $PWD/stubs/services/stop.sh >/dev/null 2>&1; kill \$(jobs -p) 2>/dev/null; true" EXIT
+trap "bash $PWD/stubs/services/stop.sh >/dev/null 2>&1 || true; kill \$(jobs -p) 2>/dev/null || true" EXIT
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe)
 cd tests/bin/Release/net48
 status=0

@@ -166,7 +166,7 @@ Partial Public Class hunter
         If MessageBox.Show("Delete the group '" & group & "' and all of its queries ?", "Delete Selected Group", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
         deletegroup(group, querytable)
         ' The Default group comes back when the last group has gone.
-        If TypeOf Me Is hunterdogs Then addhunterdefaultrowstartdogs("Default1", "Default", "1") Else addhunterdefaultrowstart("Default1", "Default", "1")
+        addhunterdefaultrowstart("Default1", "Default", "1", querytable)
         reloadlists("", "")
     End Sub
 
@@ -191,7 +191,7 @@ Partial Public Class hunter
         If MessageBox.Show("Delete the query '" & selectedquery() & "' ?", "Delete Selected Query", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
         Dim group As String = selectedgroup()
         deletehunter(dt.Rows(0)("uniquename").ToString, querytable)
-        If TypeOf Me Is hunterdogs Then addhunterdefaultrowstartdogs("Default1", "Default", "1") Else addhunterdefaultrowstart("Default1", "Default", "1")
+        addhunterdefaultrowstart("Default1", "Default", "1", querytable)
         reloadlists(group, "")
     End Sub
 

@@ -97,126 +97,16 @@ Partial Module hunterdatabasework
      );"
 
     Public Sub createhuntertableifnotexistdogs()
-
-        Dim conn As SQLiteConnection
-
-        conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
-
-        Dim stm As String = createhuntertabledogs
-
-        Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
-
-        Try
-            conn.Open()
-
-            cmd.ExecuteNonQuery()
-            conn.Close()
-
-        Catch ex As SQLiteException
-
-            MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Finally
-
-            conn.Close()
-
-        End Try
-
+        createhuntertableifnotexist(createhuntertabledogs)
     End Sub
     Public Sub createhunterscheduletableifnotexistdogs()
-
-        Dim conn As SQLiteConnection
-
-        conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
-
-        Dim stm As String = createhunterscheduledogs
-
-        Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
-
-        Try
-            conn.Open()
-
-            cmd.ExecuteNonQuery()
-            conn.Close()
-
-        Catch ex As SQLiteException
-
-            MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Finally
-
-            conn.Close()
-
-        End Try
-
+        createhuntertableifnotexist(createhunterscheduledogs)
     End Sub
     Public Sub addhunterdefaultrowstartdogs(ByVal uniquename As String, ByVal name As String, ByVal subname As String)
-        Dim conn As SQLiteConnection
-        conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
-        Dim count As Integer = 0
-        Dim cmd As SQLiteCommand
-        Dim stm As String = "Select COUNT(*)" & " " & "As count" & " " & "FROM hunterdogs"
-        cmd = New SQLiteCommand(stm, conn)
-        Try
-            conn.Open()
-            count = Convert.ToInt32(cmd.ExecuteScalar())
-            conn.Close()
-        Catch ex As SQLiteException
-            MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Finally
-            conn.Close()
-        End Try
-
-        If count = 0 Then
-
-            Dim stmi As String = "INSERT OR IGNORE INTO hunterdogs (uniquename,name,subname) VALUES (@uniquename,@name,@subname)"
-            Dim cmdi As SQLiteCommand = New SQLiteCommand(stmi, conn)
-            cmdi.Parameters.AddWithValue("@uniquename", uniquename)
-            cmdi.Parameters.AddWithValue("@name", name)
-            cmdi.Parameters.AddWithValue("@subname", subname)
-            Try
-                conn.Open()
-                cmdi.ExecuteNonQuery()
-                conn.Close()
-
-            Catch ex As SQLiteException
-
-                MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Finally
-
-                conn.Close()
-
-            End Try
-        End If
-
+        addhunterdefaultrowstart(uniquename, name, subname, "hunterdogs")
     End Sub
 
     Public Sub loadinitialschedulesdogs()
-
-        Dim conn As SQLiteConnection
-
-        conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
-
-        Dim stm As String = "SELECT * FROM scheduledogs "
-        stm = stm + "ORDER by ID ASC"
-        Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
-        Dim da As SQLiteDataAdapter = New SQLiteDataAdapter
-        scheduletabledogs.Clear()
-        Try
-            conn.Open()
-            cmd.ExecuteNonQuery()
-
-            da.SelectCommand = cmd
-
-            da.Fill(scheduletabledogs)
-
-        Catch ex As SQLiteException
-
-            MessageBox.Show(ex.ToString)
-
-        Finally
-
-            conn.Close()
-
-        End Try
-
+        loadinitialschedules("scheduledogs", scheduletabledogs)
     End Sub
 End Module

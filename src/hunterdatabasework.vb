@@ -114,7 +114,7 @@ Module hunterdatabasework
     ''' IF NOT EXISTS makes this safe to run on every start, but it never adds columns to a table
     ''' that already exists.
     ''' </summary>
-    Public Sub createhuntertableifnotexist()
+    Public Sub createhuntertableifnotexist(Optional create As String = Nothing)
 
         Dim conn As SQLiteConnection
 
@@ -122,7 +122,7 @@ Module hunterdatabasework
         ' set before any call.
         conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
 
-        Dim stm As String = createhuntertable
+        Dim stm As String = If(create, createhuntertable)
 
         Dim cmd As SQLiteCommand = New SQLiteCommand(stm, conn)
 
@@ -175,12 +175,12 @@ Module hunterdatabasework
     ''' count query fails, count stays 0 and the insert is still tried. INSERT OR IGNORE makes that
     ''' harmless when the key already exists.
     ''' </summary>
-    Public Sub addhunterdefaultrowstart(ByVal uniquename As String, ByVal name As String, ByVal subname As String)
+    Public Sub addhunterdefaultrowstart(ByVal uniquename As String, ByVal name As String, ByVal subname As String, Optional table As String = "hunter")
         Dim conn As SQLiteConnection
         conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
         Dim count As Integer = 0
         Dim cmd As SQLiteCommand
-        Dim stm As String = "Select COUNT(*)" & " " & "As count" & " " & "FROM hunter"
+        Dim stm As String = "Select COUNT(*)" & " " & "As count" & " " & "FROM " & table
         cmd = New SQLiteCommand(stm, conn)
         Try
             conn.Open()
@@ -195,7 +195,7 @@ Module hunterdatabasework
 
         If count = 0 Then
 
-            Dim stmi As String = "INSERT OR IGNORE INTO hunter (uniquename,name,subname) VALUES (@uniquename,@name,@subname)"
+            Dim stmi As String = "INSERT OR IGNORE INTO " & table & " (uniquename,name,subname) VALUES (@uniquename,@name,@subname)"
             Dim cmdi As SQLiteCommand = New SQLiteCommand(stmi, conn)
             cmdi.Parameters.AddWithValue("@uniquename", uniquename)
             cmdi.Parameters.AddWithValue("@name", name)
@@ -406,13 +406,13 @@ Module hunterdatabasework
 
     End Function
 
-    Public Sub loadinitialschedules()
+    Public Sub loadinitialschedules(Optional table As String = "schedule", Optional schedules As DataTable = Nothing)
 
         Dim conn As SQLiteConnection
 
         conn = New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
 
-        Dim stm As String = "SELECT * FROM schedule "
+        Dim stm As String = "SELECT * FROM " & table & " "
         ' AUTOINCREMENT ids only grow, so ascending id gives schedules in the order they were
         ' created.
         stm = stm + "ORDER by ID ASC"
@@ -421,14 +421,15 @@ Module hunterdatabasework
         ' Fill adds rows to whatever is in the table, so it is cleared first to avoid duplicates
         ' on reload. A failed load therefore leaves the table empty rather than holding stale
         ' rows.
-        scheduletable.Clear()
+        If schedules Is Nothing Then schedules = scheduletable
+        schedules.Clear()
         Try
             conn.Open()
             cmd.ExecuteNonQuery()
 
             da.SelectCommand = cmd
 
-            da.Fill(scheduletable)
+            da.Fill(schedules)
 
         Catch ex As SQLiteException
 

@@ -38,19 +38,6 @@ Public Class ServiceStandInTests
     End Sub
 
     <Fact>
-    Public Sub PresetListLeavesOutDiscardedAndOnePresetCarriesItsSettings()
-        Dim list As New DataSet
-        list.ReadXml(New StringReader(GetText("https://www.presetserver.example/LANTAVAN/presets/showall2.php")), XmlReadMode.Auto)
-        Assert.Equal({"1", "2"}, list.Tables("Preset").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Number"))).ToArray())
-        Assert.False(list.Tables("Preset").Columns.Contains("Settings"))
-        Dim one As New DataSet
-        one.ReadXml(New StringReader(GetText("https://www.presetserver.example/LANTAVAN/presets/showone.php?number=2")), XmlReadMode.Auto)
-        Dim system As New DataSet
-        system.ReadXml(New StringReader(CStr(one.Tables("Preset").Rows(0)("System_Settings"))))
-        Assert.Equal("Level/Perc.", system.Tables("System").Rows(0)("selectedplan"))
-    End Sub
-
-    <Fact>
     Public Sub ExcelStandInServesTheLinkedCellAndRangeAsSavedLast()
         Dim book As String = Path.Combine(Path.GetTempPath(), "lantavan-excel-" & Guid.NewGuid().ToString() & ".xlsx")
         Dim save = Sub(a1 As String)

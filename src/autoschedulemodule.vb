@@ -140,54 +140,65 @@ Module autoschedulemodule
     ''' screen's timer. Like the hunter's Run button, it works for registered users only.
     ''' </summary>
     Public Sub checkforautoschedule()
+        checkforautoschedule(scheduletable, schedulesdone, hunter)
+    End Sub
+
+    ''' <summary>
+    ''' The same for a schedule table (scheduletable, scheduletabledogs), the IDs already run in their
+    ''' minute (done) and the hunter form whose saved queries they run (hunter, hunterdogs).
+    ''' </summary>
+    Public Sub checkforautoschedule(schedules As DataTable, done As List(Of String), form As hunter)
         If appvariables.isregistered = False Then Exit Sub
         Dim ukDatetime As DateTime = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DateTime.UtcNow, "GMT Standard Time")
-        For Each row As DataRow In scheduletable.Rows
+        For Each row As DataRow In schedules.Rows
             Dim id As String = row("ID").ToString
             If ukDatetime.Hour <> CInt(row("Hours")) Or ukDatetime.Minute <> CInt(row("Minutes")) Then
-                schedulesdone.Remove(id)
-            ElseIf CBool(row("Active")) = True And Not schedulesdone.Contains(id) Then
-                schedulesdone.Add(id)
-                runschedule(row)
+                done.Remove(id)
+            ElseIf CBool(row("Active")) = True And Not done.Contains(id) Then
+                done.Add(id)
+                runschedule(row, form)
             End If
         Next
     End Sub
 
     ''' <summary>
-    ''' Runs one schedule row: its saved query (group _Group, query Profile) goes through
-    ''' runquery(False), and every runner found is added, upper-cased as the other selection
+    ''' Runs one schedule row: its saved query (group _Group, query Profile) goes through the
+    ''' form's runquery(False), and every runner found is added, upper-cased as the other selection
     ''' sources add them, to the selection list of each ticked system that does not hold it yet.
     ''' </summary>
-    Public Sub runschedule(row As DataRow)
+    Public Sub runschedule(row As DataRow, form As hunter)
         Dim group As String = row("_Group").ToString
         Dim query As String = row("Profile").ToString
-        If loadhunterquery(group, query) = False Then
-            savelog("Hunter Auto Schedule - saved query " & group & " / " & query & " not found")
+        Dim title As String = If(TypeOf form Is hunterdogs, "Greyhound Hunter", "Hunter")
+        If loadhunterquery(group, query, form.querytable) = False Then
+            savelog(title & " Auto Schedule - saved query " & group & " / " & query & " not found")
             Exit Sub
         End If
-        Dim hits As DataTable = hunter.runquery(False)
+        Dim hits As DataTable = form.runquery(False)
         Dim lists As ArrayList() = {userselections1, userselections2, userselections3, userselections4,
                                     userselections5, userselections6, userselections7, userselections8}
         For s As Integer = 1 To 8
-            If CBool(row("System" & s)) = True And hits.Columns.Contains("Horse") Then
+            If CBool(row("System" & s)) = True And hits.Columns.Contains(form.runnercolumn) Then
                 For Each hit As DataRow In hits.Rows
-                    Dim bek As String = hit("Horse").ToString.ToUpper
+                    Dim bek As String = hit(form.runnercolumn).ToString.ToUpper
                     If Not lists(s - 1).Contains(bek) Then lists(s - 1).Add(bek)
                 Next
             End If
         Next
-        savelog("Hunter Auto Schedule - " & group & " / " & query & " found " & hits.Rows.Count & " selections")
+        savelog(title & " Auto Schedule - " & group & " / " & query & " found " & hits.Rows.Count & " selections")
     End Sub
 
     ''' <summary>
     ''' Copies a saved query of the hunter table into hunterholdingvariables, ready for
-    ''' runquery(False): column f1 goes to f1v, c1 to c1v and so on. False when there is no row
-    ''' with that group name and subname.
+    ''' runquery(False): column f1 goes to f1v, c1 to c1v and so on; of the hunterdogs table into
+    ''' hunterholdingvariablesdogs (f1 to f1vdogs). False when there is no row with that group name
+    ''' and subname.
     ''' </summary>
-    Public Function loadhunterquery(group As String, subname As String) As Boolean
+    Public Function loadhunterquery(group As String, subname As String, Optional table As String = "hunter") As Boolean
+        Dim dogs As Boolean = table = "hunterdogs"
         Dim dt As New DataTable
         Dim conn As New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
-        Dim cmd As New SQLiteCommand("SELECT * FROM hunter WHERE name=@name AND subname=@subname", conn)
+        Dim cmd As New SQLiteCommand("SELECT * FROM " & table & " WHERE name=@name AND subname=@subname", conn)
         cmd.Parameters.AddWithValue("@name", group)
         cmd.Parameters.AddWithValue("@subname", subname)
         Try
@@ -195,13 +206,13 @@ Module autoschedulemodule
             Dim da As New SQLiteDataAdapter(cmd)
             da.Fill(dt)
         Catch ex As SQLiteException
-            savelog("Hunter Auto Schedule - load error - " & ex.Message)
+            savelog(If(dogs, "Greyhound Hunter", "Hunter") & " Auto Schedule - load error - " & ex.Message)
         Finally
             conn.Close()
         End Try
         If dt.Rows.Count = 0 Then Return False
         For Each col As DataColumn In dt.Columns
-            Dim field = GetType(hunterholdingvariables).GetField(col.ColumnName & "v")
+            Dim field = If(dogs, GetType(hunterholdingvariablesdogs).GetField(col.ColumnName & "vdogs"), GetType(hunterholdingvariables).GetField(col.ColumnName & "v"))
             If field IsNot Nothing AndAlso Not IsDBNull(dt.Rows(0)(col)) Then
                 field.SetValue(Nothing, CTypeDynamic(dt.Rows(0)(col), field.FieldType))
             End If

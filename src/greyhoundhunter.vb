@@ -212,72 +212,7 @@ Module greyhoundhunter
     ''' does for horses; for registered users only.
     ''' </summary>
     Public Sub checkforautoscheduledogs()
-        If appvariables.isregistered = False Then Exit Sub
-        Dim ukDatetime As DateTime = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DateTime.UtcNow, "GMT Standard Time")
-        For Each row As DataRow In scheduletabledogs.Rows
-            Dim id As String = row("ID").ToString
-            If ukDatetime.Hour <> CInt(row("Hours")) Or ukDatetime.Minute <> CInt(row("Minutes")) Then
-                schedulesdonedogs.Remove(id)
-            ElseIf CBool(row("Active")) = True And Not schedulesdonedogs.Contains(id) Then
-                schedulesdonedogs.Add(id)
-                runscheduledogs(row)
-            End If
-        Next
+        checkforautoschedule(scheduletabledogs, schedulesdonedogs, hunterdogs)
     End Sub
-
-    ''' <summary>
-    ''' Runs one greyhound schedule row: its saved query (group _Group, query Profile) over today's
-    ''' cards, each dog found going, upper-cased, to the selection list of each ticked system that
-    ''' does not hold it yet.
-    ''' </summary>
-    Public Sub runscheduledogs(row As DataRow)
-        Dim group As String = row("_Group").ToString
-        Dim query As String = row("Profile").ToString
-        If loadhunterquerydogs(group, query) = False Then
-            savelog("Greyhound Hunter Auto Schedule - saved query " & group & " / " & query & " not found")
-            Exit Sub
-        End If
-        Dim hits As DataTable = runquerydogs(hunterdogs, False)
-        Dim lists As ArrayList() = {userselections1, userselections2, userselections3, userselections4,
-                                    userselections5, userselections6, userselections7, userselections8}
-        For s As Integer = 1 To 8
-            If CBool(row("System" & s)) = True And hits.Columns.Contains("Dog") Then
-                For Each hit As DataRow In hits.Rows
-                    Dim dog As String = hit("Dog").ToString.ToUpper
-                    If Not lists(s - 1).Contains(dog) Then lists(s - 1).Add(dog)
-                Next
-            End If
-        Next
-        savelog("Greyhound Hunter Auto Schedule - " & group & " / " & query & " found " & hits.Rows.Count & " selections")
-    End Sub
-
-    ''' <summary>
-    ''' Copies a saved greyhound query of the hunterdogs table into hunterholdingvariablesdogs
-    ''' (column f1 to f1vdogs and so on). False when there is no such row.
-    ''' </summary>
-    Public Function loadhunterquerydogs(group As String, subname As String) As Boolean
-        Dim dt As New DataTable
-        Dim conn As New SQLiteConnection("Data Source=" & dblink & "\settings\uhunter.db3;Version=3;")
-        Dim cmd As New SQLiteCommand("SELECT * FROM hunterdogs WHERE name=@name AND subname=@subname", conn)
-        cmd.Parameters.AddWithValue("@name", group)
-        cmd.Parameters.AddWithValue("@subname", subname)
-        Try
-            conn.Open()
-            Dim da As New SQLiteDataAdapter(cmd)
-            da.Fill(dt)
-        Catch ex As SQLiteException
-            savelog("Greyhound Hunter Auto Schedule - load error - " & ex.Message)
-        Finally
-            conn.Close()
-        End Try
-        If dt.Rows.Count = 0 Then Return False
-        For Each col As DataColumn In dt.Columns
-            Dim field = GetType(hunterholdingvariablesdogs).GetField(col.ColumnName & "vdogs")
-            If field IsNot Nothing AndAlso Not IsDBNull(dt.Rows(0)(col)) Then
-                field.SetValue(Nothing, CTypeDynamic(dt.Rows(0)(col), field.FieldType))
-            End If
-        Next
-        Return True
-    End Function
 
 End Module

@@ -257,6 +257,7 @@ Partial Public Class masterselections
         End If
         dv.RowFilter = rowfilter
         displaytipsters.DataSource = dv
+        addtipstercolumns()
 
         For Each column As DataGridViewColumn In displaytipsters.Columns
             column.SortMode = DataGridViewColumnSortMode.NotSortable

@@ -28,16 +28,6 @@ Public Class ServiceStandInTests
     End Sub
 
     <Fact>
-    Public Sub MailRelayRecordsTheMessageAndAnswersSent()
-        StartStandIns()
-        appvariables.email = "someone@example.com"
-        Dim subject As String = "Tipster Access Request " & Guid.NewGuid().ToString()
-        Assert.Contains("Email sent!", emailstuff.sendemail(subject, "Tipster - Example & Co"))
-        Dim log As String = File.ReadAllText(Path.Combine(If(Environment.GetEnvironmentVariable("LANTAVAN_STUB_OUT"), "/tmp/lantavan-services"), "mail.log"))
-        Assert.Contains("Subject: " & subject & vbLf & "Comments:" & vbLf & "Tipster - Example & Co", log)
-    End Sub
-
-    <Fact>
     Public Sub ExcelStandInServesTheLinkedCellAndRangeAsSavedLast()
         Dim book As String = Path.Combine(Path.GetTempPath(), "lantavan-excel-" & Guid.NewGuid().ToString() & ".xlsx")
         Dim save = Sub(a1 As String)

@@ -21,7 +21,7 @@ Public Class manualbet
         Dim system As String = systembox.Text
         Dim settings As stakingvar = {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}(systembox.SelectedIndex)
         Dim master As String = settings.mastersystem
-        addrow(Date.Now.ToString("yyyy-MM-dd HH:mm:ss"), system, racebox.Text, "", "", "Manual-" & getunixtimestamp(), typebox.Text, selectionbox.Text.Trim, oddsbox.Value, stakebox.Value, resultbox.Text, marketbox.Text, getflag(master), profilesettings1.grussgmt, " - Manual Bet", getunixtimestamp(), whichgruss, master, 1)
+        addrow(Date.Now.ToString("yyyy-MM-dd HH:mm:ss"), system, racebox.Text, "", "Manual-" & getunixtimestamp(), "Manual-" & getunixtimestamp(), typebox.Text, selectionbox.Text.Trim, oddsbox.Value, stakebox.Value, resultbox.Text, marketbox.Text, getflag(master), profilesettings1.grussgmt, " - Manual Bet", getunixtimestamp(), whichgruss, master, 1)
         mainscreen.updaterec()
         Me.Close()
     End Sub

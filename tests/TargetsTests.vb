@@ -1,0 +1,106 @@
+' A system's session stop loss, set in its Session Targets & Stop Loss window, switches it off in the
+' betting loop once its session loses past it, connected to the betting host stand-in, as a
+' registered user on a fresh program folder.
+Imports System.Reflection
+
+Public Class TargetsTests
+
+    Private ReadOnly screen As mainscreen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
+
+    Public Sub New()
+        FreshProgramFolder()
+        screen.Show()
+        changeprof("Default")
+    End Sub
+
+    ''' <summary>Clicks a DotNetBar menu item (its PerformClick is the stand-in's own).</summary>
+    Private Shared Sub ClickItem(item As DevComponents.DotNetBar.BaseItem)
+        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
+    End Sub
+
+    ''' <summary>Gives the next window of the type, once shown, to the action (which closes it).</summary>
+    Private Shared Sub Answer(Of T As Form)(action As Action(Of T))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog As T = Application.OpenForms.OfType(Of T).LastOrDefault(Function(f) f.Visible)
+                If dialog Is Nothing Then Exit Sub
+                timer.Dispose()
+                action(dialog)
+            End Sub
+        timer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub SessionStopLossSwitchesTheSystemOff()
+        appvariables.isregistered = True
+        ' System 2's Series & Settings ▸ Targets & Stop Loss: a fixed stop loss of 3, not switched back
+        ' on.
+        Answer(Of universal)(Sub(series)
+                                 Answer(Of sessionstats2)(Sub(limits)
+                                                              limits.SideNavItem1.Checked = True
+                                                              limits.seriesstopcheck.Value = True
+                                                              limits.seriesstopfixedcheck.Checked = True
+                                                              limits.seriesfixedstopvalue.Value = 3
+                                                              limits.seriesstoplosscheckdo.Checked = False
+                                                              limits.ButtonX4.PerformClick()
+                                                          End Sub)
+                                 ClickItem(series.ButtonItem2)
+                                 series.Close()
+                             End Sub)
+        screen.ButtonX13.PerformClick()
+        Dim saved As stakingvar = getsettings("Default", "System2")
+        Assert.Equal({True, True, False}, {saved.seriesstop, saved.seriesstopfixed, saved.seriesstopdo})
+        Assert.Equal(3.0, saved.seriesfixstop)
+
+        ' Connected to the host (a race two hours off) with System 2 switched on and no selections.
+        Dim datafile As String = Path.Combine(dblink, "bahost.xml")
+        Dim start As String = DateTime.Now.AddHours(2).ToString("yyyy-MM-ddTHH:mm:ss")
+        Call <bahost>
+                 <betfair port="8000">
+                     <node id="7" name="Horse Racing">
+                         <node id="1001" name="GB">
+                             <node id="1101" name="Ascot">
+                                 <market id="1100001" name="2m4f Hcap Chs" start=<%= start %> numberOfWinners="1">
+                                     <runner name="Bold Harrier" back="3.2" lay="3.3" matched="500"/>
+                                     <runner name="Copper Lantern" back="4.5" lay="4.7" matched="500"/>
+                                 </market>
+                             </node>
+                         </node>
+                     </node>
+                 </betfair>
+             </bahost>.Save(datafile)
+        Environment.SetEnvironmentVariable("BAHOST_DATA", datafile)
+        userselections2.Clear()
+        Try
+            screen.connection.Value = True
+            Assert.True(con)
+            ' Loading the races asks the licence server again, which refuses here.
+            appvariables.isregistered = True
+            screen.switch2.Value = True
+            Assert.True(system2)
+
+            ' Its plan stakes 2 a bet: one lost bet leaves the session within the stop loss, a second takes
+            ' it past.
+            For Each bet As Integer In {1, 2}
+                Using form As New manualbet
+                    form.Show()
+                    form.systembox.SelectedItem = "System2"
+                    form.selectionbox.Text = "Copper Lantern"
+                    form.oddsbox.Value = 4.5
+                    form.stakebox.Value = 2
+                    form.resultbox.SelectedItem = "Lost"
+                    form.addbutton.PerformClick()
+                End Using
+                Assert.Equal(bet = 2, PumpUntil(Function() Not system2, 3))
+            Next
+            Assert.Equal(-4.0, system2sessionprofit)
+            Assert.False(screen.switch2.Value)
+            Assert.Equal("STOP LOSS", screen.system2status.Text)
+        Finally
+            screen.switch2.Value = False
+            screen.connection.Value = False
+            Environment.SetEnvironmentVariable("BAHOST_DATA", Nothing)
+        End Try
+    End Sub
+End Class

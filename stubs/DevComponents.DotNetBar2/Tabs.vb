@@ -138,6 +138,39 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
+    ''' <summary>What SuperTabControl and TabControl share: a strip of tabs across the top.</summary>
+    Public MustInherit Class TabPageHost
+        Inherits ItemPageHost
+
+        Public Sub New()
+            MyBase.New(False)
+        End Sub
+
+        Public ReadOnly Property Tabs As SubItemsCollection
+            Get
+                Return PageItems
+            End Get
+        End Property
+
+        Public Property TabsVisible As Boolean
+            Get
+                Return Strip.Visible
+            End Get
+            Set(value As Boolean)
+                Strip.Visible = value
+            End Set
+        End Property
+
+        Public Property SelectedTabIndex As Integer
+            Get
+                Return SelectedIndex
+            End Get
+            Set(value As Integer)
+                SelectedIndex = value
+            End Set
+        End Property
+    End Class
+
     Public Class SuperTabStripSelectedTabChangedEventArgs
         Inherits EventArgs
         Public ReadOnly Property OldValue As BaseItem
@@ -184,7 +217,7 @@ Namespace DevComponents.DotNetBar
     End Class
 
     Public Class SuperTabControl
-        Inherits ItemPageHost
+        Inherits TabPageHost
         Public Property AutoCloseTabs As Boolean
         Public Property CloseButtonOnTabsAlwaysDisplayed As Boolean
         Public ReadOnly Property ControlBox As New SuperTabControlBox
@@ -200,34 +233,6 @@ Namespace DevComponents.DotNetBar
         Public Property TabStyle As eSuperTabStyle
         Public Property TabVerticalSpacing As Integer
         Public Event SelectedTabChanged As EventHandler(Of SuperTabStripSelectedTabChangedEventArgs)
-
-        Public Sub New()
-            MyBase.New(False)
-        End Sub
-
-        Public ReadOnly Property Tabs As SubItemsCollection
-            Get
-                Return PageItems
-            End Get
-        End Property
-
-        Public Property TabsVisible As Boolean
-            Get
-                Return Strip.Visible
-            End Get
-            Set(value As Boolean)
-                Strip.Visible = value
-            End Set
-        End Property
-
-        Public Property SelectedTabIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
-            End Set
-        End Property
 
         Public Property SelectedTab As SuperTabItem
             Get
@@ -261,39 +266,11 @@ Namespace DevComponents.DotNetBar
     End Class
 
     Public Class TabControl
-        Inherits ItemPageHost
+        Inherits TabPageHost
         Public Property CanReorderTabs As Boolean
         Public Property SelectedTabFont As Font
         Public Property Style As eTabStripStyle
         Public Property TabLayoutType As eTabLayoutType
-
-        Public Sub New()
-            MyBase.New(False)
-        End Sub
-
-        Public ReadOnly Property Tabs As SubItemsCollection
-            Get
-                Return PageItems
-            End Get
-        End Property
-
-        Public Property TabsVisible As Boolean
-            Get
-                Return Strip.Visible
-            End Get
-            Set(value As Boolean)
-                Strip.Visible = value
-            End Set
-        End Property
-
-        Public Property SelectedTabIndex As Integer
-            Get
-                Return SelectedIndex
-            End Get
-            Set(value As Integer)
-                SelectedIndex = value
-            End Set
-        End Property
     End Class
 End Namespace
 

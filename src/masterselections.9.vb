@@ -2,8 +2,8 @@ Partial Public Class masterselections
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Adds the tipster grid's two button columns (once; finalrecorddisplay rebinds the grid):
-    ''' column1 first, to use the tipster for the system shown, column2 last, to ask for access.
+    ''' Adds the tipster grid's two button columns (once; finalrecorddisplay rebinds the grid), first
+    ''' in the row: column1 uses the tipster for the system shown, column2 asks for access.
     ''' </summary>
     Sub addtipstercolumns()
         If displaytipsters.Columns.Contains(column1) = False Then
@@ -17,7 +17,7 @@ Partial Public Class masterselections
         End If
         column2.UseColumnTextForButtonValue = True
         column2.Text = "Register"
-        column2.DisplayIndex = displaytipsters.Columns.Count - 1
+        column2.DisplayIndex = 1
     End Sub
 
     ''' <summary>

@@ -56,11 +56,12 @@ Public Class BetTimerAndDutchTests
 
     ''' <summary>Opens System 1's Series &amp; Settings and from its tab strip the window of the item.</summary>
     Private Sub SystemOneWindow(Of T As Form)(item As Func(Of universal, DevComponents.DotNetBar.BaseItem), settings As Action(Of T))
-        Answer(Of universal)(Sub(series)
-                                 Answer(settings)
-                                 ClickItem(item(series))
-                                 series.Close()
-                             End Sub)
+        Answer(Of universal)(
+            Sub(series)
+                Answer(settings)
+                ClickItem(item(series))
+                series.Close()
+            End Sub)
         screen.ButtonX3.PerformClick()
     End Sub
 
@@ -109,48 +110,52 @@ Public Class BetTimerAndDutchTests
         appvariables.isregistered = True
         ' Bet Result/Timer: after 1 second with no result a bet is assumed won, and assumed results
         ' are updated once the host has them.
-        SystemOneWindow(Of betresults)(Function(s) s.ButtonItem3,
-                                       Sub(timer)
-                                           timer.bettimercheck.Value = True
-                                           timer.bettimerv.Value = 1
-                                           timer.bettimerassumewon.Checked = True
-                                           timer.bettimerupdatecheck.Checked = True
-                                           timer.ButtonX8.PerformClick()
-                                       End Sub)
+        SystemOneWindow(Of betresults)(
+            Function(s) s.ButtonItem3,
+            Sub(timer)
+                timer.bettimercheck.Value = True
+                timer.bettimerv.Value = 1
+                timer.bettimerassumewon.Checked = True
+                timer.bettimerupdatecheck.Checked = True
+                timer.ButtonX8.PerformClick()
+            End Sub)
         Dim saved As stakingvar = getsettings("Default", "System1")
         Assert.Equal({True, True, True}, {saved.bettimer, saved.bettimerassumewin, saved.bettimerupdate})
         Assert.Equal(1, saved.bettimervalue)
 
         ' A single bet in the WIN market.
         system1variables.criteria5market = 0
-        BetWithSystemOne({"BOLD HARRIER"},
-                         Sub()
-                             Assert.True(PumpUntil(Function() Logged().Length > 0, 30), "no bet placed")
-                             Assert.True(PumpUntil(Function() Logged()(0) = "Bold Harrier|WIN|Assume Won", 10), Logged()(0))
-                             ' The race is run: Copper Lantern wins.
-                             For Each market As XElement In data.Descendants("market")
-                                 market.SetAttributeValue("result", If(market.Attribute("numberOfWinners").Value = "1", "Copper Lantern", "Copper Lantern;Misty Vale"))
-                             Next
-                             data.Save(datafile)
-                             Assert.True(PumpUntil(Function() Logged()(0) = "Bold Harrier|WIN|Lost", 10), Logged()(0))
-                         End Sub)
+        BetWithSystemOne(
+            {"BOLD HARRIER"},
+            Sub()
+                Assert.True(PumpUntil(Function() Logged().Length > 0, 30), "no bet placed")
+                Assert.True(PumpUntil(Function() Logged()(0) = "Bold Harrier|WIN|Assume Won", 10), Logged()(0))
+                ' The race is run: Copper Lantern wins.
+                For Each market As XElement In data.Descendants("market")
+                    market.SetAttributeValue("result", If(market.Attribute("numberOfWinners").Value = "1", "Copper Lantern", "Copper Lantern;Misty Vale"))
+                Next
+                data.Save(datafile)
+                Assert.True(PumpUntil(Function() Logged()(0) = "Bold Harrier|WIN|Lost", 10), Logged()(0))
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub DutchBetTakesEachSelectionsMarketFromItsSettings()
         appvariables.isregistered = True
         ' Dutch Bets Advanced Settings: the second shortest selection is bet in the PLACE market.
-        SystemOneWindow(Of Multiplebetsadv)(Function(s) s.ButtonItem4,
-                                            Sub(dutch)
-                                                dutch.sel2place1.SelectedIndex = 1
-                                                dutch.ButtonX1.PerformClick()
-                                            End Sub)
+        SystemOneWindow(Of Multiplebetsadv)(
+            Function(s) s.ButtonItem4,
+            Sub(dutch)
+                dutch.sel2place1.SelectedIndex = 1
+                dutch.ButtonX1.PerformClick()
+            End Sub)
         Assert.Equal(1, getsettings("Default", "System1").sel2place1v)
 
-        BetWithSystemOne({"BOLD HARRIER", "COPPER LANTERN"},
-                         Sub()
-                             Assert.True(PumpUntil(Function() Logged().Length = 2, 30), "no Dutch bet placed")
-                             Assert.Equal({"Bold Harrier|WIN|Awaits", "Copper Lantern|PLACE|Awaits"}, Logged())
-                         End Sub)
+        BetWithSystemOne(
+            {"BOLD HARRIER", "COPPER LANTERN"},
+            Sub()
+                Assert.True(PumpUntil(Function() Logged().Length = 2, 30), "no Dutch bet placed")
+                Assert.Equal({"Bold Harrier|WIN|Awaits", "Copper Lantern|PLACE|Awaits"}, Logged())
+            End Sub)
     End Sub
 End Class

@@ -54,12 +54,13 @@ Public Class PresetsAndTemplatesTests
         Dim listed As New List(Of Integer())
         ' Online Presets: the list (not on trial, then all but the discarded one), and Load Preset
         ' of the second.
-        Answer(Of presets)(Sub(list)
-                   listed.Add(Numbers(list.displaypresets))
-                   list.trialdrop.SelectedIndex = 2
-                   listed.Add(Numbers(list.displaypresets))
-                   ClickCell(list.displaypresets, Buttons(list.displaypresets)(0), 2)
-               End Sub)
+        Answer(Of presets)(
+            Sub(list)
+                listed.Add(Numbers(list.displaypresets))
+                list.trialdrop.SelectedIndex = 2
+                listed.Add(Numbers(list.displaypresets))
+                ClickCell(list.displaypresets, Buttons(list.displaypresets)(0), 2)
+            End Sub)
         ClickItem(finder.ButtonItem16)
         Assert.Equal({1}, listed(0))
         Assert.Equal({1, 2}, listed(1))
@@ -67,14 +68,16 @@ Public Class PresetsAndTemplatesTests
         Assert.Equal({"Racing Post Rating", "<=", "90", "Place Lays"}, {finder.c1.SelectedItem, finder.o1.SelectedItem, finder.v1.Text, finder.notes.Text})
 
         ' Import Example System Settings of the first into System 3.
-        Answer(Of presets)(Sub(list)
-                   Answer(Of presetschoose)(Sub(choose)
-                                                choose.s3.Checked = True
-                                                choose.ButtonX4.PerformClick()
-                          End Sub)
-                   ClickCell(list.displaypresets, Buttons(list.displaypresets)(1), 1)
-                   list.Close()
-               End Sub)
+        Answer(Of presets)(
+            Sub(list)
+                Answer(Of presetschoose)(
+                    Sub(choose)
+                        choose.s3.Checked = True
+                        choose.ButtonX4.PerformClick()
+                    End Sub)
+                ClickCell(list.displaypresets, Buttons(list.displaypresets)(1), 1)
+                list.Close()
+            End Sub)
         ClickItem(finder.ButtonItem16)
         finder.Close()
         Dim saved As stakingvar = getsettings("Default", "System3")
@@ -89,16 +92,18 @@ Public Class PresetsAndTemplatesTests
         Dim shown As String() = Nothing
         ' System 6's Series & Settings, Admin ▸ Import From Online Database, and Load Template of the
         ' second.
-        Answer(Of universal)(Sub(series)
-                   Answer(Of templates)(Sub(list)
-                              listed = Numbers(list.displaytemplates)
-                              ClickCell(list.displaytemplates, Buttons(list.displaytemplates)(0), 2)
-                          End Sub)
-                   series.SuperTabControl1.SelectedTab = series.SuperTabItem3
-                   series.ButtonX14.PerformClick()
-                   shown = {series.Text, series.currentplanbutton.Text}
-                   series.Close()
-               End Sub)
+        Answer(Of universal)(
+            Sub(series)
+                Answer(Of templates)(
+                    Sub(list)
+                        listed = Numbers(list.displaytemplates)
+                        ClickCell(list.displaytemplates, Buttons(list.displaytemplates)(0), 2)
+                    End Sub)
+                series.SuperTabControl1.SelectedTab = series.SuperTabItem3
+                series.ButtonX14.PerformClick()
+                shown = {series.Text, series.currentplanbutton.Text}
+                series.Close()
+            End Sub)
         screen.ButtonX18.PerformClick()
         Assert.Equal({1, 2}, listed)
         Assert.Equal({"Percentage Staking Series and Settings", "Level/Perc."}, shown)

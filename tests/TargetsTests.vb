@@ -36,18 +36,20 @@ Public Class TargetsTests
         appvariables.isregistered = True
         ' System 2's Series & Settings ▸ Targets & Stop Loss: a fixed stop loss of 3, not switched back
         ' on.
-        Answer(Of universal)(Sub(series)
-                                 Answer(Of sessionstats2)(Sub(limits)
-                                                              limits.SideNavItem1.Checked = True
-                                                              limits.seriesstopcheck.Value = True
-                                                              limits.seriesstopfixedcheck.Checked = True
-                                                              limits.seriesfixedstopvalue.Value = 3
-                                                              limits.seriesstoplosscheckdo.Checked = False
-                                                              limits.ButtonX4.PerformClick()
-                                                          End Sub)
-                                 ClickItem(series.ButtonItem2)
-                                 series.Close()
-                             End Sub)
+        Answer(Of universal)(
+            Sub(series)
+                Answer(Of sessionstats2)(
+                    Sub(limits)
+                        limits.SideNavItem1.Checked = True
+                        limits.seriesstopcheck.Value = True
+                        limits.seriesstopfixedcheck.Checked = True
+                        limits.seriesfixedstopvalue.Value = 3
+                        limits.seriesstoplosscheckdo.Checked = False
+                        limits.ButtonX4.PerformClick()
+                    End Sub)
+                ClickItem(series.ButtonItem2)
+                series.Close()
+            End Sub)
         screen.ButtonX13.PerformClick()
         Dim saved As stakingvar = getsettings("Default", "System2")
         Assert.Equal({True, True, False}, {saved.seriesstop, saved.seriesstopfixed, saved.seriesstopdo})

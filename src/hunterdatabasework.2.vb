@@ -79,28 +79,12 @@ Partial Module hunterdatabasework
     `ss5` TEXT DEFAULT 'None'
    );"
 
-    Public createhunterscheduledogs As String = "CREATE TABLE IF NOT EXISTS `scheduledogs` (
-    `ID` INTEGER PRIMARY KEY AUTOINCREMENT,
-    `Active` VARCHAR DEFAULT FALSE,
-    `Profile` VARCHAR DEFAULT 'Default',
-    `_Group`	VARCHAR DEFAULT 'Default',
-    `Hours` INTEGER DEFAULT 0,
-    `Minutes` INTEGER DEFAULT 0,
-    `System1` TEXT DEFAULT FALSE,
-    `System2` TEXT DEFAULT FALSE,
-    `System3` TEXT DEFAULT FALSE,
-    `System4` TEXT DEFAULT FALSE,
-    `System5` TEXT DEFAULT FALSE,
-    `System6` TEXT DEFAULT FALSE,
-    `System7` TEXT DEFAULT FALSE,
-    `System8` TEXT DEFAULT FALSE
-     );"
-
     Public Sub createhuntertableifnotexistdogs()
         createhuntertableifnotexist(createhuntertabledogs)
     End Sub
     Public Sub createhunterscheduletableifnotexistdogs()
-        createhuntertableifnotexist(createhunterscheduledogs)
+        ' The greyhound schedule table is the horse one under its own name.
+        createhuntertableifnotexist(createhunterschedule.Replace("`schedule`", "`scheduledogs`"))
     End Sub
     Public Sub addhunterdefaultrowstartdogs(ByVal uniquename As String, ByVal name As String, ByVal subname As String)
         addhunterdefaultrowstart(uniquename, name, subname, "hunterdogs")

@@ -42,7 +42,7 @@ Public Class FastResultsTests
             Using client As New WebClient
                 client.UploadString("https://www.fastresults.example/push/AddResult", runner & ",2")
             End Using
-            Assert.True(PumpUntil(Function() ResultOf("FR-1" & runner) <> "Awaits", 30), "the result did not arrive")
+            Assert.True(PumpUntil(Function() If(FastResultsVariables.latestupdate, "").Contains(runner), 30), "the result did not arrive")
             Assert.Equal({"Assume Lost", "Assume Won", "Assume Won", "Awaits"},
                          {ResultOf("FR-1" & runner), ResultOf("FR-2" & runner), ResultOf("FR-3" & runner), ResultOf("FR-4" & runner)})
             Dim shown As DataRow = FastResultsVariables.fastresultstable.Rows(FastResultsVariables.fastresultstable.Rows.Count - 1)

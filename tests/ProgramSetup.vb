@@ -6,6 +6,12 @@ Imports System.Data.SQLite
 Imports Newtonsoft.Json.Linq
 
 Friend Module ProgramSetup
+    ' Under Mono a new control replaces the test runner's synchronization context with the Windows
+    ' Forms one, which nothing pumps once the test returns: the runner's own awaits would then hang.
+    Sub New()
+        WindowsFormsSynchronizationContext.AutoInstall = False
+    End Sub
+
     Private ReadOnly started As New Lazy(Of Boolean)(AddressOf StartServices)
 
     ''' <summary>The data folder the stand-ins serve to these tests.</summary>

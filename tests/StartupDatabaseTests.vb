@@ -5,6 +5,11 @@ Imports System.Data.SQLite
 
 Public Class StartupDatabaseTests
 
+    Shared Sub New()
+        ' The runner keeps its own synchronization context (see ProgramSetup).
+        WindowsFormsSynchronizationContext.AutoInstall = False
+    End Sub
+
     Private Shared Function Tables(file As String) As List(Of String)
         Dim names As New List(Of String)
         Using conn As New SQLiteConnection("Data Source=" & file & ";Version=3;")

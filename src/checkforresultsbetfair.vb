@@ -17,7 +17,8 @@ Module checkforresultsbetfair
                 ' setoriginal is called only around getBet. The Finally block calls setdefault
                 ' again if getBet throws.
                 setoriginal()
-                Dim testdetail As BettingAssistantCom.Application.BetDetail = ba.getBet(p(0), 1)
+                ' Late bound, so the Betdaq host's BetDetail is read the same way (getresultsbetdaq).
+                Dim testdetail As Object = ba.getBet(p(0), 1)
                 setdefault()
                 If testdetail.profitAndLoss <> 0 Then
                     all(a) = all(a).ToString & "," & testdetail.profitAndLoss & "," & testdetail.avgPrice & "," & testdetail.matchedSize & "," & testdetail.betType & "," & testdetail.betStatus

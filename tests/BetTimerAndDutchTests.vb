@@ -6,12 +6,14 @@ Imports System.Reflection
 
 Public Class BetTimerAndDutchTests
 
-    Private ReadOnly screen As mainscreen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
+    Private ReadOnly screen As mainscreen
     Private ReadOnly datafile As String
     Private ReadOnly data As XDocument
 
     Public Sub New()
         FreshProgramFolder()
+        ' Made after ProgramSetup has kept the runner's synchronization context.
+        screen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
         screen.Show()
         changeprof("Default")
         ' A data file for the host: one Ascot race off in two minutes, its WIN and PLACE markets.

@@ -4,10 +4,12 @@ Imports System.Reflection
 
 Public Class PresetsAndTemplatesTests
 
-    Private ReadOnly screen As mainscreen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
+    Private ReadOnly screen As mainscreen
 
     Public Sub New()
         StartStandIns()
+        ' Made after ProgramSetup has kept the runner's synchronization context.
+        screen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
         FreshProgramFolder()
         screen.Show()
         changeprof("Default")

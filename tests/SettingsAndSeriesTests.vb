@@ -6,10 +6,12 @@ Imports System.Reflection
 
 Public Class SettingsAndSeriesTests
 
-    Private ReadOnly screen As mainscreen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
+    Private ReadOnly screen As mainscreen
 
     Public Sub New()
         FreshProgramFolder()
+        ' Made after ProgramSetup has kept the runner's synchronization context.
+        screen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
         screen.Show()
         changeprof("Default")
     End Sub

@@ -49,7 +49,7 @@ Partial Public Class appsettings
 
     End Sub
 
-    Private Sub SideNavItem10_Click(sender As Object, e As EventArgs)
+    Private Sub SideNavItem10_Click(sender As Object, e As EventArgs) Handles SideNavItem10.Click
 
     End Sub
 

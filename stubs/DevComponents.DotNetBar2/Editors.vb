@@ -155,6 +155,8 @@ Namespace DevComponents.Editors.DateTimeAdv
 
         Public Sub New()
             Format = DateTimePickerFormat.Short
+            ' Mono's picker takes the mouse itself and raises no Click, which the forms handle.
+            SetStyle(ControlStyles.StandardClick, True)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

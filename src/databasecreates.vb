@@ -21,6 +21,14 @@ Module databasecreates
     Public system8variables As New stakingvar
 
     ''' <summary>
+    ''' The settings of System n, 1 to 8; Nothing for any other n.
+    ''' </summary>
+    Public Function systemvariables(n As Integer) As stakingvar
+        If n < 1 Or n > 8 Then Return Nothing
+        Return {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}(n - 1)
+    End Function
+
+    ''' <summary>
     ''' The bet log of history\data.db3, and the same table in history\dataarchive.db3. Rows are
     ''' found by BetRef. Date is text 'yyyy-MM-dd HH:mm:ss', compared as text. Odds and Stake are
     ''' REAL so that comparisons with quoted numbers are numeric.

@@ -7,7 +7,7 @@ Partial Public Class editstaking
     ''' </summary>
     Private Sub editstaking_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If selectedsystemview < 1 Or selectedsystemview > 8 Then Exit Sub
-        Dim settings As stakingvar = {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}(selectedsystemview - 1)
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
         displaysettings(settings)
         listplans.SelectedItem = settings.selectedplan
     End Sub

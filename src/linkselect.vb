@@ -9,20 +9,16 @@ Public Class linkselect
     Private Sub linkselect_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         systemlist.Items.Clear()
         For n As Integer = 1 To 8
-            If n <> selectedsystemview AndAlso systemsettings(n).mastersystem = "System" & n Then systemlist.Items.Add("System" & n)
+            If n <> selectedsystemview AndAlso systemvariables(n).mastersystem = "System" & n Then systemlist.Items.Add("System" & n)
         Next
         Me.Text = "Link System " & selectedsystemview & " To"
     End Sub
-
-    Private Function systemsettings(n As Integer) As stakingvar
-        Return {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}(n - 1)
-    End Function
 
     Private Sub choose(sender As Object, e As EventArgs) Handles okbutton.Click, systemlist.DoubleClick
         If systemlist.SelectedItem Is Nothing Or selectedsystemview < 1 Or selectedsystemview > 8 Then Exit Sub
         Dim master As String = systemlist.SelectedItem.ToString
         If savelinked("System" & selectedsystemview, master) Then
-            systemsettings(selectedsystemview).mastersystem = master
+            systemvariables(selectedsystemview).mastersystem = master
             Me.Tag = 1
         End If
         Me.Close()

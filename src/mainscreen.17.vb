@@ -29,12 +29,12 @@ Partial Public Class mainscreen
     ''' ("None" or empty) keeps its name, System 1 to System 8.
     ''' </summary>
     Public Sub updatealiasnames()
-        Dim settings() As stakingvar = {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}
         Dim names() As DevComponents.DotNetBar.LabelX = {system1l, system2l, system3l, system4l, system5l, system6l, system7l, system8l}
         Dim linkednames() As DevComponents.DotNetBar.LabelX = {system1lm, system2lm, system3lm, system4lm, system5lm, system6lm, system7lm, system8lm}
         For i As Integer = 0 To 7
             Dim name As String = "System " & (i + 1)
-            If settings(i).systemalias <> "" And settings(i).systemalias <> "None" Then name = settings(i).systemalias
+            Dim systemalias As String = systemvariables(i + 1).systemalias
+            If systemalias <> "" And systemalias <> "None" Then name = systemalias
             names(i).Text = name
             linkednames(i).Text = name
         Next
@@ -319,11 +319,10 @@ Partial Public Class mainscreen
     ''' The orange dot on each switched-on system that is running on its test stake.
     ''' </summary>
     Public Sub updatetestmodedot()
-        Dim settings() As stakingvar = {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}
         Dim running() As Boolean = {system1, system2, system3, system4, system5, system6, system7, system8}
         Dim names() As DevComponents.DotNetBar.LabelX = {system1l, system2l, system3l, system4l, system5l, system6l, system7l, system8l}
         For i As Integer = 0 To 7
-            If running(i) And settings(i).useteststake Then
+            If running(i) And systemvariables(i + 1).useteststake Then
                 names(i).BackgroundStyle.BackgroundImage = My.Resources.orange14
                 names(i).BackgroundStyle.BackgroundImagePosition = CType(3, DevComponents.DotNetBar.eStyleBackgroundImage)
             Else

@@ -55,8 +55,6 @@ Partial Public Class mainscreen
         If FastResultsVariables.fastresultsdictionary.ContainsKey(selection.ToUpper) Then Exit Sub
         FastResultsVariables.fastresultsdictionary.Add(selection.ToUpper, position)
 
-        Dim names() As String = {system1n, system2n, system3n, system4n, system5n, system6n, system7n, system8n}
-        Dim systems() As stakingvar = {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}
         Dim outstanding As New ArrayList
         outstanding = getoutstandingfastresults(outstanding)
         Dim settled As Integer = 0
@@ -64,8 +62,7 @@ Partial Public Class mainscreen
             ' Selection, Type, Betref, System, Unix, Mastersystem, BetType, Winners
             Dim bet() As String = entry.Split(",")
             If bet(0).ToUpper <> selection.ToUpper Then Continue For
-            Dim s As Integer = Array.IndexOf(names, bet(5))
-            If s = -1 OrElse systems(s).systemfastresults = False Then Continue For
+            If systemsettings(bet(5)).systemfastresults = False Then Continue For
             Dim winners As Integer = Math.Max(1, CInt(Val(bet(7))))
             Dim runnerwon As Boolean = position >= 1 And position <= winners
             Dim betwon As Boolean = If(bet(1) = "LAY", Not runnerwon, runnerwon)

@@ -144,7 +144,7 @@ Partial Public Class mainscreen
         linkselect.ShowDialog()
         If linkselect.Tag = 1 Then
             setupinitiallinkdisplay()
-            Dim master As Integer = CInt(systemsettings("System" & selectedsystemview).mastersystem.Substring(6))
+            Dim master As Integer = CInt(systemvariables(selectedsystemview).mastersystem.Substring(6))
             masterstatusupdates.checkmasterstatus({system1, system2, system3, system4, system5, system6, system7, system8}(master - 1), "System" & master)
         End If
     End Sub
@@ -157,7 +157,7 @@ Partial Public Class mainscreen
     ''' </summary>
     Private Sub marketplacement_Click(sender As Object, e As EventArgs) Handles mp1.Click, mp2.Click, mp3.Click, mp4.Click, mp5.Click, mp6.Click, mp7.Click, mp8.Click
         Dim n As Integer = Array.IndexOf(New Object() {mp1, mp2, mp3, mp4, mp5, mp6, mp7, mp8}, sender) + 1
-        Dim settings As stakingvar = systemsettings("System" & n)
+        Dim settings As stakingvar = systemvariables(n)
         Dim suitable As ArrayList = {suitable1, suitable2, suitable3, suitable4, suitable5, suitable6, suitable7, suitable8}(n - 1)
         Dim names As New List(Of String)
         Dim winodds As New ArrayList

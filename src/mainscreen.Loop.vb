@@ -176,9 +176,8 @@ Partial Public Class mainscreen
     ''' </summary>
     Private Function systemsettings(name As String) As stakingvar
         Dim names() As String = {system1n, system2n, system3n, system4n, system5n, system6n, system7n, system8n}
-        Dim settings() As stakingvar = {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}
         Dim i As Integer = Array.IndexOf(names, name)
-        Return If(i < 0, New stakingvar, settings(i))
+        Return If(i < 0, New stakingvar, systemvariables(i + 1))
     End Function
 
     ''' <summary>

@@ -11,15 +11,6 @@ Partial Public Class masterselections
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The settings of the system in view, and its section name; Nothing outside 1 to 8.
-    ''' </summary>
-    Function viewedsettings() As stakingvar
-        If selectedsystemview < 1 Or selectedsystemview > 8 Then Return Nothing
-        Return {system1variables, system2variables, system3variables, system4variables,
-                system5variables, system6variables, system7variables, system8variables}(selectedsystemview - 1)
-    End Function
-
-    ''' <summary>
     ''' The automated, Excel and feed lists are replaced (not changed in place) by the main loop,
     ''' so every tick takes the system's current lists again and redraws them with the live grid.
     ''' Nothing is redrawn while the form is closed (hidden).
@@ -94,7 +85,7 @@ Partial Public Class masterselections
     ''' saveback2).
     ''' </summary>
     Private Sub ButtonX9_Click(sender As Object, e As EventArgs) Handles ButtonX9.Click
-        Dim settings As stakingvar = viewedsettings()
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
         If settings Is Nothing Then Exit Sub
         settings.ufavop = userfavop.SelectedIndex
         settings.ufavrank = userfavrank.Value
@@ -128,7 +119,7 @@ Partial Public Class masterselections
     ''' drift/steam settings (saveautoinput and saveback2).
     ''' </summary>
     Private Sub ButtonX10_Click(sender As Object, e As EventArgs) Handles ButtonX10.Click
-        Dim settings As stakingvar = viewedsettings()
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
         If settings Is Nothing Then Exit Sub
         settings.autominwin = autominwin.Value
         settings.automaxwin = automaxwin.Value
@@ -218,7 +209,7 @@ Partial Public Class masterselections
 
     Private Sub autodyn1_CheckedChanged(sender As Object, e As EventArgs) Handles autodyn1.CheckedChanged
         If firstload = True Then Exit Sub
-        Dim settings As stakingvar = viewedsettings()
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
         If settings Is Nothing Then Exit Sub
         settings.autodynamic = autodyn1.Checked
         saveautoinput("System" & selectedsystemview, settings, profile)

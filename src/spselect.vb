@@ -10,25 +10,11 @@ Public Class spselect
         For Each plan As Object In editstaking.listplans.Items
             planlist.Items.Add(plan)
         Next
-        planlist.SelectedItem = currentsettings()?.selectedplan
+        planlist.SelectedItem = systemvariables(selectedsystemview)?.selectedplan
     End Sub
 
-    Private Function currentsettings() As stakingvar
-        Select Case selectedsystemview
-            Case 1 : Return system1variables
-            Case 2 : Return system2variables
-            Case 3 : Return system3variables
-            Case 4 : Return system4variables
-            Case 5 : Return system5variables
-            Case 6 : Return system6variables
-            Case 7 : Return system7variables
-            Case 8 : Return system8variables
-        End Select
-        Return Nothing
-    End Function
-
     Private Sub choose(sender As Object, e As EventArgs) Handles okbutton.Click, planlist.DoubleClick
-        Dim settings As stakingvar = currentsettings()
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
         If planlist.SelectedItem Is Nothing Or settings Is Nothing Then Exit Sub
         settings.selectedplan = planlist.SelectedItem.ToString
         saveback("System" & selectedsystemview, settings, profile)

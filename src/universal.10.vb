@@ -10,14 +10,6 @@ Imports System.Data.SQLite
 Partial Public Class universal
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' The settings of the system in view (selectedsystemview 1 to 8), else Nothing.
-    ''' </summary>
-    Private Function viewedsettings() As stakingvar
-        If selectedsystemview < 1 Or selectedsystemview > 8 Then Return Nothing
-        Return {system1variables, system2variables, system3variables, system4variables, system5variables, system6variables, system7variables, system8variables}(selectedsystemview - 1)
-    End Function
-
     Private Sub ButtonItem1_Click(sender As Object, e As EventArgs) Handles ButtonItem1.Click
         masterselections.ShowDialog()
         loadup()
@@ -43,7 +35,7 @@ Partial Public Class universal
     ''' (savegeneral).
     ''' </summary>
     Private Sub ButtonX8_Click(sender As Object, e As EventArgs) Handles ButtonX8.Click
-        Dim settings As stakingvar = viewedsettings()
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
         If settings Is Nothing Then Exit Sub
         settings.bsp = bspcheck.Checked
         settings.useteststake = test.Checked
@@ -63,7 +55,7 @@ Partial Public Class universal
     ''' (savegeneral, savedaysrefresh).
     ''' </summary>
     Private Sub ButtonX20_Click(sender As Object, e As EventArgs) Handles ButtonX20.Click
-        Dim settings As stakingvar = viewedsettings()
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
         If settings Is Nothing Then Exit Sub
         settings.resumerefresh = resumecheck.Value
         settings.resumearchive = resumearchive.Checked
@@ -88,7 +80,7 @@ Partial Public Class universal
     ''' empty for none).
     ''' </summary>
     Private Sub ButtonX11_Click(sender As Object, e As EventArgs) Handles ButtonX11.Click
-        Dim settings As stakingvar = viewedsettings()
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
         If settings Is Nothing Then Exit Sub
         Dim name As String = aliasbox.Text.Trim
         If name.Length > 12 Then

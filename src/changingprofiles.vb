@@ -29,14 +29,7 @@ Module changingprofiles
 
         ' Each stake update reads the selected plan from the system variables, so these calls must
         ' come after the getsettings loads above.
-        updatenextstakes("System1", system1variables, system1variables.selectedplan, system1flag, 0)
-        updatenextstakes("System2", system2variables, system2variables.selectedplan, system2flag, 0)
-        updatenextstakes("System3", system3variables, system3variables.selectedplan, system3flag, 0)
-        updatenextstakes("System4", system4variables, system4variables.selectedplan, system4flag, 0)
-        updatenextstakes("System5", system5variables, system5variables.selectedplan, system5flag, 0)
-        updatenextstakes("System6", system6variables, system6variables.selectedplan, system6flag, 0)
-        updatenextstakes("System7", system7variables, system7variables.selectedplan, system7flag, 0)
-        updatenextstakes("System8", system8variables, system8variables.selectedplan, system8flag, 0)
+        mainscreen.updateallstakes()
 
         prepareraces()
         ' Any exception while loading live data falls back to the plain race display.

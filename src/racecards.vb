@@ -14,7 +14,7 @@ Public Class racecards
     ''' Today's records (UK date) of the race-card API table at url, asked with the hunter's
     ''' headers (TYPE 0, cards). A failure is logged and gives an empty table.
     ''' </summary>
-    Public Shared Function todayscards(url As String) As DataTable
+    Private Shared Function todayscards(url As String) As DataTable
         Dim todaysdate As Date = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(DateTime.UtcNow, "GMT Standard Time")
         Try
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
@@ -38,11 +38,20 @@ Public Class racecards
     ''' for registered users only, and shows the first.
     ''' </summary>
     Private Sub racecards_Load(sender As Object, e As EventArgs) Handles Me.Load
+        listtodaysraces(Me, racelist, races, "https://www.racecards.example/RaceCards/api.php/records/daily")
+    End Sub
+
+    ''' <summary>
+    ''' The race-card windows' start: for registered users only, today's cards at url grouped into
+    ''' races by "HH:mm Meeting" in time order, listed in racelist with the first picked; else a
+    ''' notice that there are none.
+    ''' </summary>
+    Shared Sub listtodaysraces(owner As Form, racelist As ComboBox, races As Dictionary(Of String, List(Of DataRow)), url As String)
         If appvariables.isregistered = False Then
             MessageBox.Show("This feature is only available to active LANTAVAN subscribers.")
             Exit Sub
         End If
-        Dim cards As DataTable = todayscards("https://www.racecards.example/RaceCards/api.php/records/daily")
+        Dim cards As DataTable = todayscards(url)
         If cards.Columns.Contains("DateTime") Then
             For Each row As DataRow In cards.Select("", "DateTime ASC")
                 Dim race As String = Format(CDate(row("DateTime")), "HH:mm") & " " & row("RaceMeet").ToString
@@ -56,7 +65,7 @@ Public Class racecards
         If racelist.Items.Count > 0 Then
             racelist.SelectedIndex = 0
         Else
-            DevComponents.DotNetBar.ToastNotification.Show(Me, "No Race Cards found. Try again later.", Nothing, 3000, DevComponents.DotNetBar.eToastGlowColor.Red, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
+            DevComponents.DotNetBar.ToastNotification.Show(owner, "No Race Cards found. Try again later.", Nothing, 3000, DevComponents.DotNetBar.eToastGlowColor.Red, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
         End If
     End Sub
 

@@ -14,26 +14,7 @@ Public Class racecardsdog
     ''' as the hunter's query is, and shows the first.
     ''' </summary>
     Private Sub racecardsdog_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If appvariables.isregistered = False Then
-            MessageBox.Show("This feature is only available to active LANTAVAN subscribers.")
-            Exit Sub
-        End If
-        Dim cards As DataTable = racecards.todayscards(greyhoundhunter.dogcardsurl)
-        If cards.Columns.Contains("DateTime") Then
-            For Each row As DataRow In cards.Select("", "DateTime ASC")
-                Dim race As String = Format(CDate(row("DateTime")), "HH:mm") & " " & row("RaceMeet").ToString
-                If races.ContainsKey(race) = False Then
-                    races.Add(race, New List(Of DataRow))
-                    racelist.Items.Add(race)
-                End If
-                races(race).Add(row)
-            Next
-        End If
-        If racelist.Items.Count > 0 Then
-            racelist.SelectedIndex = 0
-        Else
-            DevComponents.DotNetBar.ToastNotification.Show(Me, "No Race Cards found. Try again later.", Nothing, 3000, DevComponents.DotNetBar.eToastGlowColor.Red, DevComponents.DotNetBar.eToastPosition.MiddleCenter)
-        End If
+        racecards.listtodaysraces(Me, racelist, races, greyhoundhunter.dogcardsurl)
     End Sub
 
     ''' <summary>

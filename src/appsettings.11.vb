@@ -255,6 +255,9 @@ Partial Public Class appsettings
             For Each row As DataRow In ds.Tables("Usettings").Rows
                 writeprofilerow(conn, "Usettings", row, "profile = @profile", name)
             Next
+            For Each row As DataRow In ds.Tables("Ustaking2").Rows
+                writeprofilerow(conn, "Ustaking2", row, "profile2 = @profile AND system2 = @system", name)
+            Next
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -266,7 +269,8 @@ Partial Public Class appsettings
     End Sub
 
     ''' <summary>
-    ''' The file importprofiledata reads: the profile's Ustaking rows and its Usettings row.
+    ''' The file importprofiledata reads: the profile's Ustaking rows, its Usettings row and its
+    ''' Ustaking2 rows.
     ''' </summary>
     Private Sub ButtonX25_Click(sender As Object, e As EventArgs) Handles ButtonX25.Click
         Dim dialog As New SaveFileDialog
@@ -283,8 +287,8 @@ Partial Public Class appsettings
         Dim ds As New DataSet
         Dim conn As New SQLiteConnection("Data Source=" & dblink & "\settings\ustaking.db3;Version=3;")
         Try
-            For Each table As String In {"Ustaking", "Usettings"}
-                Dim command As New SQLiteCommand("SELECT * FROM " & table & " WHERE profile = @profile", conn)
+            For Each table As String In {"Ustaking", "Usettings", "Ustaking2"}
+                Dim command As New SQLiteCommand("SELECT * FROM " & table & " WHERE " & If(table = "Ustaking2", "profile2", "profile") & " = @profile", conn)
                 command.Parameters.AddWithValue("@profile", name)
                 Dim da As New SQLiteDataAdapter(command)
                 da.Fill(ds, table)

@@ -5,7 +5,7 @@ Partial Public Class appsettings
 
     ''' <summary>
     ''' Imports an exported profile file: a DataSet XML holding the profile's eight system rows as
-    ''' table "Ustaking" and its global settings row as table "Usettings" (the rows of those tables
+    ''' tables "Ustaking" and "Ustaking2" and its global settings row as table "Usettings" (their rows
     ''' in settings\ustaking.db3, as the profile export writes them). With newprofile True the rows go
     ''' to a new profile named in TextBox3, created first with the default rows; otherwise they
     ''' overwrite the profile highlighted in ListBox1. Only the file's columns that the tables have
@@ -56,6 +56,11 @@ Partial Public Class appsettings
             If ds.Tables("Usettings").Rows.Count > 0 Then
                 writeprofilerow(conn, "Usettings", ds.Tables("Usettings").Rows(0), "profile = @profile", target)
             End If
+            If ds.Tables("Ustaking2") IsNot Nothing Then
+                For Each row As DataRow In ds.Tables("Ustaking2").Rows
+                    writeprofilerow(conn, "Ustaking2", row, "profile2 = @profile AND system2 = @system", target)
+                Next
+            End If
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -78,7 +83,7 @@ Partial Public Class appsettings
             Using reader As SQLiteDataReader = pragma.ExecuteReader()
                 While reader.Read()
                     Dim name As String = reader.GetString(0)
-                    If row.Table.Columns.Contains(name) And name <> "profile" And name <> "system" And name <> "uniquev" Then columns.Add(name)
+                    If row.Table.Columns.Contains(name) And Not {"profile", "system", "profile2", "system2", "uniquev"}.Contains(name) Then columns.Add(name)
                 End While
             End Using
         End Using
@@ -92,6 +97,7 @@ Partial Public Class appsettings
             Next
             command.Parameters.AddWithValue("@profile", target)
             If row.Table.Columns.Contains("system") Then command.Parameters.AddWithValue("@system", row("system").ToString)
+            If row.Table.Columns.Contains("system2") Then command.Parameters.AddWithValue("@system", row("system2").ToString)
             command.CommandText = "UPDATE " & table & " SET " & String.Join(", ", sets) & " WHERE " & where
             command.ExecuteNonQuery()
         End Using

@@ -143,9 +143,8 @@ Partial Public Class mainscreen
     ''' Reloads today's bets of this profile (from the start of the betting day) into the record,
     ''' works out each bet's profit with the day commission, the day's totals (daysprofit, and
     ''' daysprofitminusawaits, which also takes off what the bets still awaiting a result can lose),
-    ''' each system's running total for the day (system1cumtotal to system8cumtotal) and the per-system
-    ''' summary in record2. The record, the number of bets, strike rate and profit/loss show the system
-    ''' chosen in ComboBoxEx1.
+    ''' each system's running total for the day and the per-system summary in record2. The record,
+    ''' the number of bets, strike rate and profit/loss show the system chosen in ComboBoxEx1.
     ''' </summary>
     Public Sub updaterec()
         Dim dat As New DataTable
@@ -218,14 +217,6 @@ Partial Public Class mainscreen
 
         daysprofit = total
         daysprofitminusawaits = Math.Round(total - awaiting, 2)
-        system1cumtotal = cum(0)
-        system2cumtotal = cum(1)
-        system3cumtotal = cum(2)
-        system4cumtotal = cum(3)
-        system5cumtotal = cum(4)
-        system6cumtotal = cum(5)
-        system7cumtotal = cum(6)
-        system8cumtotal = cum(7)
         daysprofittext.Text = total.ToString("0.00")
         daysprofittext.ForeColor = If(total < 0, Color.Maroon, Color.Navy)
 

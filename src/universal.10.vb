@@ -4,8 +4,8 @@ Imports System.Data.SQLite
 ''' <summary>
 ''' The series and settings window's buttons: the tab strip's Selections, Market Placement,
 ''' Targets &amp; Stop Loss and Bet Result/Timer open those windows for the system in view; the Bet
-''' Placement and Daily Refresh settings, the alias, the system's import, export and reset, and the
-''' series grid's scroll, CSV and colours.
+''' Placement and Daily Refresh settings, the alias, the system's import, export and reset, the
+''' series archive, and the series grid's scroll, CSV and colours.
 ''' </summary>
 Partial Public Class universal
     Inherits System.Windows.Forms.Form
@@ -181,6 +181,38 @@ Partial Public Class universal
         Using New Centered_MessageBox(Me)
             MessageBox.Show("Series Saved Succesfully !")
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Archive Series: the system in view moves on to a new series as its daily refresh archives it
+    ''' (mainscreen.checkfordailyresume); the old series' bets stay in the ledger. ButtonX17 first
+    ''' makes the old series' cumulative total the plan's start bank (updatestartbankrefresh).
+    ''' </summary>
+    Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click, ButtonX17.Click
+        Dim settings As stakingvar = systemvariables(selectedsystemview)
+        If settings Is Nothing Then Exit Sub
+        Dim system As String = "System" & selectedsystemview
+        systembets = updatenextstakes(system, settings, settings.selectedplan, getflag(system), 0)
+        If systembets.Rows.Count = 0 Then Exit Sub
+        If sender Is ButtonX17 Then
+            Dim startbank As Double = Math.Round(CDbl(systembets.Rows(systembets.Rows.Count - 1).Item("C.Profit")), 2)
+            If startbank < 10 Then
+                savelog("Start Bank cannot be Less Than or Equal to 10. The Start Bank will not be updated")
+            Else
+                mainscreen.updatestartbankrefresh(settings.selectedplan, selectedsystemview, startbank, 0)
+                savelog("Update Start Bank Refresh - Previous Cumulative Total = " & startbank)
+                saveback(system, settings, profile)
+            End If
+        End If
+        Dim flag As Integer = getflag(system) + 1
+        If incrementflag(system, flag) Then
+            getflags(profile)
+            savelog("System " & selectedsystemview & " Series increased from " & flag - 1 & " to " & flag)
+        Else
+            savelog("Error updating System " & selectedsystemview & " Series Number from " & flag - 1 & " to " & flag)
+        End If
+        loadup()
+        ToastNotification.Show(Me, "Series Archived.", Nothing, 3000, eToastGlowColor.Green, eToastPosition.TopCenter)
     End Sub
 
     Private Sub topscroll_Click(sender As Object, e As EventArgs) Handles topscroll.Click

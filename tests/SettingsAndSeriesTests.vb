@@ -47,6 +47,18 @@ Public Class SettingsAndSeriesTests
         Return Sub(f) f.DialogResult = DialogResult.Yes
     End Function
 
+    ''' <summary>
+    ''' Answers a file dialog (Mono's own form) as a user would: the file name, then Save or Open.
+    ''' </summary>
+    Private Shared Function ChooseFile(file As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim dialog As Object = f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+                   Dim part As Func(Of String, Object) = Function(name) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog)
+                   DirectCast(part("fileNameComboBox"), ComboBox).Text = file
+                   DirectCast(part("openSaveButton"), Button).PerformClick()
+               End Sub
+    End Function
+
     Private Shared Function Stored(sql As String) As Object
         Using conn As New SQLiteConnection("Data Source=" & dblink & "\settings\ustaking.db3;Version=3;")
             conn.Open()
@@ -176,6 +188,39 @@ Public Class SettingsAndSeriesTests
     End Sub
 
     <Fact>
+    Public Sub ProfileCopiesKeepTheSystemsDailyRefreshDays()
+        ' System 2 of Default restarts on weekdays only (Series & Settings ▸ Daily Refresh).
+        selectedsystemview = 2
+        Using series As New universal
+            series.Show()
+            series.SuperTabControl1.SelectedTab = series.SuperTabItem4
+            series.day1c.Checked = False
+            series.day7c.Checked = False
+            series.ButtonX20.PerformClick()
+        End Using
+        Dim file As String = Path.Combine(dblink, "Default.PROF")
+        Using form As New appsettings
+            form.Show()
+            form.SideNavItem3.Checked = True
+            form.ListBox1.SelectedItem = "Default"
+            form.ButtonX18.PerformClick()
+            form.duplicatename.Text = "Copy"
+            form.ButtonX16.PerformClick()
+            ' Exported, then imported as a new profile.
+            form.ListBox1.SelectedItem = "Default"
+            form.ButtonX21.PerformClick()
+            Answer(ChooseFile(file), CloseIt)
+            form.ButtonX25.PerformClick()
+            form.ButtonX22.PerformClick()
+            form.TextBox3.Text = "Imported"
+            Answer(ChooseFile(file), CloseIt)
+            form.ButtonX28.PerformClick()
+            Assert.Equal({"Copy", "Default", "Imported"}, form.ListBox1.Items.Cast(Of String).ToArray())
+        End Using
+        Assert.Equal("Copy False|True|False, Imported False|True|False", Stored("SELECT group_concat(profile2 || ' ' || day1 || '|' || day2 || '|' || day7, ', ') FROM Ustaking2 WHERE profile2 IN ('Copy', 'Imported') AND system2 = 'System2'"))
+    End Sub
+
+    <Fact>
     Public Sub SeriesWindowSavesTheSystemsSettingsAliasAndResetsThem()
         selectedsystemview = 2
         Using form As New universal
@@ -205,6 +250,36 @@ Public Class SettingsAndSeriesTests
             Assert.Equal("None", system2variables.systemalias)
             Assert.Equal(30, system2variables.betplacement)
             Assert.Equal("System 2", screen.system2l.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ArchiveButtonsStartANewSeriesForTheSystemInView()
+        selectedsystemview = 2
+        Using form As New universal
+            form.Show()
+            form.SuperTabControl1.SelectedTab = form.SuperTabItem2
+            ' A lost bet of 2 in each series of a Level/Perc. plan with a start bank of 100.
+            For Each archive As DevComponents.DotNetBar.ButtonX In {form.ButtonX4, form.ButtonX17}
+                Using bet As New manualbet
+                    bet.Show()
+                    bet.systembox.SelectedItem = "System2"
+                    bet.selectionbox.Text = "Quiet Storm"
+                    bet.oddsbox.Value = 4
+                    bet.stakebox.Value = 2
+                    bet.resultbox.SelectedItem = "Lost"
+                    bet.addbutton.PerformClick()
+                End Using
+                form.loadup()
+                Assert.Equal(1, DirectCast(form.systembetsgrid.DataSource, DataView).Count)
+                Dim series As Integer = system2flag
+                archive.PerformClick()
+                Assert.Equal(0, DirectCast(form.systembetsgrid.DataSource, DataView).Count)
+                Assert.Equal({series + 1, series + 1}, {system2flag, CInt(form.seriesnumbertext.Text)})
+                Assert.Contains("System 2 Series increased from " & series & " to " & (series + 1), File.ReadAllText(Path.Combine(dblink, "betlogs", DateTime.Now.ToString("yyyy-MM-dd") & ".txt")))
+                ' Only ButtonX17 makes the old series' cumulative total the start bank.
+                Assert.Equal(If(archive Is form.ButtonX17, 98.0, 100.0), getsettings("Default", "System2").percentagestart)
+            Next
         End Using
     End Sub
 

@@ -34,6 +34,29 @@ Public Class TargetsTests
     End Sub
 
     <Fact>
+    Public Sub GlobalTargetShowsEachSystemsCumulativeTotal()
+        ' After a start (the constructor's changeprof), System 2's Series & Settings shows its plan's
+        ' cumulative total; Global LANTAVAN ▸ Global Target/StopLoss shows the same for each system, all
+        ' on the default plan.
+        Dim shown As String = ""
+        Answer(Of universal)(
+            Sub(series)
+                shown = series.cumtext.Text
+                series.Close()
+            End Sub)
+        screen.ButtonX13.PerformClick()
+        Using form As New appsettings
+            form.Show()
+            form.SideNavItem2.Checked = True
+            Assert.Equal("100", shown)
+            Assert.Equal(Enumerable.Repeat(shown, 8), {form.tot1v, form.tot2v, form.tot3v, form.tot4v, form.tot5v, form.tot6v, form.tot7v, form.tot8v}.Select(Function(l) l.Text))
+            ' Eight systems of 100 at the default 1 percent.
+            form.ButtonX8.PerformClick()
+            Assert.Equal(8.0, form.daytargetvalue.Value)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SessionStopLossSwitchesTheSystemOff()
         appvariables.isregistered = True
         ' System 2's Series & Settings ▸ Targets & Stop Loss: a fixed stop loss of 3, not switched back

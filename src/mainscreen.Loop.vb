@@ -81,6 +81,7 @@ Partial Public Class mainscreen
                 End If
                 Dim runners As Boolean = selectarray IsNot Nothing AndAlso selectarray(0) IsNot Nothing
                 If runners Then
+                    statscollection.recordsteamers()
                     loopinstructions.updateselections()
                     checksuitable.updatesuitable()
                     placethebets.checkplacebets()

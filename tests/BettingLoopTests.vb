@@ -1,6 +1,7 @@
 ' The betting loop (mainscreen.Loop.vb) against the betting host stand-in: connecting loads the
 ' races from the data file, a switched-on system whose selection runs in the next race bets its
-' stake within its bet time, and the result written into the data file settles the bet.
+' stake within its bet time, and the result written into the data file settles the bet. A system of
+' the Steamers & Drifters automated type picks the runner whose recorded price drifts.
 Imports System.Data.SQLite
 
 Public Class BettingLoopTests
@@ -92,6 +93,42 @@ Public Class BettingLoopTests
             screen.switch1.Value = False
             screen.connection.Value = False
             screen.connection2.Value = False
+            Environment.SetEnvironmentVariable("BAHOST_DATA", Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SteamersAndDriftersTypePicksTheRunnerThatDrifted()
+        ' The race off in two minutes, inside the profile's recording window (300 seconds).
+        FreshProgramFolder()
+        Dim datafile As String = Path.Combine(dblink, "bahost.xml")
+        Dim data As New XDocument(<bahost><%= Race("betfair", "8000", {7, 1001, 1101, 1100001}, {"GB", "2m4f Hcap Chs", "To Be Placed"}, DateTime.Now.AddMinutes(2).ToString("yyyy-MM-ddTHH:mm:ss")) %></bahost>)
+        data.Save(datafile)
+        Environment.SetEnvironmentVariable("BAHOST_DATA", datafile)
+        Dim screen As mainscreen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
+        screen.Show()
+        profilesettings1 = getautosettings(profile)
+        ' System 1's automated type Steamers & Drifters: a WIN price 25% above the lowest recorded.
+        system1variables = getsettings(profile, "System1")
+        system1variables.autosystem3 = True
+        system1variables.autotypemaster = 5
+        system1variables.autodriftpercenton = True
+        system1variables.autodriftpercent = 25
+        userselections1.Clear()
+        ' The market grid, which the loop fills after recording, empty until this race's first tick.
+        screen.marketdatatable.Rows.Clear()
+        Try
+            screen.connection.Value = True
+            Assert.True(PumpUntil(Function() screen.marketdatatable.Rows.Count = 4, 10))
+            ' Copper Lantern drifts from 4.5 to 6 (over 4.5 / 100 * 125 = 5.625), the others stay.
+            Dim runner As XElement = data.Descendants("runner").First(Function(r) r.@name = "Copper Lantern")
+            runner.SetAttributeValue("back", 6)
+            runner.SetAttributeValue("lay", 6.2)
+            data.Save(datafile)
+            Assert.True(PumpUntil(Function() suitable1.Contains("Copper Lantern"), 10), "the drifter was not picked")
+            Assert.Equal({"Copper Lantern"}, suitable1.Cast(Of String).ToArray())
+        Finally
+            screen.connection.Value = False
             Environment.SetEnvironmentVariable("BAHOST_DATA", Nothing)
         End Try
     End Sub

@@ -22,14 +22,16 @@ Public Class highlow
     ''' current race, and each runner's lowest, highest and current WIN back price.
     ''' </summary>
     Public Sub showstats()
+        statsgrid.Rows.Clear()
         If con = False Or selectarray Is Nothing Then
             status.Text = "Status : Not Connected"
-        ElseIf secondstilloff > profilesettings1.autoearly Then
+            Exit Sub
+        End If
+        If secondstilloff > profilesettings1.autoearly Then
             status.Text = "Status : Waiting - " & secondstilloff & " seconds to the off"
         Else
             status.Text = "Status : Recording - " & racedets
         End If
-        statsgrid.Rows.Clear()
         For Each name As String In steamerarraylow.Keys
             Dim i As Integer = Array.FindIndex(selectarray, Function(s) s IsNot Nothing AndAlso s.ToUpper = name)
             statsgrid.Rows.Add(name, steamerarraylow(name), steamerarrayhigh(name), If(i < 0, CObj(""), backoddsarray(i)))

@@ -62,6 +62,7 @@ Public Class hunterschedule
 
     Private Sub save_Click(sender As Object, e As EventArgs) Handles save.Click
         grid.EndEdit()
+        BindingContext(schedule).EndCurrentEdit()
         ' Rows naming neither a group nor a query are left out.
         For Each row As DataRow In schedule.Select("ISNULL(_Group, '') = '' AND ISNULL(Profile, '') = ''")
             schedule.Rows.Remove(row)

@@ -140,8 +140,11 @@ Public Class SelectionsTests
     Public Sub ScheduleFormSavesTheRowsTheMainLoopRuns()
         Using form As New hunterschedule("schedule")
             form.Show()
-            Dim rows As DataTable = CType(form.grid.DataSource, DataTable)
-            rows.Rows.Add(True, "Tests", "Class 3 or less", 14, 30, False, True)
+            ' A row typed into the grid's new row and saved straight away.
+            form.grid.CurrentCell = form.grid.Rows(form.grid.NewRowIndex).Cells(0)
+            For Each typed In New Dictionary(Of String, Object) From {{"Active", True}, {"_Group", "Tests"}, {"Profile", "Class 3 or less"}, {"Hours", 14}, {"Minutes", 30}, {"System2", True}}
+                form.grid.CurrentRow.Cells(typed.Key).Value = typed.Value
+            Next
             form.save.PerformClick()
         End Using
         Dim row As DataRow = scheduletable.Rows.Cast(Of DataRow).Single()

@@ -207,6 +207,7 @@ Partial Public Class history
                 Using centeredmessagebox As New Centered_MessageBox(Me)
                     MessageBox.Show("Start date cannot be greater than end date. Please check your date range")
                 End Using
+                Exit Sub
             End If
 
             updaterec()

@@ -75,14 +75,6 @@ Public Class HistoryTests
             Dim fetch As Button = Find(Of Button)(form, "ButtonX1")
             Dim label = Function(name As String) Find(Of Control)(form, name).Text
 
-            ' A start date after the end date is pointed out, and that range holds no bets.
-            Find(Of DevComponents.Editors.DateTimeAdv.DateTimeInput)(form, "input1").Value = Date.Now.AddDays(1)
-            Dim titles As List(Of String) = Answer(CloseIt)
-            fetch.PerformClick()
-            Assert.Single(titles)
-            Assert.Empty(Column(form.record, "Selection"))
-            Assert.False(form.reportgo.Enabled)
-
             ' The last 30 days at 5% commission on each market's net profit: the archive bet first,
             ' then today's; the winner on market 1.1 pays 5% of 20 - 4.
             Find(Of ComboBox)(form, "ComboBoxEx1").SelectedIndex = 6
@@ -134,5 +126,21 @@ Public Class HistoryTests
             form.Close()
         End Using
         Assert.Equal(2.0, CDbl(Stored("\settings\ustaking.db3", "SELECT comlevelhistory FROM usettings WHERE profile = @p0", "Default")))
+    End Sub
+
+    <Fact>
+    Public Sub LedgerKeepsItsBetsWhenTheDateRangeIsReversed()
+        addrow(Date.Now.ToString("yyyy-MM-dd") & " 14:30:00", "System1", "14:30 Ascot", "1.1", "1", "H-1", "BACK", "Red Fox", 3, 10, "Won", "WIN", "", "", "", 0, 0, "System1", 1)
+        Using form As New history
+            form.Show()
+            Dim fetch As Button = Find(Of Button)(form, "ButtonX1")
+            fetch.PerformClick()
+            ' A start date after the end date is pointed out, and nothing is fetched.
+            Find(Of DevComponents.Editors.DateTimeAdv.DateTimeInput)(form, "input1").Value = Date.Now.AddDays(1)
+            Dim titles As List(Of String) = Answer(CloseIt)
+            fetch.PerformClick()
+            Assert.Single(titles)
+            Assert.Equal({"Red Fox"}, Column(form.record, "Selection"))
+        End Using
     End Sub
 End Class

@@ -20,8 +20,8 @@ Partial Class manualbet
         Me.systembox = New System.Windows.Forms.ComboBox()
         Me.racebox = New System.Windows.Forms.TextBox()
         Me.selectionbox = New System.Windows.Forms.TextBox()
-        Me.oddsbox = New System.Windows.Forms.NumericUpDown()
-        Me.stakebox = New System.Windows.Forms.NumericUpDown()
+        Me.oddsbox = New DevComponents.Editors.DoubleInput()
+        Me.stakebox = New DevComponents.Editors.DoubleInput()
         Me.typebox = New System.Windows.Forms.ComboBox()
         Me.marketbox = New System.Windows.Forms.ComboBox()
         Me.resultbox = New System.Windows.Forms.ComboBox()
@@ -53,6 +53,7 @@ Partial Class manualbet
         Me.oddsbox.Value = New Decimal(New Integer() {2, 0, 0, 0})
         Me.stakebox.DecimalPlaces = 2
         Me.stakebox.Maximum = New Decimal(New Integer() {100000, 0, 0, 0})
+        Me.stakebox.MinValue = 0.0R
         '
         'addbutton
         '
@@ -89,8 +90,8 @@ Partial Class manualbet
     Friend WithEvents systembox As System.Windows.Forms.ComboBox
     Friend WithEvents racebox As System.Windows.Forms.TextBox
     Friend WithEvents selectionbox As System.Windows.Forms.TextBox
-    Friend WithEvents oddsbox As System.Windows.Forms.NumericUpDown
-    Friend WithEvents stakebox As System.Windows.Forms.NumericUpDown
+    Friend WithEvents oddsbox As DevComponents.Editors.DoubleInput
+    Friend WithEvents stakebox As DevComponents.Editors.DoubleInput
     Friend WithEvents typebox As System.Windows.Forms.ComboBox
     Friend WithEvents marketbox As System.Windows.Forms.ComboBox
     Friend WithEvents resultbox As System.Windows.Forms.ComboBox

@@ -78,6 +78,14 @@ Namespace DevComponents.Editors
                 DecimalPlaces = Math.Max(2, places)
             End Set
         End Property
+
+        ' Mono's UpDownBase leaves ChangingText set when the text shown is already the value's (Windows
+        ' Forms clears it once the text is set), so the next edit typed in one keystroke was taken for
+        ' the box's own and Value kept the number before it.
+        Protected Overrides Sub UpdateEditText()
+            MyBase.UpdateEditText()
+            ChangingText = False
+        End Sub
     End Class
 
     ' A whole-number box on NumericUpDown.
@@ -128,6 +136,12 @@ Namespace DevComponents.Editors
                 MyBase.Increment = v
             End Set
         End Property
+
+        ' As DoubleInput's: under Mono a number typed in one keystroke reaches Value.
+        Protected Overrides Sub UpdateEditText()
+            MyBase.UpdateEditText()
+            ChangingText = False
+        End Sub
     End Class
 End Namespace
 

@@ -36,6 +36,10 @@ Partial Public Class mainscreen
                 sessionstarttime = "00:00:00"
                 connectiontext.BackColor = Color.Red
                 connectiontext.ForeColor = Color.Black
+                betlabel.Text = "Connection - OFF"
+                winlabel.Text = "Win Market - OFF"
+                placelabel.Text = "Place Market - OFF"
+                extraplacelabel.Text = "Extra Market - OFF"
                 savelog("LANTAVAN - Gruss Disconnected")
             End If
             Exit Sub

@@ -239,6 +239,7 @@ Partial Public Class masterselections
         hunter.ShowDialog()
 
         loadconditionsbox(userconditionsarray)
+        userconditionstotal.Text = userconditionsarray.Count
         refreshmasterselections()
 
     End Sub

@@ -82,7 +82,7 @@ Partial Class masterselections
         Me.TableLayoutPanel17.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 25.0!))
         Me.TableLayoutPanel17.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel17.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 1.0!))
-        Me.TableLayoutPanel17.Size = New System.Drawing.Size(291, 274)
+        Me.TableLayoutPanel17.Size = New System.Drawing.Size(291, 320)
         Me.TableLayoutPanel17.TabIndex = 514
         '
         'Panel12

@@ -120,6 +120,19 @@ Friend Module ProgramSetup
         End Using
     End Sub
 
+    ''' <summary>Adds a lost bet of 2 at the given odds through Help ▸ Add Manual Bet.</summary>
+    Public Sub AddLostBet(system As String, selection As String, odds As Double)
+        Using form As New manualbet
+            form.Show()
+            form.systembox.SelectedItem = system
+            form.selectionbox.Text = selection
+            form.oddsbox.Value = odds
+            form.stakebox.Value = 2
+            form.resultbox.SelectedItem = "Lost"
+            form.addbutton.PerformClick()
+        End Using
+    End Sub
+
     ''' <summary>Lets the form's queued events run until the condition holds or the time is up.</summary>
     Public Function PumpUntil(condition As Func(Of Boolean), seconds As Integer) As Boolean
         Dim until As DateTime = DateTime.Now.AddSeconds(seconds)

@@ -261,15 +261,7 @@ Public Class SettingsAndSeriesTests
             form.SuperTabControl1.SelectedTab = form.SuperTabItem2
             ' A lost bet of 2 in each series of a Level/Perc. plan with a start bank of 100.
             For Each archive As DevComponents.DotNetBar.ButtonX In {form.ButtonX4, form.ButtonX17}
-                Using bet As New manualbet
-                    bet.Show()
-                    bet.systembox.SelectedItem = "System2"
-                    bet.selectionbox.Text = "Quiet Storm"
-                    bet.oddsbox.Value = 4
-                    bet.stakebox.Value = 2
-                    bet.resultbox.SelectedItem = "Lost"
-                    bet.addbutton.PerformClick()
-                End Using
+                AddLostBet("System2", "Quiet Storm", 4)
                 form.loadup()
                 Assert.Equal(1, DirectCast(form.systembetsgrid.DataSource, DataView).Count)
                 Dim series As Integer = system2flag
@@ -316,15 +308,7 @@ Public Class SettingsAndSeriesTests
 
     <Fact>
     Public Sub ManualBetIsRecordedForItsSystem()
-        Using form As New manualbet
-            form.Show()
-            form.systembox.SelectedItem = "System5"
-            form.selectionbox.Text = "Quiet Storm"
-            form.oddsbox.Value = 4
-            form.stakebox.Value = 2
-            form.resultbox.SelectedItem = "Lost"
-            form.addbutton.PerformClick()
-        End Using
+        AddLostBet("System5", "Quiet Storm", 4)
         Using conn As New SQLiteConnection("Data Source=" & dblink & "\history\data.db3;Version=3;")
             conn.Open()
             Assert.Equal("System5|Quiet Storm|4.0|2.0|Lost|System5", New SQLiteCommand("SELECT System || '|' || Selection || '|' || CAST(Odds AS REAL) || '|' || CAST(Stake AS REAL) || '|' || Result || '|' || Mastersystem FROM log", conn).ExecuteScalar())

@@ -110,15 +110,7 @@ Public Class TargetsTests
             ' Its plan stakes 2 a bet: one lost bet leaves the session within the stop loss, a second takes
             ' it past.
             For Each bet As Integer In {1, 2}
-                Using form As New manualbet
-                    form.Show()
-                    form.systembox.SelectedItem = "System2"
-                    form.selectionbox.Text = "Copper Lantern"
-                    form.oddsbox.Value = 4.5
-                    form.stakebox.Value = 2
-                    form.resultbox.SelectedItem = "Lost"
-                    form.addbutton.PerformClick()
-                End Using
+                AddLostBet("System2", "Copper Lantern", 4.5)
                 Assert.Equal(bet = 2, PumpUntil(Function() Not system2, 3))
             Next
             Assert.Equal(-4.0, system2sessionprofit)

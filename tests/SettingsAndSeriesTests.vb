@@ -48,12 +48,16 @@ Public Class SettingsAndSeriesTests
     End Function
 
     ''' <summary>
-    ''' Answers a file dialog (Mono's own form) as a user would: the file name, then Save or Open.
+    ''' Answers a file dialog (Mono's own form) as a user would: the file's folder, its name, then
+    ''' Save or Open. Mono opens the dialog in the last folder it used, else a Desktop that a new
+    ''' machine lacks, and refuses to save or open from a folder that is not there.
     ''' </summary>
     Private Shared Function ChooseFile(file As String) As Action(Of Form)
         Return Sub(f)
                    Dim dialog As Object = f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
                    Dim part As Func(Of String, Object) = Function(name) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog)
+                   Dim view As Object = part("mwfFileView")
+                   view.GetType().GetMethod("ChangeDirectory", {GetType(Object), GetType(String)}).Invoke(view, {Nothing, Path.GetDirectoryName(file)})
                    DirectCast(part("fileNameComboBox"), ComboBox).Text = file
                    DirectCast(part("openSaveButton"), Button).PerformClick()
                End Sub

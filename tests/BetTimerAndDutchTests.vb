@@ -2,7 +2,6 @@
 ' its Series & Settings, read back and used by the betting loop against the betting host stand-in,
 ' as a registered user on a fresh program folder.
 Imports System.Data.SQLite
-Imports System.Reflection
 
 Public Class BetTimerAndDutchTests
 
@@ -36,24 +35,6 @@ Public Class BetTimerAndDutchTests
                                  </betfair>
                              </bahost>)
         data.Save(datafile)
-    End Sub
-
-    ''' <summary>Clicks a DotNetBar menu item (its PerformClick is the stand-in's own).</summary>
-    Private Shared Sub ClickItem(item As DevComponents.DotNetBar.BaseItem)
-        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
-    End Sub
-
-    ''' <summary>Gives the next window of the type, once shown, to the action (which closes it).</summary>
-    Private Shared Sub Answer(Of T As Form)(action As Action(Of T))
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog As T = Application.OpenForms.OfType(Of T).LastOrDefault(Function(f) f.Visible)
-                If dialog Is Nothing Then Exit Sub
-                timer.Dispose()
-                action(dialog)
-            End Sub
-        timer.Start()
     End Sub
 
     ''' <summary>Opens System 1's Series &amp; Settings and from its tab strip the window of the item.</summary>

@@ -12,28 +12,6 @@ Public Class HistoryTests
         changeprof("Default")
     End Sub
 
-    ''' <summary>
-    ''' Handles the next modal windows in turn as a user would: each is given to the next action
-    ''' (which closes it), and its title is kept.
-    ''' </summary>
-    Private Shared Function Answer(ParamArray actions As Action(Of Form)()) As List(Of String)
-        Dim titles As New List(Of String)
-        Dim queue As New Queue(Of Action(Of Form))(actions)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal And f.Visible)
-                If dialog Is Nothing OrElse queue.Count = 0 Then Exit Sub
-                titles.Add(dialog.Text.Trim)
-                queue.Dequeue()(dialog)
-                If queue.Count = 0 Then timer.Dispose()
-            End Sub
-        timer.Start()
-        Return titles
-    End Function
-
-    Private Shared ReadOnly CloseIt As Action(Of Form) = Sub(f) f.Close()
-
     Private Shared Function Stored(file As String, sql As String, ParamArray values As Object()) As Object
         Using conn As New SQLiteConnection("Data Source=" & dblink & file & ";Version=3;")
             conn.Open()
@@ -94,7 +72,7 @@ Public Class HistoryTests
             ClickEdit(form, 2)
             Assert.Equal({"H-2", "Blue Hat", "0"}, {form.betreftext.Text, form.selectiontext.Text, CStr(form.editbetdets.Tag)})
             form.updateresult.SelectedItem = "Won"
-            Answer(CloseIt)
+            AnswerDialogs(CloseIt)
             form.ButtonX5.PerformClick()
             Assert.Equal("Won", Stored("\history\data.db3", "SELECT Result FROM log WHERE BetRef = @p0", "H-2"))
             Assert.Equal({"-2", "19", "15.2", "0"}, Column(form.record, "Profit"))
@@ -103,7 +81,7 @@ Public Class HistoryTests
             ' The archived bet deleted from the archive.
             ClickEdit(form, 0)
             Assert.Equal("1", CStr(form.editbetdets.Tag))
-            Answer(Sub(f) f.DialogResult = DialogResult.Yes, CloseIt)
+            AnswerDialogs(Sub(f) f.DialogResult = DialogResult.Yes, CloseIt)
             form.ButtonX6.PerformClick()
             Assert.Equal(0L, Stored("\history\dataarchive.db3", "SELECT COUNT(*) FROM log"))
             Assert.Equal({"Red Fox", "Blue Hat", "Green Day"}, Column(form.record, "Selection"))
@@ -111,7 +89,7 @@ Public Class HistoryTests
 
             ' The breakdown: System 1's two winners less 5% each, System 2's bet still pending.
             Dim breakdown As New List(Of String)
-            Answer(Sub(f)
+            AnswerDialogs(Sub(f)
                        For Each row As DataGridViewRow In Global.LANTAVAN.My.MyProject.Forms.report.record2.Rows
                            breakdown.Add(String.Join("|", row.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value))))
                        Next
@@ -137,7 +115,7 @@ Public Class HistoryTests
             fetch.PerformClick()
             ' A start date after the end date is pointed out, and nothing is fetched.
             Find(Of DevComponents.Editors.DateTimeAdv.DateTimeInput)(form, "input1").Value = Date.Now.AddDays(1)
-            Dim titles As List(Of String) = Answer(CloseIt)
+            Dim titles As List(Of String) = AnswerDialogs(CloseIt)
             fetch.PerformClick()
             Assert.Single(titles)
             Assert.Equal({"Red Fox"}, Column(form.record, "Selection"))

@@ -15,11 +15,6 @@ Public Class PresetsAndTemplatesTests
         changeprof("Default")
     End Sub
 
-    ''' <summary>Clicks a DotNetBar menu item (its PerformClick is the stand-in's own).</summary>
-    Private Shared Sub ClickItem(item As DevComponents.DotNetBar.BaseItem)
-        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
-    End Sub
-
     ''' <summary>Clicks the button cell of the grid's row whose Number is given.</summary>
     Private Shared Sub ClickCell(grid As DataGridView, column As DataGridViewColumn, number As Integer)
         Dim row As Integer = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("Number").Value) = number).Index
@@ -34,19 +29,6 @@ Public Class PresetsAndTemplatesTests
     Private Shared Function Buttons(grid As DataGridView) As DataGridViewColumn()
         Return grid.Columns.OfType(Of DevComponents.DotNetBar.Controls.DataGridViewButtonXColumn).OrderBy(Function(c) c.Index).ToArray()
     End Function
-
-    ''' <summary>Gives the next window of the type, once shown, to the action (which closes it).</summary>
-    Private Shared Sub Answer(Of T As Form)(action As Action(Of T))
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog As T = Application.OpenForms.OfType(Of T).LastOrDefault(Function(f) f.Visible)
-                If dialog Is Nothing Then Exit Sub
-                timer.Dispose()
-                action(dialog)
-            End Sub
-        timer.Start()
-    End Sub
 
     <Fact>
     Public Sub OnlinePresetLoadsIntoTheHunterAndImportsIntoASystem()

@@ -120,6 +120,46 @@ Friend Module ProgramSetup
         End Using
     End Sub
 
+    ''' <summary>Clicks a DotNetBar menu item (its PerformClick is the stand-in's own).</summary>
+    Public Sub ClickItem(item As DevComponents.DotNetBar.BaseItem)
+        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("PerformClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, Nothing)
+    End Sub
+
+    ''' <summary>Gives the next window of the type, once shown, to the action (which closes it).</summary>
+    Public Sub Answer(Of T As Form)(action As Action(Of T))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog As T = Application.OpenForms.OfType(Of T).LastOrDefault(Function(f) f.Visible)
+                If dialog Is Nothing Then Exit Sub
+                timer.Dispose()
+                action(dialog)
+            End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Handles the next modal windows in turn as a user would: each is given to the next action
+    ''' (which closes it), and its title is kept.
+    ''' </summary>
+    Public Function AnswerDialogs(ParamArray actions As Action(Of Form)()) As List(Of String)
+        Dim titles As New List(Of String)
+        Dim queue As New Queue(Of Action(Of Form))(actions)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal And f.Visible)
+                If dialog Is Nothing OrElse queue.Count = 0 Then Exit Sub
+                titles.Add(dialog.Text.Trim)
+                queue.Dequeue()(dialog)
+                If queue.Count = 0 Then timer.Dispose()
+            End Sub
+        timer.Start()
+        Return titles
+    End Function
+
+    Public ReadOnly CloseIt As Action(Of Form) = Sub(f) f.Close()
+
     ''' <summary>Adds a lost bet of 2 at the given odds through Help ▸ Add Manual Bet.</summary>
     Public Sub AddLostBet(system As String, selection As String, odds As Double)
         Using form As New manualbet

@@ -16,11 +16,6 @@ Public Class SelectionsTests
         FreshProgramFolder()
     End Sub
 
-    ''' <summary>Clicks a DotNetBar menu item (its PerformClick is the stand-in's own).</summary>
-    Private Shared Sub ClickItem(item As DevComponents.DotNetBar.BaseItem)
-        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
-    End Sub
-
     ''' <summary>
     ''' Answers the next modal dialogs in turn, as a user would: a String is typed into the input
     ''' box and OK pressed, a DialogResult closes a message box with that answer.

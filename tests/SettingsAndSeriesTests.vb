@@ -16,33 +16,6 @@ Public Class SettingsAndSeriesTests
         changeprof("Default")
     End Sub
 
-    ''' <summary>Clicks a DotNetBar menu item (its PerformClick is the stand-in's own).</summary>
-    Private Shared Sub ClickItem(item As DevComponents.DotNetBar.BaseItem)
-        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
-    End Sub
-
-    ''' <summary>
-    ''' Handles the next modal windows in turn as a user would: each is given to the next action
-    ''' (which closes it), and its title is kept.
-    ''' </summary>
-    Private Shared Function Answer(ParamArray actions As Action(Of Form)()) As List(Of String)
-        Dim titles As New List(Of String)
-        Dim queue As New Queue(Of Action(Of Form))(actions)
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal And f.Visible)
-                If dialog Is Nothing OrElse queue.Count = 0 Then Exit Sub
-                titles.Add(dialog.Text.Trim)
-                queue.Dequeue()(dialog)
-                If queue.Count = 0 Then timer.Dispose()
-            End Sub
-        timer.Start()
-        Return titles
-    End Function
-
-    Private Shared ReadOnly CloseIt As Action(Of Form) = Sub(f) f.Close()
-
     Private Shared Function SayYes() As Action(Of Form)
         Return Sub(f) f.DialogResult = DialogResult.Yes
     End Function
@@ -72,7 +45,7 @@ Public Class SettingsAndSeriesTests
 
     <Fact>
     Public Sub MainScreenMenusOpenTheirWindowsAndKeepTheDatabases()
-        Dim titles As List(Of String) = Answer(CloseIt)
+        Dim titles As List(Of String) = AnswerDialogs(CloseIt)
         screen.ButtonX1.PerformClick()
         Assert.Equal({"Historical Bet Ledger"}, titles)
         ClickItem(screen.ButtonItem17)
@@ -96,7 +69,7 @@ Public Class SettingsAndSeriesTests
         Next
         system3variables.systemalias = "Evening"
         savealias("System3", system3variables, "Default")
-        Answer(SayYes())
+        AnswerDialogs(SayYes())
         ClickItem(screen.ButtonItem3)
         Assert.Equal("None", Stored("SELECT systemalias FROM Ustaking WHERE profile = 'Default' AND system = 'System3'"))
         Assert.Equal("None", system3variables.systemalias)
@@ -105,7 +78,7 @@ Public Class SettingsAndSeriesTests
 
     <Fact>
     Public Sub SystemLinksToAnotherAndUnlinks()
-        Dim titles As List(Of String) = Answer(Sub(f)
+        Dim titles As List(Of String) = AnswerDialogs(Sub(f)
                                                    Dim picker As linkselect = DirectCast(f, linkselect)
                                                    picker.systemlist.SelectedItem = "System3"
                                                    picker.okbutton.PerformClick()
@@ -127,7 +100,7 @@ Public Class SettingsAndSeriesTests
 
         ' A system switched on is not linked: only the lockdown notice shows.
         system2 = True
-        titles = Answer(CloseIt)
+        titles = AnswerDialogs(CloseIt)
         screen.l2.PerformClick()
         system2 = False
         Assert.Equal({"Select Linked Staking Plan"}, titles)
@@ -213,11 +186,11 @@ Public Class SettingsAndSeriesTests
             ' Exported, then imported as a new profile.
             form.ListBox1.SelectedItem = "Default"
             form.ButtonX21.PerformClick()
-            Answer(ChooseFile(file), CloseIt)
+            AnswerDialogs(ChooseFile(file), CloseIt)
             form.ButtonX25.PerformClick()
             form.ButtonX22.PerformClick()
             form.TextBox3.Text = "Imported"
-            Answer(ChooseFile(file), CloseIt)
+            AnswerDialogs(ChooseFile(file), CloseIt)
             form.ButtonX28.PerformClick()
             Assert.Equal({"Copy", "Default", "Imported"}, form.ListBox1.Items.Cast(Of String).ToArray())
         End Using
@@ -244,12 +217,12 @@ Public Class SettingsAndSeriesTests
             Assert.Equal("Evening Series and Settings", form.Text)
 
             ' The tab strip opens the system's own windows.
-            Dim titles As List(Of String) = Answer(CloseIt, CloseIt)
+            Dim titles As List(Of String) = AnswerDialogs(CloseIt, CloseIt)
             ClickItem(form.ButtonItem4)
             ClickItem(form.ButtonItem2)
             Assert.Equal({"System 2 Dutch Bets Advanced Settings", "Session Targets & Stop Loss"}, titles)
 
-            Answer(SayYes())
+            AnswerDialogs(SayYes())
             form.ButtonX21.PerformClick()
             Assert.Equal("None", system2variables.systemalias)
             Assert.Equal(30, system2variables.betplacement)
@@ -303,7 +276,7 @@ Public Class SettingsAndSeriesTests
         Dim info As betinfo = Global.LANTAVAN.My.MyProject.Forms.betinfo
         Assert.Equal({"System 1 Selections =", "2", "1.87", "1.87"}, {info.title.Text, info.number.Text, info.odds.Text, info.odds2.Text})
         ' Its button opens the system's Dutch bet settings.
-        Dim titles As List(Of String) = Answer(CloseIt)
+        Dim titles As List(Of String) = AnswerDialogs(CloseIt)
         info.ButtonX2.PerformClick()
         Assert.Equal({"System 1 Dutch Bets Advanced Settings"}, titles)
         suitable1.Clear()

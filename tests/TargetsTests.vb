@@ -1,7 +1,6 @@
 ' A system's session stop loss, set in its Session Targets & Stop Loss window, switches it off in the
 ' betting loop once its session loses past it, connected to the betting host stand-in, as a
 ' registered user on a fresh program folder.
-Imports System.Reflection
 
 Public Class TargetsTests
 
@@ -13,24 +12,6 @@ Public Class TargetsTests
         screen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
         screen.Show()
         changeprof("Default")
-    End Sub
-
-    ''' <summary>Clicks a DotNetBar menu item (its PerformClick is the stand-in's own).</summary>
-    Private Shared Sub ClickItem(item As DevComponents.DotNetBar.BaseItem)
-        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("PerformClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, Nothing)
-    End Sub
-
-    ''' <summary>Gives the next window of the type, once shown, to the action (which closes it).</summary>
-    Private Shared Sub Answer(Of T As Form)(action As Action(Of T))
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dialog As T = Application.OpenForms.OfType(Of T).LastOrDefault(Function(f) f.Visible)
-                If dialog Is Nothing Then Exit Sub
-                timer.Dispose()
-                action(dialog)
-            End Sub
-        timer.Start()
     End Sub
 
     <Fact>

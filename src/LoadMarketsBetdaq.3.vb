@@ -187,8 +187,10 @@ Partial Module loadmarketsbetdaq
             Next
 
         Catch ex As Exception
-            ' Any exception ends the load quietly. Rows added before the failure stay in allraces.
+            ' Any exception ends the load and is logged. Rows added before the failure stay in
+            ' allraces.
             Dim msg As String = ex.Message
+            savelog("There was an error loading the FRA markets. The Error was - " & msg)
         Finally
             setculturevb.setdefault()
         End Try
@@ -344,8 +346,9 @@ Partial Module loadmarketsbetdaq
             Next
 
         Catch ex As Exception
-            ' Exceptions end the load quietly. Rows already added stay in allraces.
+            ' Exceptions end the load and are logged. Rows already added stay in allraces.
             Dim msg As String = ex.Message
+            savelog("There was an error loading the GER markets. The Error was - " & msg)
         Finally
             setculturevb.setdefault()
         End Try
@@ -527,9 +530,10 @@ Partial Module loadmarketsbetdaq
             Next
 
         Catch ex As Exception
-            ' Exceptions end the load quietly. Rows already added stay, and Finally restores the
-            ' culture.
+            ' Exceptions end the load and are logged. Rows already added stay, and Finally restores
+            ' the culture.
             Dim msg As String = ex.Message
+            savelog("There was an error loading the RSA markets. The Error was - " & msg)
         Finally
             setculturevb.setdefault()
         End Try

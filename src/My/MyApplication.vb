@@ -12,9 +12,8 @@ Namespace My
             Try
                 'GRAB ERROR
                 Dim str As String = ""
-                ' TargetSite can be Nothing, and the resulting error jumps to the Catch, which
-                ' logs a generic line instead of these details.
-                str += e.Exception.TargetSite.Name + Environment.NewLine
+                ' TargetSite can be Nothing, so its name is only added when it is present.
+                If e.Exception.TargetSite IsNot Nothing Then str += e.Exception.TargetSite.Name + Environment.NewLine
                 str += e.Exception.Message + Environment.NewLine
                 str += e.Exception.[Source] + Environment.NewLine
                 str += e.Exception.StackTrace + Environment.NewLine

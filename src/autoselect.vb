@@ -822,10 +822,14 @@ Module autoselect
     ''' Keeps the entries of list that contain stringtocheck, upper-cased.
     ''' </summary>
     Public Function checkstring(ByVal stringtocheck As String, ByVal list As ArrayList) As ArrayList
-        ' An empty string matches every runner. The list passed in is returned as it is: the
-        ' same object, with its original casing.
+        ' An empty string matches every runner. A new list is returned with every name
+        ' upper-cased.
         If stringtocheck = "" Then
-            Return list
+            Dim allupper As New ArrayList
+            For Each selection In list
+                allupper.Add(selection.ToString.ToUpper)
+            Next
+            Return allupper
         End If
         Dim returnlist As New ArrayList
         For Each selection In list

@@ -227,10 +227,10 @@ Module backbookies
             If system = "System8" Then start = system8start
 
 
-            ' If fewer rows exist than the stored start, the start moves back one row and is saved
-            ' for that system.
+            ' If fewer rows exist than the stored start, the start moves back to just after the
+            ' last row and is saved for that system.
             If DCprofit.Length < start - 1 Then
-                start = start - 1
+                start = DCprofit.Length + 1
                 If system = "System1" Then system1start = start
                 If system = "System2" Then system2start = start
                 If system = "System3" Then system3start = start

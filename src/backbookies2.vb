@@ -242,10 +242,10 @@ Module backbookies2
                 If system = "System8" Then start = system8start
 
                 ' start is the 1-based row where this system's session began. If the table has
-                ' fewer than start - 1 rows, start moves back by one and is saved, only one step
-                ' per call.
+                ' fewer than start - 1 rows, start moves back to one past the last row and is
+                ' saved.
                 If dbank.Length < start - 1 Then
-                    start -= 1
+                    start = dbank.Length + 1
                     If system = "System1" Then
                         system1start = start
                     End If

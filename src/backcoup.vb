@@ -339,10 +339,10 @@ Module backcoup
                 If system = "System7" Then start = system7start
                 If system = "System8" Then start = system8start
 
-                ' start is the 1-based row where this system's session began. It moves back by at
-                ' most one step per call when the table is shorter.
+                ' start is the 1-based row where this system's session began. It moves back to
+                ' just past the last row when the table is shorter.
                 If dbank.Length < start - 1 Then
-                    start -= 1
+                    start = dbank.Length + 1
                     If system = "System1" Then
                         system1start = start
                     End If

@@ -103,8 +103,8 @@ Module backfixed
             selection(counter) = row1("Selection")
             betod(counter) = row1("Odds")
             Try
-                ' Odds under 1 are raised to 1.01 before the stake divides by odds - 1.
-                If betod(counter) < 1 Then
+                ' Odds of 1 or under are raised to 1.01 before the stake divides by odds - 1.
+                If betod(counter) <= 1 Then
                     betod(counter) = 1.01
                 End If
             Catch ex As Exception

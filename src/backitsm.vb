@@ -149,20 +149,20 @@ Module backitsm
 
             Dim dividebylevels As Integer = 0
             ' Walks back from the current row over at most 51 rows. Wins are tallied into each
-            ' window only while fewer than 9, 19, 29 or 49 rows have been passed.
+            ' window only while fewer than 10, 20, 30 or 50 rows have been passed.
             For i As Integer = counter To 0 Step -1
                 If statusarray(i) = "Won" Or statusarray(i) = "Assume Won" Then
                     rollbetpercentall = rollbetpercentall + 1
-                    If dividebylevels < 9 Then
+                    If dividebylevels < 10 Then
                         rollbetpercentlast10 = rollbetpercentlast10 + 1
                     End If
-                    If dividebylevels < 19 Then
+                    If dividebylevels < 20 Then
                         rollbetpercentlast20 = rollbetpercentlast20 + 1
                     End If
-                    If dividebylevels < 29 Then
+                    If dividebylevels < 30 Then
                         rollbetpercentlast30 = rollbetpercentlast30 + 1
                     End If
-                    If dividebylevels < 49 Then
+                    If dividebylevels < 50 Then
                         rollbetpercentlast50 = rollbetpercentlast50 + 1
                     End If
                 End If
@@ -342,10 +342,10 @@ Module backitsm
                 systemstartat = system8start
             End If
 
-            ' A start lying past the data is moved back by one row and saved. It moves only one
-            ' row per call, and the loop below then runs zero times.
+            ' A start lying past the data is moved back to the row just after the data and saved,
+            ' and the loop below then runs zero times.
             If cpandlarray.Length < systemstartat - 1 Then
-                systemstartat = systemstartat - 1
+                systemstartat = cpandlarray.Length + 1
                 If system = "System1" Then
                     system1start = systemstartat
                 End If

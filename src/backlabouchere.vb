@@ -52,8 +52,12 @@ Module backlabouchere
             seq(x) = up
             up = up + 1
         Next
-        ' First plus last entry of a fresh sequence, reported only when there are no rows.
-        stake = Math.Round(settings.labostakevalue + settings.labohighstakevalue, 2)
+        ' First plus last entry of a fresh sequence, or its single entry, reported only when there are no rows.
+        If UBound(seq) = 0 Then
+            stake = seq(0)
+        Else
+            stake = Math.Round(settings.labostakevalue + settings.labohighstakevalue, 2)
+        End If
 
         Dim pos As Int32 = (data.Rows.Count - 1)
         If pos = -1 Then

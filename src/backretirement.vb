@@ -368,10 +368,10 @@ Module backretirement
                 startbetno = sessionresets.system8start
             End If
 
-            ' A stored start more than one past the last bet is pulled back by one and saved for
-            ' this system. It moves only one step per call.
+            ' A stored start more than one past the last bet is pulled back to one past the last
+            ' bet and saved for this system.
             If cumarray.Length < startbetno - 1 Then
-                startbetno = startbetno - 1
+                startbetno = cumarray.Length + 1
 
                 If system = "System1" Then
                     sessionresets.system1start = startbetno

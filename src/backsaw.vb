@@ -102,8 +102,8 @@ Module backsaw
             syselection(iz) = row("Selection")
             syodds(iz) = row("Odds")
             Try
-                ' Odds below 1 are raised to 1.01 before the stake divides by odds − 1.
-                If syodds(iz) < 1 Then
+                ' Odds at or below 1 are raised to 1.01 before the stake divides by odds − 1.
+                If syodds(iz) <= 1 Then
                     syodds(iz) = 1.01
                 End If
             Catch

@@ -78,7 +78,7 @@ Module backsecure
             ElseIf newodds >= settings.so11 And newodds < settings.so12 Then
                 calcstake = settings.twelve
                 If settings.s12check = True Then seg1done = True
-            ElseIf newodds >= settings.so13 Then
+            ElseIf newodds >= settings.so12 Then
                 calcstake = settings.thirteen
                 If settings.s13check = True Then seg1done = True
             End If
@@ -171,7 +171,7 @@ Module backsecure
             ElseIf odds(i) >= settings.so11 And odds(i) < settings.so12 Then
                 calcstake = settings.twelve
                 If settings.s12check = True Then seg1done = True
-            ElseIf odds(i) >= settings.so13 Then
+            ElseIf odds(i) >= settings.so12 Then
                 calcstake = settings.thirteen
                 If settings.s13check = True Then seg1done = True
             End If
@@ -283,7 +283,7 @@ Module backsecure
             ElseIf newodds >= settings.so11 And newodds < settings.so12 Then
                 calcstake = settings.twelve
                 If settings.s12check = True Then seg1done = True
-            ElseIf newodds >= settings.so13 Then
+            ElseIf newodds >= settings.so12 Then
                 calcstake = settings.thirteen
                 If settings.s13check = True Then seg1done = True
             End If

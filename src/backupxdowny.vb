@@ -42,10 +42,10 @@ Module backupxdowny
         Dim currentbank As Single = settings.infinitestartbank
 
         If settings.upxinteger = False Then
-            ' Int is applied before the percentage here, but after it in the later stake formula.
-            ' For example, a bank of 250 at 2 gives Int(2.5)*2 = 4 here, while the later formula
+            ' Int is applied after the percentage here, as in the later stake formula.
+            ' For example, a bank of 250 at 2 gives Int(5) = 5 here, and the later formula
             ' gives Int(5) = 5 times the multiplier.
-            Newstake = Math.Round(Int(settings.infinitestartbank / 100) * settings.infinitepercent, 2)
+            Newstake = Math.Round(Int(settings.infinitestartbank / 100 * settings.infinitepercent), 2)
             If Newstake < 1 Then Newstake = 1
         Else
             Newstake = Math.Round(settings.infinitestartbank / 100 * settings.infinitepercent, 2)
@@ -308,10 +308,10 @@ Module backupxdowny
                     tststart = system8start
                 End If
 
-                ' If the table has shrunk below the stored session start, the start moves back one
-                ' row and is saved for this system.
+                ' If the table has shrunk below the stored session start, the start moves back to
+                ' just past the last row and is saved for this system.
                 If Cumprofit.Length < tststart - 1 Then
-                    tststart = tststart - 1
+                    tststart = Cumprofit.Length + 1
                     If system = "System1" Then
                         system1start = tststart
                     End If

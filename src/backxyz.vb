@@ -276,10 +276,10 @@ Module backxyz
             If system = "System7" Then sessionstart = system7start
             If system = "System8" Then sessionstart = system8start
 
-            ' A stored start more than one row past the end is moved back by only one row and
-            ' written back to the system's start.
+            ' A stored start more than one row past the end is moved back to the row after the
+            ' last bet and written back to the system's start.
             If cprofit.Length < sessionstart - 1 Then
-                sessionstart = sessionstart - 1
+                sessionstart = cprofit.Length + 1
                 If system = "System1" Then system1start = sessionstart
                 If system = "System2" Then system2start = sessionstart
                 If system = "System3" Then system3start = sessionstart

@@ -23,10 +23,10 @@ Module configfilefix
             If File.Exists(path) Then
                 MessageBox.Show("One of the files needed to run LANTAVAN has become corrupted. This is not a problem as no settings are stored in this file. TSM will now try and delete the files so that it can be recreated. TSM will then shut down and restart.", "Corrupt File", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 File.Delete(path)
-                ' The application restarts whether or not a file was deleted.
+                ' The application restarts once the file is deleted.
                 Application.Restart()
             Else
-                Application.Restart()
+                Throw
             End If
         End Try
 

@@ -222,6 +222,9 @@ Module coursestrings
             If course = "DOWN" Then course = "DOWN ROYAL"
 
 
+            If course = "FFOS" Then course = "FFOS LAS"
+            If course = "GOWRAN" Then course = "GOWRAN PARK"
+
             ' Input that matched nothing is returned as given, case included, so "Unknown" stays
             ' "Unknown" in this branch. Nothing compares unequal to every name and comes back as
             ' Nothing.
@@ -244,6 +247,7 @@ Module coursestrings
             ' case.
             If course = "MARKET" Then course = "MARKET RASEN"
             If course = "DOWN" Then course = "DOWN ROYAL"
+            If course = "GOWRAN" Then course = "GOWRAN PARK"
             Return course
         End If
 

@@ -16,8 +16,8 @@ Module databaselogadvanced
         Dim sql As String = "UPDATE log SET Selection=@selection, Odds=@odds, Result=@result WHERE Betref =@betref"
         Dim command As SQLite.SQLiteCommand = New SQLite.SQLiteCommand(sql, m_dbconn)
         command.Parameters.AddWithValue("@selection", selection)
-        ' CStr formats with the current culture, so 2.5 may be stored as "2,5" on some systems.
-        command.Parameters.AddWithValue("@odds", CStr(odds))
+        ' Odds are passed as a number so the current culture does not affect the stored value.
+        command.Parameters.AddWithValue("@odds", odds)
         command.Parameters.AddWithValue("@result", result)
         command.Parameters.AddWithValue("@betref", betref)
 

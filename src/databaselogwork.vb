@@ -160,12 +160,14 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            End Using
             savelog("Bet Updated in database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
             savelog("UpdateRow Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -242,12 +244,14 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            End Using
             savelog("Bet Result Updated in database - query = " & sql & " - UpdateOdds = " & flag)
         Catch sqlError As SQLite.SQLiteException
             success = False
             savelog("Update Result Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql & " - UpdateOdds = " & flag)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -290,12 +294,14 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            End Using
             savelog("Assumed Bet Result Updated in database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
             savelog("Assumed Bet Result Update Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -354,12 +360,14 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            End Using
             savelog("Bet Edited in database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
             savelog("Update Result Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -406,12 +414,14 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            End Using
             savelog("Bet Deleted from database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
             savelog("Delete Row Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -435,12 +445,14 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            End Using
             savelog("Bet Deleted from database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
             savelog("Delete Row Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -471,13 +483,15 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            While reader.Read()
-                allawaits.Add(reader.Item("Betref").ToString & "," & reader.Item("System").ToString & "," & reader.Item("Unix").ToString & "," & reader.Item("Mastersystem").ToString)
-            End While
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+                While reader.Read()
+                    allawaits.Add(reader.Item("Betref").ToString & "," & reader.Item("System").ToString & "," & reader.Item("Unix").ToString & "," & reader.Item("Mastersystem").ToString)
+                End While
+            End Using
         Catch sqlError As SQLite.SQLiteException
             savelog("Get Outstanding - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -513,13 +527,15 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            While reader.Read()
-                allawaits.Add(reader.Item("Betref").ToString & "," & reader.Item("System").ToString & "," & reader.Item("Unix").ToString & "," & reader.Item("Mastersystem").ToString)
-            End While
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+                While reader.Read()
+                    allawaits.Add(reader.Item("Betref").ToString & "," & reader.Item("System").ToString & "," & reader.Item("Unix").ToString & "," & reader.Item("Mastersystem").ToString)
+                End While
+            End Using
         Catch sqlError As SQLite.SQLiteException
             savelog("Get Outstanding Assumed - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sqlQuery)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -550,13 +566,15 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            While reader.Read()
-                allawaits.Add(reader.Item("Selection").ToString & "," & reader.Item("Type").ToString & "," & reader.Item("Betref").ToString & "," & reader.Item("System").ToString & "," & reader.Item("Unix").ToString & "," & reader.Item("Mastersystem").ToString & "," & reader.Item("BetType").ToString & "," & reader.Item("Winners").ToString)
-            End While
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+                While reader.Read()
+                    allawaits.Add(reader.Item("Selection").ToString & "," & reader.Item("Type").ToString & "," & reader.Item("Betref").ToString & "," & reader.Item("System").ToString & "," & reader.Item("Unix").ToString & "," & reader.Item("Mastersystem").ToString & "," & reader.Item("BetType").ToString & "," & reader.Item("Winners").ToString)
+                End While
+            End Using
         Catch sqlError As SQLite.SQLiteException
             savelog("Get Outstanding - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -585,12 +603,14 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            End Using
             savelog("Bet Result Updated in database via FastResults - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
             savelog("Update FastResult Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -668,12 +688,14 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Dim reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
+            End Using
             savelog("Increment updated in database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
             savelog("Increment Flag Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 

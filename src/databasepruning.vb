@@ -2,18 +2,22 @@ Imports System.Data.SQLite
 
 Module databasepruning
 
+    Private copysucceeded As Boolean = False
+
 
     ''' <summary>
     ''' The order matters. The rename frees the name usettings, the create builds the new schema,
     ''' the copy fills it and the drop removes the old copy. A failed step shows a message box but
-    ''' does not stop the later ones.
+    ''' does not stop the later ones, except that the drop runs only after a successful copy.
     ''' </summary>
     Public Sub pruneautosettings()
 
         renamecurrentautotable()
         createnewautosettingstable()
         copyovertonewautosettingstable()
-        dropoldtable()
+        If copysucceeded Then
+            dropoldtable()
+        End If
 
     End Sub
 
@@ -89,9 +93,11 @@ Module databasepruning
 
         Dim command2 As SQLiteCommand = New SQLiteCommand(sql2, dataBase2)
 
+        copysucceeded = False
         Try
             dataBase2.Open()
             command2.ExecuteNonQuery()
+            copysucceeded = True
             dataBase2.Close()
         Catch ex As SQLiteException
             ' Handle the error
@@ -117,11 +123,15 @@ Module databasepruning
 
         sSQLStmt = "SELECT * FROM usettings WHERE profile='Default';"
 
-        dataBase.Open()
-        Dim command As SQLite.SQLiteCommand = New SQLiteCommand(sSQLStmt, dataBase)
-        Using da As SQLiteDataAdapter = New SQLiteDataAdapter(command)
-            da.Fill(dataTable1)
-        End Using
+        Try
+            dataBase.Open()
+            Dim command As SQLite.SQLiteCommand = New SQLiteCommand(sSQLStmt, dataBase)
+            Using da As SQLiteDataAdapter = New SQLiteDataAdapter(command)
+                da.Fill(dataTable1)
+            End Using
+        Finally
+            dataBase.Close()
+        End Try
 
         i = 0
         For Each Column As DataColumn In dataTable1.Tables(0).Columns

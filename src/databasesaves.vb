@@ -21,7 +21,9 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
+            cnn1.Dispose()
         End Try
     End Sub
 

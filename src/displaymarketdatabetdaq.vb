@@ -595,7 +595,7 @@ Module displaymarketdatabetdaq
                 Exit Sub
             Else
                 If IsDBNull(bamarketid2) Then
-                    My.Forms.mainscreen.winlabel.Text = "Place Market - ERROR"
+                    My.Forms.mainscreen.placelabel.Text = "Place Market - ERROR"
 
                     My.Forms.mainscreen.racelist.CurrentCell = Nothing
 
@@ -604,7 +604,7 @@ Module displaymarketdatabetdaq
                     Exit Sub
                 Else
                     If IsDBNull(tsmmarketid2) Then
-                        My.Forms.mainscreen.winlabel.Text = "Place Market - ERROR"
+                        My.Forms.mainscreen.placelabel.Text = "Place Market - ERROR"
 
                         My.Forms.mainscreen.racelist.CurrentCell = Nothing
 
@@ -696,6 +696,7 @@ Module displaymarketdatabetdaq
                                     End If
                                     noofwinners2 = widget.numberOfWinners
                                 Catch ex As Exception
+                                    My.Forms.mainscreen.placelabel.Text = "Place Market - ERROR"
                                 End Try
 
                             End If
@@ -724,7 +725,7 @@ Module displaymarketdatabetdaq
 
                 markettext = ba.marketName
 
-                racedets3 = markettext2
+                racedets3 = markettext
 
                 My.Forms.mainscreen.betlabel.Text = "Connection - OK"
 
@@ -758,7 +759,7 @@ Module displaymarketdatabetdaq
             Else
 
                 If IsDBNull(bamarketid3) Then
-                    My.Forms.mainscreen.winlabel.Text = "Win Market - ERROR"
+                    My.Forms.mainscreen.extraplacelabel.Text = "Extra Market - ERROR"
 
                     My.Forms.mainscreen.racelist.CurrentCell = Nothing
 
@@ -768,7 +769,7 @@ Module displaymarketdatabetdaq
 
                 Else
                     If IsDBNull(tsmmarketid3) Then
-                        My.Forms.mainscreen.winlabel.Text = "Win Market - ERROR"
+                        My.Forms.mainscreen.extraplacelabel.Text = "Extra Market - ERROR"
 
                         My.Forms.mainscreen.racelist.CurrentCell = Nothing
 

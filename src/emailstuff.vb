@@ -28,7 +28,7 @@ Module emailstuff
         Try
             ' Any failure getting or reading the response returns the fixed text "Error sending
             ' Email" instead of throwing.
-            Dim response As System.Net.WebResponse = myWebRequest.GetResponse()
+            Using response As System.Net.WebResponse = myWebRequest.GetResponse()
             ' FOURTH, read the response
             dataStream = response.GetResponseStream()
             Dim sreader As New System.IO.StreamReader(dataStream)
@@ -37,6 +37,7 @@ Module emailstuff
             dataStream.Close()
             response.Close()
             Return responsereader
+            End Using
         Catch
             Return "Error sending Email"
         End Try

@@ -120,7 +120,7 @@ Module excelselections
                     For tdx = values1.GetLowerBound(0) To values1.GetUpperBound(0)
                         For tdy = values1.GetLowerBound(1) To values1.GetUpperBound(1)
                             ' Empty cells are skipped and add nothing to the list.
-                            If values1(tdx, tdy) <> Nothing Then
+                            If values1(tdx, tdy) IsNot Nothing AndAlso values1(tdx, tdy).ToString() <> "" Then
                                 If tempchecks.Contains(values1(tdx, tdy).ToString().ToUpper()) Then
                                 Else
                                     tempchecks.Add(values1(tdx, tdy).ToString().ToUpper())

@@ -202,8 +202,9 @@ Module globalfunctions
     Private Function GetSecondsToNextHour()
 
 
-        Dim mins As Integer = Date.Now.Minute
-        Dim secs As Integer = Date.Now.Second
+        Dim nowtime As Date = Date.Now
+        Dim mins As Integer = nowtime.Minute
+        Dim secs As Integer = nowtime.Second
 
         Dim total As Integer = (mins * 60) + secs
 

@@ -111,7 +111,7 @@ Partial Module globallaodmarkets
             If item = "GCst" Then finalstring &= "Gold Coast,"
             If item = "Geel" Then finalstring &= "Geelong,"
             If item = "Gera" Then finalstring &= "Geraldton,"
-            If item = "Gilg" Then finalstring &= "Gilgandra ,"
+            If item = "Gilg" Then finalstring &= "Gilgandra,"
             If item = "GInn" Then finalstring &= "Glen Innes,"
             If item = "GlbD" Then finalstring &= "Globe Derby,"
             If item = "GlPk" Then finalstring &= "Gloucester Park,"

@@ -114,7 +114,7 @@ Partial Module globallaodmarkets
             If s = "GCst" Then ret &= "Gold Coast,"
             If s = "Geel" Then ret &= "Geelong,"
             If s = "Gera" Then ret &= "Geraldton,"
-            If s = "Gilg" Then ret &= "Gilgandra ,"
+            If s = "Gilg" Then ret &= "Gilgandra,"
             If s = "GInn" Then ret &= "Glen Innes,"
             If s = "GlbD" Then ret &= "Globe Derby,"
             If s = "GlPk" Then ret &= "Gloucester Park,"

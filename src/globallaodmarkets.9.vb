@@ -364,7 +364,7 @@ Partial Module globallaodmarkets
                 retstr = retstr & "Healesville" & ","
             End If
             If s1 = "Hoba" Then
-                retstr = retstr & "Hobart " & ","
+                retstr = retstr & "Hobart" & ","
             End If
             If s1 = "Hshm" Then
                 retstr = retstr & "Horsham" & ","

@@ -57,12 +57,15 @@ Module grussconnection
 
             ' The COM object is created between setculturevb.setoriginal and
             ' setculturevb.setdefault. Keep its creation inside that pair.
-            If whichgruss = 0 Then
-                ba = New BettingAssistantCom.Application.ComClass()
-            Else
-                ba = New BettingAssistantBetdaqCom.Application.ComClass()
-            End If
-            setculturevb.setdefault()
+            Try
+                If whichgruss = 0 Then
+                    ba = New BettingAssistantCom.Application.ComClass()
+                Else
+                    ba = New BettingAssistantBetdaqCom.Application.ComClass()
+                End If
+            Finally
+                setculturevb.setdefault()
+            End Try
 
 
             ' The address must be set before baVersion is read. whichgruss 0 uses ip and port, and
@@ -167,7 +170,7 @@ Module grussconnection
 
                         Dim gruss2ndincrement As Integer = grussversionnumberarray(1)
 
-                        If gruss2ndincrement < 3 Then
+                        If gruss2ndincrement < 3 OrElse (gruss2ndincrement = 3 AndAlso Val(grussversionnumberarray(2)) < 1) Then
                             customdia.desc.Text = "You are using Gruss Betting Assistant for Betfair Version " & comversion & ". Unable to connect. Minimum Gruss Version Required is " & minimumgrussversion
                             customdia.ShowDialog()
                             sessionstarttime = "00:00:00"
@@ -215,7 +218,7 @@ Module grussconnection
 
                         Dim gruss2ndincrement As Integer = grussversionnumberarray(2)
 
-                        If gruss2ndincrement < 3 Then
+                        If gruss2ndincrement < 3 OrElse (gruss2ndincrement = 3 AndAlso Val(grussversionnumberarray(3)) < 2) Then
 
                             customdia.desc.Text = "You are using Gruss Betting Assistant for Betdaq Version " & comversion & ". Unable to connect. Minimum Gruss Version Required is 2.0.3.2."
                             customdia.ShowDialog()

@@ -24,7 +24,7 @@ Partial Public Class history
         daycalculation = enddate.Subtract(startdate).Days + 1
 
         If enddate = Date.Now.Date Then
-            enddate.AddDays(1)
+            enddate = enddate.AddDays(1)
         End If
 
         ' The bounds are compared as text, so this only selects whole days if Date is stored in a
@@ -275,7 +275,7 @@ Partial Public Class history
                                     marketprofit1 = marketprofit1 + 1
                                     markettotstake1 = markettotstake1 + 1
                                 End If
-                            Else
+                            ElseIf Not (newRow.Item("Result").ToString = "Awaits" Or newRow.Item("Result").ToString = "CANCEL" Or newRow.Item("Result").ToString = "VOID" Or newRow.Item("Result").ToString = "LAPSED") Then
 
                                 'if result lost
                                 If newRow.Item("Type").ToString = "BACK" Then
@@ -306,7 +306,7 @@ Partial Public Class history
                     Dim stake1 As Double = (100 / markettotstake) * marketprofit2
 
                     'total profit left for bookie
-                    Dim markettotstake2 As Double = marketprofit / 100 * profilesettings1.comhistory
+                    Dim markettotstake2 As Double = Math.Max(0, marketprofit) / 100 * profilesettings1.comhistory
 
                     'bookies percentage of this bets stake
                     Dim stake2 As Double = (markettotstake2 / 100 * stake1)
@@ -335,7 +335,7 @@ Partial Public Class history
                     Dim stake3 As Double = (100 / markettotstake1) * marketprofit3
 
                     'total profit left for bookie
-                    Dim markettotstake4 As Double = marketprofit1 / 100 * profilesettings1.comhistory
+                    Dim markettotstake4 As Double = Math.Max(0, marketprofit1) / 100 * profilesettings1.comhistory
 
                     'bookies percentage of this bets stake
                     Dim stake4 As Double = (markettotstake4 / 100 * stake3)

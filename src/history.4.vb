@@ -34,6 +34,7 @@ Partial Public Class history
             Exit Sub
         End If
 
+        Try
         ' Opening the writer on an existing path replaces that file's contents.
         Dim textoutput As New System.IO.StreamWriter(SaveFileDialog1.FileName)
         textoutput.Write("Selection")
@@ -90,9 +91,6 @@ Partial Public Class history
         Using centered_messagebox = New Centered_MessageBox(Me)
             MessageBox.Show("Bet Record Saved Succesfully !")
         End Using
-
-        Try
-
         Catch
             Using centered_messagebox = New Centered_MessageBox(Me)
                 MessageBox.Show("Unable To Save File.")
@@ -720,9 +718,11 @@ Partial Public Class history
 
 
                 If Not Convert.IsDBNull(row.Item(a)) Then
-                    ' Writing the object formats numbers and dates in the current culture, as the
+                    ' The value's text formats numbers and dates in the current culture, as the
                     ' same separator choice assumes.
-                    textoutput.Write(row.Item(a))
+                    Dim fieldtext As String = row.Item(a).ToString
+                    If fieldtext.Contains(delimiter) Then fieldtext = """" & fieldtext.Replace("""", """""") & """"
+                    textoutput.Write(fieldtext)
                 Else
                     textoutput.Write("")
                 End If

@@ -30,7 +30,7 @@ Partial Public Class history
 
         If SaveFileDialog1.FileName <> "" Then
             Try
-                Dim pck As New OfficeOpenXml.ExcelPackage()
+                Using pck As New OfficeOpenXml.ExcelPackage()
                 Dim wb As ExcelWorkbook = pck.Workbook
 
 
@@ -49,6 +49,7 @@ Partial Public Class history
                 ' Save the Excel package to a file
                 Dim excelFile As IO.FileInfo = New IO.FileInfo(SaveFileDialog1.FileName)
                 pck.SaveAs(excelFile)
+                End Using
                 Using cent As New Centered_MessageBox(Me)
                     MessageBox.Show("Bet Record Saved Succesfully !")
                 End Using
@@ -91,7 +92,7 @@ Partial Public Class history
         If SaveFileDialog1.FileName <> "" Then
             Try
                 ' This constructor overwrites any existing file at the chosen path.
-                Dim b As New StreamWriter(SaveFileDialog1.FileName)
+                Using b As New StreamWriter(SaveFileDialog1.FileName)
 
                 ' header: selection, odds, result
                 b.Write("Selection")
@@ -146,6 +147,7 @@ Partial Public Class history
                 Next
 
                 b.Close()
+                End Using
                 Using cent As New Centered_MessageBox(Me)
                     MessageBox.Show("Bet Record Saved Succesfully !")
                 End Using

@@ -623,7 +623,7 @@ Partial Class hunter
         Me.maxodds.ShowUpDown = True
         Me.maxodds.Size = New System.Drawing.Size(78, 25)
         Me.maxodds.TabIndex = 518
-        Me.maxodds.Value = 1.01R
+        Me.maxodds.Value = 1000.0R
         '
         'LabelX13
         '

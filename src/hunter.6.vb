@@ -328,6 +328,7 @@ Partial Public Class hunter
             resultsgridback.Columns("MerlinO").Width = 40
             resultsgridback.Columns("MerlinO").HeaderText = "MR Odds"
             resultsgridback.Columns("MerlinO").DisplayIndex = cou
+            cou = cou + 1
             resultsgridback.Columns("MR2Odds").Width = 40
             resultsgridback.Columns("MR2Odds").HeaderText = "MR2 Odds"
             resultsgridback.Columns("MR2Odds").DisplayIndex = cou

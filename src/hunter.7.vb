@@ -788,9 +788,9 @@ Partial Public Class hunter
 
             Dim myLineItem2 As LineItem
 
-            ' Point 0 is pinned at (0,0) and point i takes the total before bet i + 1. For
-            ' example, data {1, -1, 3} plots (0,0), (1,1), (2,0).
-            For i As Integer = 0 To UBound(data)
+            ' Point 0 is pinned at (0,0) and point i takes the total after bet i. For
+            ' example, data {1, -1, 3} plots (0,0), (1,1), (2,0), (3,3).
+            For i As Integer = 0 To UBound(data) + 1
 
                 If i = 0 Then
 
@@ -818,8 +818,8 @@ Partial Public Class hunter
 
             z.Add(0, 0)
             ' This dashed line marks break-even across the same x range as the profit curve. For a
-            ' zero-length array it runs from 0 to -1.
-            z.Add(UBound(data), 0)
+            ' zero-length array it runs from 0 to 0.
+            z.Add(UBound(data) + 1, 0)
 
             Dim myZero As LineItem = mypane2.AddCurve("", z, Color.SteelBlue, SymbolType.Default)
 
@@ -847,7 +847,7 @@ Partial Public Class hunter
             zg2.GraphPane.XAxis.Scale.Max = UBound(data) + 1
             zg2.GraphPane.XAxis.Scale.Min = 0
 
-            zg2.GraphPane.XAxis.Scale.Max = UBound(data)
+            zg2.GraphPane.XAxis.Scale.Max = UBound(data) + 1
             zg2.IsShowPointValues = True
             ' AxisChange recalculates the axes for the new curves before Invalidate repaints, so
             ' the order matters.

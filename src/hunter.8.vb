@@ -1591,10 +1591,14 @@ Partial Public Class hunter
             ' GetResponse throws for HTTP error statuses as well as for network failures, so a 414
             ' or any other error status is handled in the Catch.
             res = req.GetResponse()
-            Dim sr As New StreamReader(res.GetResponseStream())
+            Dim sourcecode As String = Nothing
+            Using res
+                Using sr As New StreamReader(res.GetResponseStream())
 
-            ' The whole response body is read into one string before parsing.
-            Dim sourcecode As String = sr.ReadToEnd()
+                    ' The whole response body is read into one string before parsing.
+                    sourcecode = sr.ReadToEnd()
+                End Using
+            End Using
 
             ' The response is parsed first and then passed through updateschema. The Horse move
             ' comes after both so that it works on the final set of columns.

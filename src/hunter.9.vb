@@ -1156,13 +1156,13 @@ Partial Public Class hunter
 
         ' The win filters are added on every query, whatever the slots contain.
         parameterstring = parameterstring & "&filter=win,nis"
-        ' The NumericUpDown values are converted with the current culture. In a culture that
-        ' writes a decimal comma, that comma would join the field separators.
-        parameterstring = parameterstring & "&filter=win,bt," & minodds.Value & "," & maxodds.Value
+        ' The NumericUpDown values are converted with the invariant culture, so a decimal point
+        ' is always written and never joins the field separators.
+        parameterstring = parameterstring & "&filter=win,bt," & minodds.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & maxodds.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
         ' The place odds range is applied only when useplacec is ticked. Otherwise place prices
         ' are not limited.
         If useplacec.Checked = True Then
-            parameterstring = parameterstring & "&filter=place,bt," & minodds2.Value & "," & maxodds2.Value
+            parameterstring = parameterstring & "&filter=place,bt," & minodds2.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & maxodds2.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
         Else
         End If
         ' Both favourite-rank filters are always sent. Any selection other than "=" or "<=",
@@ -1219,8 +1219,12 @@ Partial Public Class hunter
             queryWatch.Stop()
             ToastNotification.Show(Me, "Query Time = " & queryWatch.ElapsedMilliseconds & " Milliseconds", Nothing, 3000, eToastGlowColor.Green, eToastPosition.TopLeft)
 
-            Dim reader As New System.IO.StreamReader(myHttpWebResponse.GetResponseStream())
-            Dim responsestring As String = reader.ReadToEnd
+            Dim responsestring As String = ""
+            Using myHttpWebResponse
+                Using reader As New System.IO.StreamReader(myHttpWebResponse.GetResponseStream())
+                    responsestring = reader.ReadToEnd
+                End Using
+            End Using
             racecardsdt = GetDataTableFromJsonStringRaceCards(responsestring)
             ' updateschema runs on the parsed table before anything else touches it. The profit
             ' loop reads the win, place, result and result_place columns by name.

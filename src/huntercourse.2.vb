@@ -137,11 +137,13 @@ Partial Public Class huntercourse
 
                 ' The gradient spans the form's client area, not the cell, so the shade depends on
                 ' where the bar sits on the form.
-                e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(ClientRectangle, Color.White, Color.LimeGreen, Drawing2D.LinearGradientMode.Horizontal),
-                                         e.CellBounds.X + centrewidth,
-                                         e.CellBounds.Y + 2,
-                                         LbarWidth,
-                                         e.CellBounds.Height - 4)
+                Using gradBrush As New Drawing2D.LinearGradientBrush(ClientRectangle, Color.White, Color.LimeGreen, Drawing2D.LinearGradientMode.Horizontal)
+                    e.Graphics.FillRectangle(gradBrush,
+                                             e.CellBounds.X + centrewidth,
+                                             e.CellBounds.Y + 2,
+                                             LbarWidth,
+                                             e.CellBounds.Height - 4)
+                End Using
 
             Else
 
@@ -150,15 +152,19 @@ Partial Public Class huntercourse
                 ' 25 = 6.25, which becomes 6 and starts at x 19.
                 Dim Lcenterwidth As Integer = centrewidth - LbarWidth
 
-                e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(ClientRectangle, Color.Red, Color.White, Drawing2D.LinearGradientMode.Horizontal),
-                                         e.CellBounds.X + Lcenterwidth,
-                                         e.CellBounds.Y + 2,
-                                         LbarWidth,
-                                         e.CellBounds.Height - 4)
+                Using gradBrush As New Drawing2D.LinearGradientBrush(ClientRectangle, Color.Red, Color.White, Drawing2D.LinearGradientMode.Horizontal)
+                    e.Graphics.FillRectangle(gradBrush,
+                                             e.CellBounds.X + Lcenterwidth,
+                                             e.CellBounds.Y + 2,
+                                             LbarWidth,
+                                             e.CellBounds.Height - 4)
+                End Using
 
             End If
             'drawing progbar text
             e.Graphics.DrawString(value.ToString, e.CellStyle.Font, Brush2, e.CellBounds.X + (e.CellBounds.Width / 2) - 5, e.CellBounds.Y + 2)
+            Brush1.Dispose()
+            Brush2.Dispose()
 
             ' This stops the grid's default painting from drawing the cell's own content over the
             ' bar.
@@ -199,7 +205,7 @@ Partial Public Class huntercourse
                 Try
 
 
-                    Dim pck As ExcelPackage = New ExcelPackage()
+                    Using pck As ExcelPackage = New ExcelPackage()
                     Dim wb As ExcelWorkbook = pck.Workbook
                     Dim ws As ExcelWorksheet
 
@@ -219,6 +225,7 @@ Partial Public Class huntercourse
 
                     Dim fi As New IO.FileInfo(SaveFileDialog1.FileName)
                     pck.SaveAs(fi)
+                    End Using
 
                     MessageBox.Show("Back Test Data Saved Succesfully !")
 
@@ -274,7 +281,7 @@ Partial Public Class huntercourse
                     For i = 0 To c - 1
 
                         If Not Convert.IsDBNull(Row(i)) Then
-                            sw.Write(Row(i))
+                            sw.Write(CsvField(Row(i).ToString(), separator))
                         Else
                             sw.Write("")
                         End If
@@ -355,5 +362,12 @@ Partial Public Class huntercourse
         End Try
 
     End Sub
+
+    Private Function CsvField(ByVal text As String, ByVal separator As String) As String
+        If text.Contains(separator) OrElse text.Contains("""") OrElse text.Contains(vbCr) OrElse text.Contains(vbLf) Then
+            Return """" & text.Replace("""", """""") & """"
+        End If
+        Return text
+    End Function
 
 End Class

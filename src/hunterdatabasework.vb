@@ -345,7 +345,7 @@ Module hunterdatabasework
 
         Try
             conn.Open()
-            cmd.ExecuteReader()
+            cmd.ExecuteNonQuery()
 
             savelog("Bet Deleted from database - query = " & stm)
 
@@ -384,7 +384,7 @@ Module hunterdatabasework
 
         Try
             conn.Open()
-            cmd.ExecuteReader()
+            cmd.ExecuteNonQuery()
 
             savelog("Group Deleted from database - query = " & stm)
 

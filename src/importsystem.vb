@@ -180,6 +180,7 @@ Public Class importsystem
     Private Sub ButtonX4_Click(sender As Object, e As EventArgs) Handles ButtonX4.Click
         ' A grid row must be current. The profile and system names come from that row's cells,
         ' including the hidden Profile column.
+        If grid.CurrentRow Is Nothing Then Exit Sub
         Dim selectedindex As Integer = grid.CurrentRow.Index
         Dim temprofile As String = grid.Rows(selectedindex).Cells("Profile").Value.ToString
         Dim systemname As String = grid.Rows(selectedindex).Cells("System").Value.ToString

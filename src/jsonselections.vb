@@ -558,8 +558,14 @@ Module jsonselections
 
             response = request.GetResponse()
 
-            Dim reader As IO.StreamReader = New IO.StreamReader(response.GetResponseStream())
-            Dim docs As String = reader.ReadToEnd()
+            Dim docs As String = ""
+            Try
+                Dim reader As IO.StreamReader = New IO.StreamReader(response.GetResponseStream())
+                docs = reader.ReadToEnd()
+                reader.Close()
+            Finally
+                response.Close()
+            End Try
 
             ' This is an exact match on the whole body, while the "No selections found" check
             ' below matches a substring anywhere in the body.

@@ -320,11 +320,11 @@ Module layhipro
                 sessionstart = system8start
             End If
 
-            ' When the stored start has run past the rows, it moves back by one and is stored
-            ' again. With 5 rows and a start of 7 it becomes 6, one step per call.
+            ' When the stored start has run past the rows, it moves back to the bet after the
+            ' last row and is stored again. With 5 rows and a start of 7 it becomes 6.
             If rCProfit.Length < sessionstart - 1 Then
                 '// then session has been reset or bets runnign out has been amended.
-                sessionstart = sessionstart - 1
+                sessionstart = rCProfit.Length + 1
                 If system = "System1" Then
                     system1start = sessionstart
                 End If

@@ -317,12 +317,12 @@ Module laykelly
                 If system = "System7" Then startnumber = system7start
                 If system = "System8" Then startnumber = system8start
 
-                ' A stored start more than one past the last bet is stepped back by one and
-                ' written back. A start exactly one past the last bet makes the loop below run
+                ' A stored start more than one past the last bet is stepped back to one past the
+                ' last bet and written back. A start exactly one past the last bet makes the loop below run
                 ' zero times, so the session reports zero counts and the latest bank as its
                 ' start.
                 If ccp.Length < startnumber - 1 Then
-                    startnumber = startnumber - 1
+                    startnumber = ccp.Length + 1
                     If system = "System1" Then system1start = startnumber
                     If system = "System2" Then system2start = startnumber
                     If system = "System3" Then system3start = startnumber

@@ -380,10 +380,10 @@ Module laymixed
                         systemsessionend = system8start
                     End If
 
-                    ' When the table is shorter than the stored start, the start is moved back by
-                    ' one and stored again.
+                    ' When the table is shorter than the stored start, the start is moved back to
+                    ' the row after the last row and stored again.
                     If cprofit1.Length < systemsessionend - 1 Then
-                        systemsessionend = systemsessionend - 1
+                        systemsessionend = cprofit1.Length + 1
                         If system = "System1" Then
                             system1start = systemsessionend
 

@@ -71,7 +71,7 @@ Module layxyz
         ' unit. For example, a bank of 200 at 2 gives 4, so a multiplier of 1.5 stakes 6.00.
         amount = setup_startbank / 100 * settings.layxyzper
 
-        bettostake = Math.Round(layxyzseries(seriesplace) * amount, 2)
+        If layxyzseries_usedbackxyzlength > 0 Then bettostake = Math.Round(layxyzseries(seriesplace) * amount, 2)
 
         'ready
 

@@ -216,8 +216,10 @@ Partial Module loadmarketsbetdaq
             Next
 
         Catch ex As Exception
-            ' Any exception ends the whole load. Rows already added to allraces stay in it.
+            ' Any exception ends the whole load and is logged. Rows already added to allraces stay
+            ' in it.
             Dim errstring As String = ex.Message
+            savelog("There was an error loading the USA markets. The Error was - " & errstring)
         Finally
             setdefault()
 
@@ -409,8 +411,10 @@ Partial Module loadmarketsbetdaq
             Next
 
         Catch ex As Exception
-            ' Any exception ends the load. Rows added before the failure remain in allraces.
+            ' Any exception ends the load and is logged. Rows added before the failure remain in
+            ' allraces.
             Dim errstring As String = ex.Message
+            savelog("There was an error loading the AUS markets. The Error was - " & errstring)
         Finally
 
             setdefault()
@@ -593,6 +597,7 @@ Partial Module loadmarketsbetdaq
 
         Catch ex As Exception
             Dim errstring As String = ex.Message
+            savelog("There was an error loading the NZL markets. The Error was - " & errstring)
         Finally
             setdefault()
 

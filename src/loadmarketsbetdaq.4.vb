@@ -165,9 +165,10 @@ Partial Module loadmarketsbetdaq
                 End If
             Next
         Catch ex As Exception
-            ' The error is kept only in a local variable. Rows already added before the failure
-            ' stay in allraces.
+            ' The error ends the load and is logged. Rows already added before the failure stay
+            ' in allraces.
             Dim errormsg = ex.Message
+            savelog("There was an error loading the UAE markets. The Error was - " & errormsg)
 
         Finally
             setdefault()
@@ -325,6 +326,7 @@ Partial Module loadmarketsbetdaq
             Next
         Catch ex As Exception
             Dim errormsg = ex.Message
+            savelog("There was an error loading the SIN markets. The Error was - " & errormsg)
 
         Finally
             setdefault()
@@ -488,8 +490,9 @@ Partial Module loadmarketsbetdaq
                 End If
             Next
         Catch ex As Exception
-            ' The error is only captured locally, and any rows added so far remain in allraces.
+            ' The error is logged, and any rows added so far remain in allraces.
             Dim errormsg = ex.Message
+            savelog("There was an error loading the SWE markets. The Error was - " & errormsg)
 
         Finally
             setdefault()

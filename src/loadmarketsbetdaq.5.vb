@@ -226,7 +226,7 @@ Partial Module loadmarketsbetdaq
 
 
                                     drs("4 TBP") = listids(counters1)
-                                    drs("4 TBP_BSP") = fourp
+                                    drs("4 TBP_BSP") = listbsp(counters1)
 
 
                                 End If
@@ -471,7 +471,7 @@ Partial Module loadmarketsbetdaq
 
 
                                     drs("4 TBP") = listids(counters1)
-                                    drs("4 TBP_BSP") = fourp
+                                    drs("4 TBP_BSP") = listbsp(counters1)
 
 
                                 End If

@@ -222,9 +222,9 @@ Partial Module loadmarketsbetdaq
             Next
 
         Catch ex As Exception
-            ' Any failure ends the load without being reported. Rows added before the failure
-            ' remain.
+            ' Any failure ends the load and is logged. Rows added before the failure remain.
             Dim tst As String = ex.Message
+            savelog("There was an error loading the UK forecast greyhound markets. The Error was - " & tst)
 
         Finally
 
@@ -456,9 +456,9 @@ Partial Module loadmarketsbetdaq
             Next
 
         Catch ex As Exception
-            ' Any failure ends the load without being reported. Rows added before the failure
-            ' remain.
+            ' Any failure ends the load and is logged. Rows added before the failure remain.
             Dim tst As String = ex.Message
+            savelog("There was an error loading the AUS greyhound markets. The Error was - " & tst)
 
         Finally
 

@@ -94,9 +94,9 @@ Partial Module loadmarketsbetdaq
                         Continue For
                     End If
 
-                    ' If this returns Nothing, the For Each below throws and the Catch ends the
-                    ' whole load.
+                    ' If this returns Nothing, this league is skipped.
                     bfn = ba.getEvents(ev.eventId)
+                    If bfn Is Nothing Then Continue For
 
                     For Each bf As BettingAssistantBetdaqCom.Application.BfEvent In bfn
 
@@ -266,10 +266,9 @@ Partial Module loadmarketsbetdaq
                                             dr("4 TBP") = 0
                                             dr("EventID_BSP") = bnm2.bspMarket
                                             allraces.Rows.Add(dr)
-                                            ' Exit For here, unlike Continue For elsewhere, stops
-                                            ' scanning bnm1's remaining children. Markets listed
-                                            ' after Match Odds at this depth are not added.
-                                            Exit For
+                                            ' Continue For moves on to bnm1's remaining children,
+                                            ' so markets listed after Match Odds are still added.
+                                            Continue For
                                         End If
                                     End If
 

@@ -133,16 +133,15 @@ Partial Module loadmarketsbetdaq
 
                 objTypes2 = ba.getEvents(ev.eventId)
 
-                ' If getEvents returns Nothing at this or any deeper level, the For Each throws.
-                ' The Catch then ends the whole load, and the rows already added stay in the
-                ' table.
-                For Each ev2 In objTypes2
+                ' If getEvents returns Nothing at this or any deeper level, that level is treated
+                ' as empty and the load carries on.
+                For Each ev2 In If(objTypes2, New Object() {})
 
                     'now get the race listing
 
                     objTypes3 = ba.getEvents(ev2.eventId)
 
-                    For Each ev3 In objTypes3
+                    For Each ev3 In If(objTypes3, New Object() {})
 
                         If selallsoccermo = True Then
                             If ev3.eventName = "Match Odds" Then
@@ -225,7 +224,7 @@ Partial Module loadmarketsbetdaq
                         'now get the contents of each race
                         objTypes4 = ba.getEvents(ev3.eventId)
 
-                        For Each ev4 In objTypes4
+                        For Each ev4 In If(objTypes4, New Object() {})
 
                             If selallsoccermo = True Then
                                 If ev4.eventName = "Match Odds" Then
@@ -299,7 +298,7 @@ Partial Module loadmarketsbetdaq
 
                             ' This is the deepest level walked. Nodes here are checked by name
                             ' only and never expanded.
-                            For Each ev5 As Object In objTypes5
+                            For Each ev5 As Object In If(objTypes5, New Object() {})
 
                                 If selallsoccermo = True Then
                                     If ev5.eventName = "Match Odds" Then
@@ -314,11 +313,9 @@ Partial Module loadmarketsbetdaq
                                         row("EventID_BSP") = ev5.bspMarket
 
                                         globallaodmarkets.allracesNEW.Rows.Add(row)
-                                        ' At this deepest level, Match Odds uses Exit For rather
-                                        ' than Continue For. Any Both Teams To Score or Over/Under
-                                        ' market listed after it among the same siblings is never
-                                        ' added.
-                                        Exit For
+                                        ' Continue For moves on to the next sibling market, as at
+                                        ' the other levels.
+                                        Continue For
                                     End If
                                 End If
 
@@ -383,6 +380,7 @@ skipsplit:
 
         Catch ex As Exception
             Dim thestring = ex.Message()
+            savelog("There was an error loading the soccer markets. The Error was - " & thestring)
 
         Finally
 
@@ -490,15 +488,15 @@ skipsplit:
 
                 objTypes2 = ba.getEvents(ev.eventId)
 
-                ' If getEvents returns Nothing for a competition or any child, the For Each
-                ' throws. The Catch then stops the remaining tennis load.
-                For Each ev2 In objTypes2
+                ' If getEvents returns Nothing for a competition or any child, that level is
+                ' treated as empty and the load carries on.
+                For Each ev2 In If(objTypes2, New Object() {})
 
                     'now get the race listing
 
                     objTypes3 = ba.getEvents(ev2.eventId)
 
-                    For Each ev3 In objTypes3
+                    For Each ev3 In If(objTypes3, New Object() {})
 
                         ' Only the first "Match Betting" or "Winner" market under a match is
                         ' added. Exit For then leaves this level and moves on to the next ev2. A
@@ -545,7 +543,7 @@ skipsplit:
                         'now get the contents of each race
                         objTypes4 = ba.getEvents(ev3.eventId)
 
-                        For Each ev4 In objTypes4
+                        For Each ev4 In If(objTypes4, New Object() {})
 
                             ' At this level, the match name is taken from ev3. Exit For stops
                             ' after the first match market, so each parent gets at most one row
@@ -581,7 +579,7 @@ skipsplit:
                             ' market found here is ignored.
                             objTypes5 = ba.getEvents(ev4.eventId)
 
-                            For Each ev5 As Object In objTypes5
+                            For Each ev5 As Object In If(objTypes5, New Object() {})
 
                                 If ev5.eventName = "Match Betting" Then
                                     Dim vscheck = ev4.eventName.Replace("(I/R)", "")
@@ -619,6 +617,7 @@ skipsplit:
 
         Catch ex As Exception
             Dim thestring = ex.Message()
+            savelog("There was an error loading the tennis markets. The Error was - " & thestring)
 
         Finally
 

@@ -241,10 +241,11 @@ Partial Module loadmarketsbetdaq
                 Next
             Next
         Catch ex As Exception
-            ' Failures are swallowed here, so a partial load looks the same to the caller as a
-            ' complete one.
+            ' Failures end the load and are logged, so a partial load can be told from a complete
+            ' one.
             Dim messy As String
             messy = ex.Message
+            savelog("There was an error loading the UK meetings. The Error was - " & messy)
         Finally
             setdefault()
         End Try
@@ -462,6 +463,7 @@ Partial Module loadmarketsbetdaq
         Catch ex As Exception
             Dim messy As String
             messy = ex.Message
+            savelog("There was an error loading the IRE meetings. The Error was - " & messy)
         Finally
             setdefault()
         End Try

@@ -242,7 +242,7 @@ Partial Module loadmarketsbetfair
             Next
 
         Catch ex As Exception
-
+            logging.savelog("There was an error loading the USA markets. The Error was - " + ex.Message)
         Finally
 
             setculturevb.setdefault()
@@ -451,8 +451,8 @@ Partial Module loadmarketsbetfair
 
             Next
 
-        Catch
-
+        Catch ex As Exception
+            logging.savelog("There was an error loading the RPGTV greyhound markets. The Error was - " + ex.Message)
         Finally
 
             setculturevb.setdefault()
@@ -648,8 +648,8 @@ Partial Module loadmarketsbetfair
 
             Next
 
-        Catch
-
+        Catch ex As Exception
+            logging.savelog("There was an error loading the SIS greyhound markets. The Error was - " + ex.Message)
         Finally
 
             setculturevb.setdefault()
@@ -847,8 +847,8 @@ Partial Module loadmarketsbetfair
 
             Next
 
-        Catch
-
+        Catch ex As Exception
+            logging.savelog("There was an error loading the TRP greyhound markets. The Error was - " + ex.Message)
         Finally
 
             setculturevb.setdefault()

@@ -64,8 +64,8 @@ Partial Module loadmarketsbetfair
                     If checkcoursedets(market.eventName, courselist) = True Then
                         If checkcoursedets(market.eventName, courselistx) = True Then Continue For
                         ' If getEvents returns Nothing here, the next line throws outside the
-                        ' inner Try. The bare outer Catch then ends the whole load without
-                        ' logging, so later markets are skipped too.
+                        ' inner Try. The outer Catch then logs the error and ends the whole
+                        ' load, so later markets are skipped too.
                         events = ba.getEvents(market.eventId)
 
                         ' This is an upper bound, not a count. An empty events array gives -1,
@@ -147,10 +147,11 @@ Partial Module loadmarketsbetfair
 
 
             Next
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the TRP forecast markets. The Error was - " & ex.Message)
         Finally
 
-            ' Runs on every exit, including the early Exit Sub and the swallowed exceptions, so
+            ' Runs on every exit, including the early Exit Sub and the caught exceptions, so
             ' setoriginal is always paired with setdefault.
             setdefault()
 
@@ -276,7 +277,8 @@ Partial Module loadmarketsbetfair
 
 
             Next
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the Sky Sports Racing forecast markets. The Error was - " & ex.Message)
         Finally
 
             setdefault()
@@ -403,7 +405,8 @@ Partial Module loadmarketsbetfair
 
 
             Next
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the PGR forecast markets. The Error was - " & ex.Message)
         Finally
 
             setdefault()
@@ -603,7 +606,8 @@ Partial Module loadmarketsbetfair
 
 
             Next
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the AUS markets. The Error was - " & ex.Message)
         Finally
 
             setdefault()

@@ -34,8 +34,8 @@ Partial Module loadmarketsbetfair
             Dim ev As Object() = Nothing
             ' The country node is found by an exact name match on "NZL", and its children are the
             ' per-course events. If several children carry that name, only the first is used. If
-            ' events is Nothing, the For Each throws and the outer Catch ends the load without
-            ' logging.
+            ' events is Nothing, the For Each throws and the outer Catch logs the error and ends
+            ' the load.
             events = ba.getEvents(7)
             Dim ke As BfEvent
             For Each ke In events
@@ -224,9 +224,10 @@ Partial Module loadmarketsbetfair
             Next
 
 
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the NZL markets. The Error was - " & ex.Message)
         Finally
-            ' The bare Catch above swallows every error without logging. Finally still restores
+            ' The Catch above logs any error that ends the load. Finally still restores
             ' the state set by setoriginal.
             setdefault()
         End Try
@@ -404,7 +405,8 @@ Partial Module loadmarketsbetfair
             Next
 
 
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the FRA markets. The Error was - " & ex.Message)
         Finally
             setdefault()
         End Try
@@ -568,7 +570,8 @@ Partial Module loadmarketsbetfair
             Next
 
 
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the GER markets. The Error was - " & ex.Message)
         Finally
             setdefault()
         End Try
@@ -781,7 +784,8 @@ Partial Module loadmarketsbetfair
             Next
 
 
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the RSA markets. The Error was - " & ex.Message)
         Finally
             setdefault()
         End Try

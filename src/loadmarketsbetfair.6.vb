@@ -10,8 +10,8 @@ Imports System.Text.Encoding
 Partial Module loadmarketsbetfair
     ''' <summary>
     ''' Adds one allraces row per distinct start time at each UAE course matched by uaecourses, with
-    ''' win, place and place-count market ids and their BSP ids. All errors are swallowed, and
-    ''' setdefault always runs on the way out.
+    ''' win, place and place-count market ids and their BSP ids. All errors are logged rather than
+    ''' thrown, and setdefault always runs on the way out.
     ''' </summary>
     Public Sub loaduaeRacesbetfair()
         Try
@@ -73,8 +73,8 @@ Partial Module loadmarketsbetfair
 
                 If checkarray(avEvent.eventName, uaecourses) Then
                     ' This call sits outside the inner Try. If it throws or returns Nothing, the
-                    ' outer Catch ends the whole sub silently and later courses are skipped. An
-                    ' empty result gives total = -1, zero-length arrays and no rows.
+                    ' outer Catch logs the error and ends the whole sub, so later courses are
+                    ' skipped. An empty result gives total = -1, zero-length arrays and no rows.
                     markets = ba.getEvents(avEvent.eventId)
                     Dim total As Integer = markets.Length - 1
 
@@ -236,7 +236,8 @@ Partial Module loadmarketsbetfair
             Next
 
 
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the UAE markets. The Error was - " & ex.Message)
         Finally
             Call setdefault()
         End Try
@@ -430,7 +431,8 @@ Partial Module loadmarketsbetfair
             Next
 
 
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the SIN markets. The Error was - " & ex.Message)
         Finally
             Call setdefault()
         End Try
@@ -625,7 +627,8 @@ Partial Module loadmarketsbetfair
             Next
 
 
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the SWE markets. The Error was - " & ex.Message)
         Finally
             Call setdefault()
         End Try
@@ -850,7 +853,8 @@ Partial Module loadmarketsbetfair
             Next
 
 
-        Catch
+        Catch ex As Exception
+            savelog("There was an error loading the AUS greyhound markets. The Error was - " & ex.Message)
         Finally
             Call setdefault()
         End Try

@@ -176,7 +176,9 @@ Partial Module loadmarketsbetfair
 
             Next
 
-        Catch
+        Catch ex As Exception
+
+            logging.savelog("There was an error fetching the NZL greyhound markets. The Error was - " & ex.Message)
 
         Finally
 
@@ -699,9 +701,9 @@ Partial Module loadmarketsbetfair
 
                                     For Each event2 In racingevent2
 
-                                        If evtn.eventName.Contains("Matches") Then
+                                        If event2.eventName.Contains("Matches") Then
 
-                                            racingmatches = ba.getEvents(evtn.eventId)
+                                            racingmatches = ba.getEvents(event2.eventId)
 
                                             For Each event3 In racingmatches
 
@@ -816,6 +818,7 @@ Partial Module loadmarketsbetfair
         Catch ex As Exception
             Dim test As String
             test = ex.Message
+            logging.savelog("There was an error fetching the tennis markets. The Error was - " & ex.Message)
         Finally
 
             setculturevb.setdefault()

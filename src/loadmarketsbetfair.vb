@@ -409,8 +409,9 @@ Partial Module loadmarketsbetfair
                 End If
             Next
         Catch ex As Exception
-            ' Any other error ends the whole load without being logged.
+            ' Any other error ends the whole load and is logged.
             Dim str As String = ex.Message
+            savelog("There was an error loading the UK meetings. The Error was - " & str)
         Finally
             setculturevb.setdefault()
         End Try
@@ -645,6 +646,7 @@ Partial Module loadmarketsbetfair
                 End If
             Next
         Catch ex As Exception
+            savelog("There was an error loading the IRE meetings. The Error was - " & ex.Message)
         Finally
             ' Culture is restored on every exit path.
             setculturevb.setdefault()

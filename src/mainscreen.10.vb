@@ -55,6 +55,18 @@ Partial Public Class mainscreen
 
     Private Async Function connectAsync() As Task
 
+        If FastResultsVariables._signalRConnection IsNot Nothing Then
+            ' A connection still starting (a tick comes every 5 s) is left to finish; stopping it
+            ' would abort every start that takes longer than a tick.
+            If FastResultsVariables._signalRConnection.State = Microsoft.AspNet.SignalR.Client.ConnectionState.Connecting Then Exit Function
+            RemoveHandler FastResultsVariables._signalRConnection.StateChanged, AddressOf HubConnection_StateChanged
+            Try
+                FastResultsVariables._signalRConnection.Stop()
+                FastResultsVariables._signalRConnection.Dispose()
+            Catch
+            End Try
+        End If
+
         FastResultsVariables._signalRConnection = New HubConnection(FastResultsVariables.url)
 
         AddHandler FastResultsVariables._signalRConnection.StateChanged, AddressOf HubConnection_StateChanged

@@ -491,7 +491,7 @@ Partial Public Class mainscreen
                 If selections1.Length > 4 Then
                     ' All four branches set True and exit. Any returned record with more than four
                     ' fields counts as a result, whatever its value at index 8.
-                    If selections1(8) = "V" Then
+                    If selections1.Length < 9 OrElse selections1(8) = "V" Then
                         thereareresults = True
                         Exit Sub
                     ElseIf selections1(8) = "C" Then

@@ -539,7 +539,7 @@ Partial Public Class mainscreen
             End If
 
             ' This is reached only if every loader returned normally. An exception in any of them
-            ' skips the remaining loads and displayraces, and goes straight to the Finally.
+            ' skips the remaining loads and displayraces, and is reported and logged before the Finally.
             displayraces()
             racelist.Focus()
             ' Resetting the bar to 0 leaves it empty between refreshes, whether or not it reached
@@ -549,7 +549,9 @@ Partial Public Class mainscreen
             savelog("Initial Race List Loaded")
 
         Catch ex As Exception
-
+            ToastNotification.Show(Me, "Unable to Load Race List",
+                       Nothing, 5000, eToastGlowColor.Red, eToastPosition.TopCenter)
+            savelog("Unable to Load Race List - Error Message Reads" & ex.Message)
         Finally
             comtimer.Start()
         End Try

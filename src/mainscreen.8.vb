@@ -506,7 +506,7 @@ Partial Public Class mainscreen
 
                     selectiondialog.info.Text = "This will add the selection to the Selection List for System " & (e.ColumnIndex - 6) & ". Do you wish to do this ?"
                     selectiondialog.Text = "Add Selection to System " & (e.ColumnIndex - 6) & " ?"
-                    Dim bek As String = marketdata.CurrentRow.Cells(0).Value.ToString
+                    Dim bek As String = Convert.ToString(marketdata.CurrentRow.Cells(0).Value)
 
                     If bek = "" Then
                         Using New Centered_MessageBox(Me)
@@ -537,7 +537,7 @@ Partial Public Class mainscreen
                     ' The name comes from column 0 of the current row, not from e.RowIndex. It is
                     ' upper-cased before the duplicate check, so the check and the stored entry
                     ' use the same case.
-                    Dim bek As String = marketdata.CurrentRow.Cells(0).Value.ToString.ToUpper
+                    Dim bek As String = Convert.ToString(marketdata.CurrentRow.Cells(0).Value).ToUpper
                     Dim col As Integer = e.ColumnIndex
 
                     If bek = "" Then
@@ -614,7 +614,7 @@ Partial Public Class mainscreen
 
                 Else
 
-                    Dim bek As String = marketdata.CurrentRow.Cells(0).Value.ToString.ToUpper
+                    Dim bek As String = Convert.ToString(marketdata.CurrentRow.Cells(0).Value).ToUpper
                     Dim col As Integer = e.ColumnIndex
 
                     If bek = "" Then

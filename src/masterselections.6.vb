@@ -164,11 +164,12 @@ Partial Public Class masterselections
             Dim datasource As String = url
             Dim request As WebRequest
             request = WebRequest.Create(datasource)
-            Dim response As WebResponse
-            response = request.GetResponse()
-            Dim resreader As New StreamReader(response.GetResponseStream())
-
-            Dim reader As New System.IO.StringReader(resreader.ReadToEnd)
+            Dim reader As System.IO.StringReader
+            Using response As WebResponse = request.GetResponse()
+                Using resreader As New StreamReader(response.GetResponseStream())
+                    reader = New System.IO.StringReader(resreader.ReadToEnd)
+                End Using
+            End Using
 
             Dim dset As New DataSet
             ' Auto mode infers the schema, so each repeated Tipster element becomes a row of a
@@ -180,7 +181,7 @@ Partial Public Class masterselections
                 ToastNotification.Show(mainscreen, "No Selections found. Try again later.", Nothing, 5000, eToastGlowColor.Blue, eToastPosition.TopCenter)
             End If
 
-            If connectiontable.Rows.Count = 0 Then
+            If dset.Tables.Contains("Tipster") AndAlso connectiontable.Rows.Count = 0 Then
                 ToastNotification.Show(mainscreen, "No Selections found. Try again later.", Nothing, 5000, eToastGlowColor.Blue, eToastPosition.TopCenter)
             End If
 

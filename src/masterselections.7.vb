@@ -293,7 +293,13 @@ Partial Public Class masterselections
             Exit Sub
         Else
             If SaveFileDialog1.FileName <> "" Then
-                Dim swr As New StreamWriter(SaveFileDialog1.FileName)
+                Dim swr As StreamWriter = Nothing
+                Try
+                    swr = New StreamWriter(SaveFileDialog1.FileName)
+                Catch ex As IOException
+                    MessageBox.Show("Unable To Save File.")
+                    Exit Sub
+                End Try
 
                 ' The header line writes the separator after every column name, the last one
                 ' included. Columns a, b and c with ";" give "a;b;c;".
@@ -320,7 +326,11 @@ Partial Public Class masterselections
                         ' DBNull becomes an empty field, so every line keeps one field per column
                         ' and stays aligned with the header.
                         If Not Convert.IsDBNull(row(ii)) Then
-                            swr.Write(row(ii))
+                            Dim cell As String = row(ii).ToString
+                            If cell.Contains(SeparatorValue) Or cell.Contains("""") Or cell.Contains(vbCr) Or cell.Contains(vbLf) Then
+                                cell = """" & cell.Replace("""", """""") & """"
+                            End If
+                            swr.Write(cell)
                         Else
                             swr.Write("")
                         End If

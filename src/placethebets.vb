@@ -1485,6 +1485,9 @@ Module placethebets
                 Exit Sub
             End If
 
+            If splay = True Then
+                betsplacedodds(0) = layodds(0)
+            End If
             ' For a back WIN bet, betsplacedodds(0) already holds the win back price.
             If lq = 1 Or lq = 11 Or lq = 21 Then 'win
                 betsplaced(0) = Math.Round(stake, 2)

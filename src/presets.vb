@@ -464,6 +464,8 @@ Public Class presets
             siteResponse = siteRequest.GetResponse()
             Dim siteStream As System.IO.StreamReader = New System.IO.StreamReader(siteResponse.GetResponseStream())
             Dim reader As New System.IO.StringReader(siteStream.ReadToEnd)
+            siteStream.Close()
+            siteResponse.Close()
             Dim xmlImportFile As New DataSet
             xmlImportFile.ReadXml(reader, XmlReadMode.Auto)
             If xmlImportFile.Tables.Contains("Preset") Then
@@ -635,6 +637,8 @@ Public Class presets
             siteResponse = siteRequest.GetResponse()
             Dim siteStream As System.IO.StreamReader = New System.IO.StreamReader(siteResponse.GetResponseStream())
             Dim reader As New System.IO.StringReader(siteStream.ReadToEnd)
+            siteStream.Close()
+            siteResponse.Close()
             Dim xmlImportFile As New DataSet
             xmlImportFile.ReadXml(reader, XmlReadMode.Auto)
             If xmlImportFile.Tables.Contains("Preset") Then

@@ -586,7 +586,7 @@ Public Class presetsdogs
                         o9v = lines(i3v).Substring(od9v + 5, lines(i3v).Length - 5).ToUpper
                     End If
                 Catch
-                    od9v = 0
+                    o9v = 0
                 End Try
 
             Next
@@ -674,6 +674,8 @@ Public Class presetsdogs
             response = request.GetResponse()
             Dim oReader As New IO.StreamReader(response.GetResponseStream())
             Dim txtReader As New IO.StringReader(oReader.ReadToEnd())
+            oReader.Close()
+            response.Close()
 
             Dim ds As New DataSet
             ds.ReadXml(txtReader, XmlReadMode.Auto)
@@ -903,6 +905,8 @@ Public Class presetsdogs
             response = request.GetResponse()
             Dim oReader As New IO.StreamReader(response.GetResponseStream())
             Dim txtReader As New IO.StringReader(oReader.ReadToEnd())
+            oReader.Close()
+            response.Close()
 
             Dim ds As New DataSet
             ds.ReadXml(txtReader, XmlReadMode.Auto)

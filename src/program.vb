@@ -394,12 +394,16 @@ Partial Public Class mainscreen
             racelist.Focus()
             ProgressBar1.Value = 0
         Catch ex As Exception
-
+            ProgressBar1.Value = 0
+            ToastNotification.Show(Me, "Unable to Load Race List",
+                       Nothing, 5000, eToastGlowColor.Red, eToastPosition.TopCenter)
+            savelog("Unable to Load Race List - Error Message Reads" & ex.Message)
         End Try
 
         ' This sits outside the Try, so the timer is restarted whether loading completed or threw.
-        ' A thrown exception also skips displayraces, leaving the grid unbound and the bar
-        ' part-filled.
+        ' A thrown exception also skips displayraces, leaving the grid unbound; the bar is
+        ' cleared, and the error is shown without a modal box (this runs from the betting loop)
+        ' and logged.
         If newtimer = True Then
             comtimer.Start()
         End If

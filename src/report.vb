@@ -3,6 +3,7 @@ Public Class report
     ''' Holds the eight summary rows shown in the grid. Its columns exist only after setuprecord2.
     ''' </summary>
     Dim recordtablebreak As New DataTable
+    Dim profitfont As New Font("Arial", 9, FontStyle.Bold)
     Private Sub report_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         record2.BackgroundColor = Color.White
     End Sub
@@ -574,13 +575,13 @@ Public Class report
                 ' Positive profit is navy, zero is black and negative is maroon, all in bold.
                 If e.Value > 0 Then
                     e.CellStyle.ForeColor = Color.Navy
-                    e.CellStyle.Font = New Font("Arial", 9, FontStyle.Bold)
+                    e.CellStyle.Font = profitfont
                 ElseIf e.Value = 0 Then
                     e.CellStyle.ForeColor = Color.Black
-                    e.CellStyle.Font = New Font("Arial", 9, FontStyle.Bold)
+                    e.CellStyle.Font = profitfont
                 Else
                     e.CellStyle.ForeColor = Color.Maroon
-                    e.CellStyle.Font = New Font("Arial", 9, FontStyle.Bold)
+                    e.CellStyle.Font = profitfont
                 End If
             End If
             If e.ColumnIndex = record2.Columns("No. Of Bets").Index Then

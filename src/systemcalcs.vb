@@ -55,8 +55,8 @@ Module systemcalcs
         If settings.includecancel = True Then
             ' With includecancel on, CANCEL, VOID and LAPSED legs are kept only when they have
             ' non-zero odds and a Batch containing '#', so tagged multi-leg batches keep all their
-            ' legs. Rows come back oldest first, and the batch grouping below depends on that
-            ' order keeping the legs of one batch next to each other.
+            ' legs. Rows come back oldest first, so the legs of each batch are gathered below
+            ' in date order.
             includecancel = "SELECT * FROM log WHERE Profile = @profile AND Mastersystem=@system AND Notes=@notes AND ((Result='Won' OR Result='Lost' OR Result='Awaits' or Result='Assume Won' or Result='Assume Lost') OR ((Result='CANCEL' OR Result='VOID' OR Result ='LAPSED') AND Odds <> 0 AND Batch LIKE '%#%')) ORDER BY DateTime(Date) ASC"
         Else
             includecancel = "SELECT * FROM log WHERE Profile = @profile AND Mastersystem=@system AND Notes=@notes AND (Result='Won' OR Result='Lost' OR Result='Awaits' or Result='Assume Won' or Result='Assume Lost') ORDER BY Datetime(Date) ASC"
@@ -80,9 +80,10 @@ Module systemcalcs
 
 
         Catch ex As SQLiteException
-            ' On a database error the failure is only logged. dt stays empty and the method
-            ' carries on with no display rows; the Finally closes the connection either way.
+            ' On a database error the failure is logged and an empty table is returned, so the
+            ' stored stakes and screens keep their last values; the Finally closes the connection either way.
             savelog("Unable to get data for System - " & system & "-" & ex.Message() & " Time -" & Date.Now.ToLongTimeString())
+            Return New DataTable
 
         Finally
             sqlConnection1.Close()
@@ -124,7 +125,7 @@ Module systemcalcs
         Dim cnt As Integer = 0
 
         ' Walks the logged legs in date order and emits at most one display row per distinct Batch
-        ' value. cnt tracks the first row not yet absorbed into a batch, separately from this For
+        ' value. cnt counts the rows absorbed into batches, separately from this For
         ' Each.
         For Each dr As DataRow In dt.Rows
 
@@ -166,11 +167,10 @@ Module systemcalcs
                 'NEED TO PULL ALL BATCH NUMBERS OTHERWISE LARGER REFINES NOT WORKING ON LARGE ONES.
 
                 Dim forcnt As Integer = 0
-                ' Collects the run of consecutive rows, from cnt onward, whose Batch equals this
-                ' one. At most 51 rows (cnt to cnt + 50) are scanned, so a longer batch is cut
-                ' short. cnt is left on the first row of the next batch, which lines up only if
-                ' each batch's legs sit together in the query order.
-                For forcnt = cnt To cnt + 50
+                ' Collects every row whose Batch equals this one, scanning all rows in query
+                ' order, so legs of a batch are gathered even when other batches' legs sit
+                ' between them.
+                For forcnt = 0 To dt.Rows.Count - 1
                     If forcnt > dt.Rows.Count - 1 Then
                         cnt = cnt + 1
                         Exit For
@@ -186,7 +186,7 @@ Module systemcalcs
                         cnt = cnt + 1
 
                     Else
-                        Exit For
+                        Continue For
 
                     End If
 

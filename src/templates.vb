@@ -30,10 +30,15 @@ Public Class templates
             response = req.GetResponse
 
             ' Load into a stream
-            Dim stream As New StreamReader(response.GetResponseStream)
+            Dim xmlText As String = Nothing
+            Using response
+                Using stream As New StreamReader(response.GetResponseStream)
+                    xmlText = stream.ReadToEnd()
+                End Using
+            End Using
 
             'Convert the stream into a string (xmlData)
-            Dim xmlData As New StringReader(stream.ReadToEnd())
+            Dim xmlData As New StringReader(xmlText)
 
             'Instantiate a new DataSet
             Dim ds As New DataSet
@@ -214,10 +219,15 @@ Public Class templates
             response = req.GetResponse
 
             ' Load into a stream
-            Dim stream As New StreamReader(response.GetResponseStream)
+            Dim xmlText As String = Nothing
+            Using response
+                Using stream As New StreamReader(response.GetResponseStream)
+                    xmlText = stream.ReadToEnd()
+                End Using
+            End Using
 
             'Convert the stream into a string (xmlData)
-            Dim xmlData As New StringReader(stream.ReadToEnd())
+            Dim xmlData As New StringReader(xmlText)
 
             'Instantiate a new DataSet
             Dim ds As New DataSet

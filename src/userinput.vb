@@ -1,3 +1,4 @@
+Option Compare Text
 Imports System.Collections.Concurrent
 Imports System.Globalization
 Imports System.Net.WebSockets

@@ -265,10 +265,10 @@ Module backfixed
                 sessionstart = sessionresets.system8start
             End If
 
-            ' When the stored session start lies beyond the ledger, it is stepped back by one and
-            ' written back for this system.
+            ' When the stored session start lies beyond the ledger, it is moved back to just past
+            ' the last row and written back for this system.
             If cp.Length < sessionstart - 1 Then
-                sessionstart = sessionstart - 1
+                sessionstart = cp.Length + 1
                 If system = "System1" Then
                     sessionresets.system1start = sessionstart
                 End If

@@ -303,10 +303,10 @@ Module backlabouchere
                 start = sessionresets.system8start
 
             End If
-            ' A stored start past the end of the rows is stepped back by one and written back for
-            ' this system.
+            ' A stored start past the end of the rows is moved back to just past the last row and
+            ' written back for this system.
             If cprofitArray.Length < start - 1 Then
-                start = start - 1
+                start = cprofitArray.Length + 1
                 If system = "System1" Then
                     sessionresets.system1start = start
                 End If

@@ -430,11 +430,11 @@ Module backparlay
             If system = "System7" Then sessionstart = sessionresets.system7start
             If system = "System8" Then sessionstart = sessionresets.system8start
 
-            ' A stored start more than one row past the history is pulled back one row and saved
-            ' for this system.
+            ' A stored start more than one row past the history is pulled back to one row past it
+            ' and saved for this system.
             If cprofits.Length < sessionstart - 1 Then
 
-                sessionstart = sessionstart - 1
+                sessionstart = cprofits.Length + 1
 
                 If system = "System1" Then sessionresets.system1start = sessionstart
                 If system = "System2" Then sessionresets.system2start = sessionstart

@@ -467,10 +467,10 @@ Module backpercentage
                 sessionstart = system8start
             End If
 
-            ' A stored start more than one row past the end is moved back one row and saved for
-            ' this system. For example, with 5 rows a start of 7 becomes 6.
+            ' A stored start more than one row past the end is moved back to one row past the end
+            ' and saved for this system. For example, with 5 rows a start of 8 becomes 6.
             If cprofits.Length < sessionstart - 1 Then
-                sessionstart = sessionstart - 1
+                sessionstart = cprofits.Length + 1
                 If system = "System1" Then
                     system1start = sessionstart
                 End If

@@ -362,10 +362,10 @@ Module backpro
                 sessionstart = system8start
             End If
 
-            ' A stored start more than one row past the end is moved back one row and saved for
-            ' this system.
+            ' A stored start more than one row past the end is moved back to one row past the end
+            ' and saved for this system.
             If cprofits.Length < sessionstart - 1 Then
-                sessionstart = sessionstart - 1
+                sessionstart = cprofits.Length + 1
                 If system = "System1" Then
                     system1start = sessionstart
                 End If

@@ -263,11 +263,11 @@ Module backrecovery2
             If system = "System7" Then system1start = sessionresets.system7start
             If system = "System8" Then system1start = sessionresets.system8start
 
-            ' A stored start more than one past the last row is moved back by one and saved for
-            ' that system.
+            ' A stored start more than one past the last row is moved back to one past the last row
+            ' and saved for that system.
             If cpl.Length < system1start - 1 Then
 
-                system1start = system1start - 1
+                system1start = cpl.Length + 1
                 If system = "System1" Then sessionresets.system1start = system1start
                 If system = "System2" Then sessionresets.system2start = system1start
                 If system = "System3" Then sessionresets.system3start = system1start

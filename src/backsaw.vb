@@ -347,9 +347,9 @@ Module backsaw
 
 
             ' When the stored start lies more than one row past the end of the data, it is pulled
-            ' back by one and saved.
+            ' back to one row past the end and saved.
             If (sycprofit.Length) < (systemstart - 1) Then
-                systemstart = systemstart - 1
+                systemstart = sycprofit.Length + 1
                 If system = "System1" Then
                     sessionresets.system1start = systemstart
                 End If

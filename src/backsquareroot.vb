@@ -149,10 +149,10 @@ Module backsquareroot
             If system = "System6" Then systemstart = system6start
             If system = "System7" Then systemstart = system7start
             If system = "System8" Then systemstart = system8start
-            ' A session start lying beyond the rows is pulled back by one and stored back, one
-            ' step per call.
+            ' A session start lying beyond the rows is pulled back to one past the last row and
+            ' stored back.
             If cumm.Length < systemstart - 1 Then
-                systemstart = systemstart - 1
+                systemstart = cumm.Length + 1
                 If system = "System1" Then system1start = systemstart
                 If system = "System2" Then system2start = systemstart
                 If system = "System3" Then system3start = systemstart

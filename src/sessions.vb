@@ -404,10 +404,10 @@ Module layperrecoveryliab
             If system = "System7" Then z = system7start
             If system = "System8" Then z = system8start
 
-            ' If the stored start lies beyond the rows available, it is moved back by one and
-            ' saved.
+            ' If the stored start lies beyond the rows available, it is moved back to one past the
+            ' last row and saved.
             If cumprofits.Length < z - 1 Then
-                z = z - 1
+                z = cumprofits.Length + 1
                 If system = "System1" Then system1start = z
                 If system = "System2" Then system2start = z
                 If system = "System3" Then system3start = z
@@ -684,7 +684,7 @@ Module layupdown
             If system = "System8" Then z = system8start
 
             If cumprofits.Length < z - 1 Then
-                z = z - 1
+                z = cumprofits.Length + 1
                 If system = "System1" Then system1start = z
                 If system = "System2" Then system2start = z
                 If system = "System3" Then system3start = z

@@ -251,9 +251,9 @@ Module lay1point
             If system = "System8" Then sessionstart = sessionresets.system8start
 
             ' sessionstart is a one-based bet number. If there are fewer bets than sessionstart -
-            ' 1, it steps back by one and is stored for this system.
+            ' 1, it moves back to one past the last bet and is stored for this system.
             If procumulativeprofit.Length < sessionstart - 1 Then
-                sessionstart = sessionstart - 1
+                sessionstart = procumulativeprofit.Length + 1
                 If system = "System1" Then sessionresets.system1start = sessionstart
                 If system = "System2" Then sessionresets.system2start = sessionstart
                 If system = "System3" Then sessionresets.system3start = sessionstart

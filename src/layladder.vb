@@ -286,11 +286,11 @@ Module layladder
                 If system = "System7" Then startnumber = system7start
                 If system = "System8" Then startnumber = system8start
 
-                ' A stored start more than one past the last bet is stepped back by one and
-                ' written back. A start exactly one past the last bet runs the loop zero times
-                ' and reports the latest bank as the session start.
+                ' A stored start more than one past the last bet is stepped back to one past the
+                ' last bet and written back. A start exactly one past the last bet runs the loop
+                ' zero times and reports the latest bank as the session start.
                 If ccp.Length < startnumber - 1 Then
-                    startnumber = startnumber - 1
+                    startnumber = ccp.Length + 1
                     If system = "System1" Then system1start = startnumber
                     If system = "System2" Then system2start = startnumber
                     If system = "System3" Then system3start = startnumber

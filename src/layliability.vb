@@ -238,10 +238,10 @@ Module layliability
             If system = "System7" Then lstartindex = system7start
             If system = "System8" Then lstartindex = system8start
 
-            ' A start that lies beyond the rows is pulled back by one, and the new value is
-            ' written back for that system.
+            ' A start that lies beyond the rows is pulled back to one past the last row, and the
+            ' new value is written back for that system.
             If rRunningprofit.Length < (lstartindex - 1) Then
-                lstartindex = lstartindex - 1
+                lstartindex = rRunningprofit.Length + 1
                 If system = "System1" Then system1start = lstartindex
                 If system = "System2" Then system2start = lstartindex
                 If system = "System3" Then system3start = lstartindex

@@ -301,9 +301,10 @@ Module laymaria
             If system = "System6" Then place1 = sessionresets.system6start
             If system = "System7" Then place1 = sessionresets.system7start
             If system = "System8" Then place1 = sessionresets.system8start
-            ' A stored start more than one past the last bet is moved back by one and saved back.
+            ' A stored start more than one past the last bet is moved back to one past the last
+            ' bet and saved back.
             If trunbank.Length < place1 - 1 Then
-                place1 = place1 - 1
+                place1 = trunbank.Length + 1
                 If system = "System1" Then sessionresets.system1start = place1
                 If system = "System2" Then sessionresets.system2start = place1
                 If system = "System3" Then sessionresets.system3start = place1

@@ -350,10 +350,10 @@ Module layperrecovery
             End If
 
 
-            ' If the table is shorter than the stored start implies, the start moves back by one
-            ' and is saved for that system.
+            ' If the table is shorter than the stored start implies, the start moves back to one
+            ' past the last row and is saved for that system.
             If cumprofitarray.Length < session - 1 Then
-                session = session - 1
+                session = cumprofitarray.Length + 1
 
                 If system = "System1" Then
                     system1start = session

@@ -322,10 +322,10 @@ Module layxyz
             If system = "System8" Then start = sessionresets.system8start
 
             Dim setstart_array As Integer = array_cprofit.Length
-            ' When the stored start lies beyond the rows plus one, it is moved back by one and
-            ' written back for that system.
+            ' When the stored start lies beyond the rows plus one, it is moved back to one past
+            ' the last row and written back for that system.
             If setstart_array < start - 1 Then
-                start = start - 1
+                start = setstart_array + 1
                 If system = "System1" Then sessionresets.system1start = start
                 If system = "System2" Then sessionresets.system2start = start
                 If system = "System3" Then sessionresets.system3start = start

@@ -35,10 +35,10 @@ Module databaselogwork
         comm.Parameters.AddWithValue("@betref", betref)
         comm.Parameters.AddWithValue("@type", type)
         comm.Parameters.AddWithValue("@selection", selection)
-        ' CStr formats with the current culture, so the decimal separator stored for odds and
-        ' stake follows the machine's regional settings.
-        comm.Parameters.AddWithValue("@odds", CStr(odds))
-        comm.Parameters.AddWithValue("@stake", CStr(stake))
+        ' Odds and stake are passed as numbers so the current culture does not affect the stored
+        ' values.
+        comm.Parameters.AddWithValue("@odds", odds)
+        comm.Parameters.AddWithValue("@stake", stake)
         comm.Parameters.AddWithValue("@result", result)
         comm.Parameters.AddWithValue("@bettype", bettype)
         comm.Parameters.AddWithValue("@notes", notes)
@@ -58,6 +58,7 @@ Module databaselogwork
         Finally
             ' Closing in Finally releases the file after an error as well; the later Close on
             ' an already closed connection has no effect.
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -118,8 +119,8 @@ Module databaselogwork
         comm.Parameters.AddWithValue("@betref", betref)
         comm.Parameters.AddWithValue("@type", type)
         comm.Parameters.AddWithValue("@selection", selection)
-        comm.Parameters.AddWithValue("@odds", CStr(odds))
-        comm.Parameters.AddWithValue("@stake", CStr(stake))
+        comm.Parameters.AddWithValue("@odds", odds)
+        comm.Parameters.AddWithValue("@stake", stake)
         comm.Parameters.AddWithValue("@result", result)
         comm.Parameters.AddWithValue("@bettype", bettype)
         comm.Parameters.AddWithValue("@notes", notes)
@@ -137,6 +138,7 @@ Module databaselogwork
             success = False
             savelog("AddRow Error - ErrorCode = " & sqlError.ErrorCode & " - Message = " & sqlError.Message & " - Inner Exception = " & sqlError.Message & " - Query - " & sql)
         Finally
+            comm.Dispose()
             conn.Close()
         End Try
 
@@ -238,9 +240,9 @@ Module databaselogwork
         comm.Parameters.AddWithValue("@betref", betref)
         comm.Parameters.AddWithValue("@result", result)
         ' Parameters are bound only for placeholders the chosen statement contains; odds and
-        ' stake go in as CStr text.
-        If sql.Contains("@odds") Then comm.Parameters.AddWithValue("@odds", CStr(odds))
-        If sql.Contains("@stake") Then comm.Parameters.AddWithValue("@stake", CStr(stake))
+        ' stake go in as numbers.
+        If sql.Contains("@odds") Then comm.Parameters.AddWithValue("@odds", odds)
+        If sql.Contains("@stake") Then comm.Parameters.AddWithValue("@stake", stake)
 
         Try
             conn.Open()
@@ -354,7 +356,7 @@ Module databaselogwork
 
         Dim comm As New SQLite.SQLiteCommand(sql, conn)
         comm.Parameters.AddWithValue("@selection", selection)
-        comm.Parameters.AddWithValue("@odds", CStr(odds))
+        comm.Parameters.AddWithValue("@odds", odds)
         comm.Parameters.AddWithValue("@result", result)
         comm.Parameters.AddWithValue("@betref", betref)
 

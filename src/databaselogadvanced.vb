@@ -23,7 +23,8 @@ Module databaselogadvanced
 
         Try
             m_dbconn.Open()
-            command.ExecuteReader()
+            Using reader As SQLite.SQLiteDataReader = command.ExecuteReader()
+            End Using
             ' The log holds the SQL with placeholders, not the edited values.
             logging.savelog("Bet Edited in database - query = " & sql)
 
@@ -33,6 +34,7 @@ Module databaselogadvanced
             logging.savelog("Update Result Error - ErrorCode = " & ex.ErrorCode & " - Message = " & ex.Message & " - Inner Exception = " & ex.Message & " - Query - " & sql)
         Finally
             ' Finally closes the connection on both success and failure.
+            command.Dispose()
             m_dbconn.Close()
         End Try
 
@@ -56,13 +58,15 @@ Module databaselogadvanced
 
         Try
             m_dbconn.Open()
-            command.ExecuteReader()
+            Using reader As SQLite.SQLiteDataReader = command.ExecuteReader()
+            End Using
             logging.savelog("Bet Deleted from database - query = " & sql)
         Catch ex As SQLite.SQLiteException
             ' Handle the error
             operationsuccesful = False
             logging.savelog("Delete Row Error - ErrorCode = " & ex.ErrorCode & " - Message = " & ex.Message & " - Inner Exception = " & ex.Message & " - Query - " & sql)
         Finally
+            command.Dispose()
             m_dbconn.Close()
         End Try
 

@@ -440,6 +440,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -510,6 +511,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -551,6 +553,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -709,6 +712,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -736,6 +740,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -779,6 +784,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -815,6 +821,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
 
@@ -840,6 +847,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd2.Dispose()
             cnn2.Close()
         End Try
     End Sub
@@ -881,6 +889,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -909,6 +918,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -933,6 +943,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -957,6 +968,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -985,6 +997,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -1008,6 +1021,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -1242,6 +1256,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
 
@@ -1269,6 +1284,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd2.Dispose()
             cnn2.Close()
         End Try
 
@@ -1395,6 +1411,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
     End Sub
@@ -1416,6 +1433,7 @@ Module databasesaves
         Catch ex As SQLiteException
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            cmd1.Dispose()
             cnn1.Close()
         End Try
         Return False

@@ -247,6 +247,7 @@ Module coursestrings
             ' case.
             If course = "MARKET" Then course = "MARKET RASEN"
             If course = "DOWN" Then course = "DOWN ROYAL"
+            If course = "FFOS" Then course = "FFOS LAS"
             If course = "GOWRAN" Then course = "GOWRAN PARK"
             Return course
         End If

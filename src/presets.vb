@@ -384,7 +384,7 @@ Public Class presets
                         p1 = tempstring(c).Substring(a9 + 5, tempstring(c).Length - 5).ToUpper
                     End If
                 Catch
-                    a9 = 0
+                    p1 = 0
                 End Try
             Next
 

@@ -102,8 +102,8 @@ Module greyhoundhunter
         Dim url As String = dogresultsurl & "?filter=DateTime,le," & form.DateTimePicker2.Value.AddDays(1).ToString("yyyy-MM-dd")
         url &= "&filter=DateTime,ge," & form.DateTimePicker1.Value.ToString("yyyy-MM-dd") & dogfilters(form, usedisplay)
         url &= "&include=" & dogcolumns & ",result,win,result_place,place,FavRank"
-        url &= "&filter=win,nis&filter=win,bt," & form.minodds.Value & "," & form.maxodds.Value
-        If form.useplacec.Checked = True Then url &= "&filter=place,bt," & form.minodds2.Value & "," & form.maxodds2.Value
+        url &= "&filter=win,nis&filter=win,bt," & form.minodds.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & form.maxodds.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
+        If form.useplacec.Checked = True Then url &= "&filter=place,bt," & form.minodds2.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & form.maxodds2.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
         For Each fav As Object() In {New Object() {form.userfavop.SelectedItem, form.userfavrank.Value}, New Object() {form.userfavop2.SelectedItem, form.userfavrank2.Value}}
             url &= "&filter=FavRank," & If(fav(0) = "=", "eq", If(fav(0) = "<=", "le", "ge")) & "," & fav(1)
         Next
@@ -192,8 +192,9 @@ Module greyhoundhunter
             req.Headers("SERIALID") = appvariables.serialid
             req.Headers("TYPE") = type
             req.Timeout = 5000
-            Dim sr As New StreamReader(req.GetResponse().GetResponseStream())
-            dt = form.updateschema(GetDataTableFromJsonStringRaceCards(sr.ReadToEnd()))
+            Using sr As New StreamReader(req.GetResponse().GetResponseStream())
+                dt = form.updateschema(GetDataTableFromJsonStringRaceCards(sr.ReadToEnd()))
+            End Using
             If dt.Columns.Contains("Dog") Then dt.Columns("Dog").SetOrdinal(0)
         Catch ex As Exception
             savelog("Greyhound Hunter query error - " & ex.Message)

@@ -23,8 +23,7 @@ Module databaselogadvanced
 
         Try
             m_dbconn.Open()
-            Using reader As SQLite.SQLiteDataReader = command.ExecuteReader()
-            End Using
+            command.ExecuteNonQuery()
             ' The log holds the SQL with placeholders, not the edited values.
             logging.savelog("Bet Edited in database - query = " & sql)
 
@@ -58,8 +57,7 @@ Module databaselogadvanced
 
         Try
             m_dbconn.Open()
-            Using reader As SQLite.SQLiteDataReader = command.ExecuteReader()
-            End Using
+            command.ExecuteNonQuery()
             logging.savelog("Bet Deleted from database - query = " & sql)
         Catch ex As SQLite.SQLiteException
             ' Handle the error

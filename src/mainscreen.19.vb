@@ -233,6 +233,7 @@ Partial Public Class mainscreen
         waiting.Visible = con And marketdata.RowCount = 0
     End Sub
 
+    Dim record2profitfont As New Font("Arial", 9, FontStyle.Bold)
     ''' <summary>
     ''' As report.record2_CellFormatting: profit by its sign, systems without settled bets greyed.
     ''' </summary>
@@ -246,7 +247,7 @@ Partial Public Class mainscreen
                 Else
                     e.CellStyle.ForeColor = Color.Maroon
                 End If
-                e.CellStyle.Font = New Font("Arial", 9, FontStyle.Bold)
+                e.CellStyle.Font = record2profitfont
             End If
             If e.ColumnIndex = record2.Columns("No. Of Bets").Index Then
                 record2.Rows(e.RowIndex).DefaultCellStyle.BackColor = If(e.Value = 0, Color.Gainsboro, Color.White)

@@ -692,7 +692,15 @@ Partial Public Class history
             Exit Sub
         End If
 
-        Dim textoutput As New System.IO.StreamWriter(SaveFileDialog1.FileName)
+        Dim textoutput As System.IO.StreamWriter = Nothing
+        Try
+            textoutput = New System.IO.StreamWriter(SaveFileDialog1.FileName)
+        Catch ex As System.IO.IOException
+            Using centered_messagebox = New Centered_MessageBox(Me)
+                MessageBox.Show("Unable To Save File.")
+            End Using
+            Exit Sub
+        End Try
 
 
         ' Write labels per column, separated by delimiter:

@@ -266,7 +266,13 @@ Partial Public Class huntercourse
         Else
             If SaveFileDialog1.FileName <> "" Then
 
-                Dim sw As IO.StreamWriter = New IO.StreamWriter(SaveFileDialog1.FileName)
+                Dim sw As IO.StreamWriter = Nothing
+                Try
+                    sw = New IO.StreamWriter(SaveFileDialog1.FileName)
+                Catch ex As IO.IOException
+                    MessageBox.Show("There was an error saving the file !")
+                    Exit Sub
+                End Try
                 For Each Col As DataColumn In tempdt.Columns
 
                     sw.Write(Col.ColumnName)

@@ -172,12 +172,17 @@ Partial Public Class universal
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Dim table As DataTable = DirectCast(systembetsgrid.DataSource, DataView).ToTable()
         Dim delimiter As String = System.Globalization.CultureInfo.CurrentCulture.TextInfo.ListSeparator
-        Using output As New IO.StreamWriter(SaveFileDialog1.FileName)
-            output.WriteLine(String.Join(delimiter, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
-            For Each row As DataRow In table.Rows
-                output.WriteLine(String.Join(delimiter, row.ItemArray.Select(Function(v) If(Convert.IsDBNull(v), "", v.ToString))))
-            Next
-        End Using
+        Try
+            Using output As New IO.StreamWriter(SaveFileDialog1.FileName)
+                output.WriteLine(String.Join(delimiter, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
+                For Each row As DataRow In table.Rows
+                    output.WriteLine(String.Join(delimiter, row.ItemArray.Select(Function(v) If(Convert.IsDBNull(v), "", If(v.ToString.Contains(delimiter) Or v.ToString.Contains("""") Or v.ToString.Contains(vbCr) Or v.ToString.Contains(vbLf), """" & v.ToString.Replace("""", """""") & """", v.ToString)))))
+                Next
+            End Using
+        Catch ex As IO.IOException
+            MessageBox.Show("Unable To Save File.")
+            Exit Sub
+        End Try
         Using New Centered_MessageBox(Me)
             MessageBox.Show("Series Saved Succesfully !")
         End Using

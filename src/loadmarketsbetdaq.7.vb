@@ -101,6 +101,7 @@ Partial Module loadmarketsbetdaq
                     For Each bf As BettingAssistantBetdaqCom.Application.BfEvent In bfn
 
                         next_market = ba.getEvents(bf.eventId)
+                        If next_market Is Nothing Then Continue For
 
                         ' Markets are searched at three depths below bf: its children, their
                         ' children and one level further. A name that matches none of the ticked
@@ -184,6 +185,7 @@ Partial Module loadmarketsbetdaq
 
                             ' Reached only when bnm matched no ticked market type.
                             moreevents = ba.getEvents(bnm.eventId)
+                            If moreevents Is Nothing Then Continue For
 
                             For Each bnm1 As BettingAssistantBetdaqCom.Application.BfEvent In moreevents
 
@@ -250,6 +252,7 @@ Partial Module loadmarketsbetdaq
                                 End If
 
                                 profiibf = ba.getEvents(bnm1.eventId)
+                                If profiibf Is Nothing Then Continue For
 
                                 ' bnm2 has no declared type, so it is an Object and its members
                                 ' are resolved at run time.
@@ -329,6 +332,7 @@ Partial Module loadmarketsbetdaq
 
         Catch ex As Exception
             Dim exs As String = ex.Message
+            savelog("There was an error loading the soccer markets. The Error was - " & exs)
 
         Finally
             ' This runs on every exit, including the early exits and after any exception, so it

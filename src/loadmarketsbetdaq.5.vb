@@ -258,9 +258,10 @@ Partial Module loadmarketsbetdaq
             Next
 
         Catch ex As Exception
-            ' Any exception ends the whole load without being reported. Rows added before it stay
-            ' in allraces.
+            ' Any exception ends the whole load and is logged. Rows added before it stay in
+            ' allraces.
             Dim rt As String = ex.Message
+            savelog("There was an error loading the UK greyhound markets. The Error was - " & rt)
 
         Finally
 
@@ -502,6 +503,7 @@ Partial Module loadmarketsbetdaq
 
         Catch ex As Exception
             Dim rt As String = ex.Message
+            savelog("There was an error loading the UK greyhound markets. The Error was - " & rt)
 
         Finally
 

@@ -27,7 +27,7 @@ Partial Module loadmarketsbetfair
 
         Try
             ' Paired with setdefault in Finally, which runs on every exit from this Try, including
-            ' Exit Sub and swallowed errors.
+            ' Exit Sub and logged errors.
             setoriginal()
             Dim x As Object() = Nothing
             Dim y As Object() = Nothing
@@ -81,9 +81,9 @@ Partial Module loadmarketsbetfair
                     End If
 
 
-                    ' Errors from here up to the inner Try go to the outer Catch, which ends the
-                    ' load for every remaining course without logging. An empty child list gives m
-                    ' = -1 and zero-length arrays, so no rows are built.
+                    ' Errors from here up to the inner Try go to the outer Catch, which logs them
+                    ' and ends the load for every remaining course. An empty child list gives m =
+                    ' -1 and zero-length arrays, so no rows are built.
                     yy = ba.getEvents(bfevent.eventId)
 
                     Dim m As Integer = yy.Length - 1
@@ -211,8 +211,8 @@ Partial Module loadmarketsbetfair
                 End If
             Next
 
-        Catch
-
+        Catch ex As Exception
+            logging.savelog("There was an error loading the Sky Sports Racing greyhound markets. The Error was - " & ex.Message)
 
         Finally
             setdefault()
@@ -286,8 +286,8 @@ Partial Module loadmarketsbetfair
                     End If
 
 
-                    ' As in loadgreyhoundRaces4betfair, failures up to the inner Try end the whole
-                    ' load without logging.
+                    ' As in loadgreyhoundRaces4betfair, failures up to the inner Try are logged and
+                    ' end the whole load.
                     yy = ba.getEvents(bfevent.eventId)
 
                     Dim m As Integer = yy.Length - 1
@@ -392,8 +392,8 @@ Partial Module loadmarketsbetfair
                 End If
             Next
 
-        Catch
-
+        Catch ex As Exception
+            logging.savelog("There was an error loading the PGR greyhound markets. The Error was - " & ex.Message)
 
         Finally
             setdefault()
@@ -529,8 +529,8 @@ Partial Module loadmarketsbetfair
                 End If
             Next
 
-        Catch
-
+        Catch ex As Exception
+            logging.savelog("There was an error loading the RPGTV forecast markets. The Error was - " & ex.Message)
 
         Finally
             setdefault()
@@ -662,8 +662,8 @@ Partial Module loadmarketsbetfair
                 End If
             Next
 
-        Catch
-
+        Catch ex As Exception
+            logging.savelog("There was an error loading the SIS forecast markets. The Error was - " & ex.Message)
 
         Finally
             setdefault()

@@ -321,6 +321,7 @@ Partial Module loadmarketsbetfair
                 End If
 
                 racingmeeting = ba.getEvents(coln.eventId)
+                If racingmeeting Is Nothing Then Continue For
 
                 For Each mtn In racingmeeting
 
@@ -491,9 +492,10 @@ Partial Module loadmarketsbetfair
             Next
 
         Catch ex As Exception
-            ' Any other error stops the load. Rows already added remain in allraces.
+            ' Any other error stops the load and is logged. Rows already added remain in allraces.
             Dim test As String
             test = ex.Message
+            logging.savelog("There was an error fetching the soccer markets. The Error was - " & ex.Message)
         Finally
 
             setculturevb.setdefault()
@@ -593,6 +595,7 @@ Partial Module loadmarketsbetfair
                 End If
 
                 racingtennistour = ba.getEvents(coln.eventId)
+                If racingtennistour Is Nothing Then Continue For
 
                 For Each ts In racingtennistour
 

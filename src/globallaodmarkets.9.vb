@@ -439,10 +439,10 @@ Partial Module globallaodmarkets
                 retstr = retstr & "Wangaratta" & ","
             End If
             If s1 = "Warr" Then
-                retstr = retstr & "Warragul" & ","
+                retstr = retstr & "Warrnambool" & ","
             End If
             If s1 = "Wgul" Then
-                retstr = retstr & "Warrnambool" & ","
+                retstr = retstr & "Warragul" & ","
             End If
             If s1 = "WPrk" Then
                 retstr = retstr & "Wentworth Park" & ","

@@ -46,7 +46,7 @@ Partial Module globallaodmarkets
             If illname = "Graf" Then tosend &= "Grafton,"
             If illname = "Gunn" Then tosend &= "Gunnedah,"
             If illname = "Heal" Then tosend &= "Healesville,"
-            If illname = "Hoba" Then tosend &= "Hobart ,"
+            If illname = "Hoba" Then tosend &= "Hobart,"
             If illname = "Hshm" Then tosend &= "Horsham,"
             If illname = "Ipsw" Then tosend &= "Ipswich,"
             If illname = "Laun" Then tosend &= "Launceston,"

@@ -840,6 +840,7 @@ Module displaymarketdatabetdaq
                                     End If
                                     noofwinners3 = widget.numberOfWinners
                                 Catch ex As Exception
+                                    My.Forms.mainscreen.extraplacelabel.Text = "Extra Market - ERROR"
                                 End Try
 
                             End If

@@ -186,6 +186,7 @@ Module displaymarketdatabetfair
             Next
             winners = CType(places(0), BettingAssistantCom.Application.Price).numberOfWinners
         Catch
+            label.Text = title & " - ERROR"
         End Try
     End Sub
 

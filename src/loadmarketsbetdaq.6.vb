@@ -425,7 +425,7 @@ Partial Module loadmarketsbetdaq
                                 If titleq(counter2) = "5 Place Market" Then
 
                                     dr("4 TBP") = idsq(counter2)
-                                    dr("4 TBP_BSP") = FvBPmarketID
+                                    dr("4 TBP_BSP") = idssp(counter2)
 
                                 End If
 

@@ -249,6 +249,27 @@ Public Class SettingsAndSeriesTests
                 ' Only ButtonX17 makes the old series' cumulative total the start bank.
                 Assert.Equal(If(archive Is form.ButtonX17, 98.0, 100.0), getsettings("Default", "System2").percentagestart)
             Next
+            ' Switched on after three lost bets, its session starts at the fourth row; after an archive
+            ' the new series' first bet, one row, is still taken.
+            Try
+                screen.connection.Value = True
+                ' Loading the races asks the licence server again, which refuses here.
+                appvariables.isregistered = True
+                ' A second apart: manual bets added within one second share a batch, one row.
+                For Each bet As Integer In {1, 2, 3}
+                    Threading.Thread.Sleep(1000)
+                    AddLostBet("System2", "Quiet Storm", 4)
+                Next
+                screen.switch2.Value = True
+                Assert.True(system2)
+                form.ButtonX4.PerformClick()
+                AddLostBet("System2", "Quiet Storm", 4)
+                form.loadup()
+                Assert.Equal(1, DirectCast(form.systembetsgrid.DataSource, DataView).Count)
+            Finally
+                screen.switch2.Value = False
+                screen.connection.Value = False
+            End Try
         End Using
     End Sub
 

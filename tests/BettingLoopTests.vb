@@ -32,9 +32,10 @@ Public Class BettingLoopTests
     End Function
 
     <Theory>
-    <InlineData(0, "Copper Lantern", "Lost", -2.0, 4.0)>
-    <InlineData(1, "Bold Harrier", "Won", 4.5, 2.0)>
-    Public Sub SystemBetsItsSelectionAndTheResultSettlesIt(exchange As Integer, winner As String, result As String, profit As Double, nextstake As Double)
+    <InlineData(0, "D alembert", 0, "2.0|3.2", "Copper Lantern", "Lost", -2.0, 4.0)>
+    <InlineData(1, "D alembert", 0, "2.0|3.25", "Bold Harrier", "Won", 4.5, 2.0)>
+    <InlineData(0, "Lay Level/Perc.", 3, "0.5|3.3", "Copper Lantern", "Won", 0.5, 2.0)>
+    Public Sub SystemBetsItsSelectionAndTheResultSettlesIt(exchange As Integer, plan As String, split As Integer, winbet As String, winner As String, result As String, profit As Double, nextstake As Double)
         ' The program's databases in a fresh folder, and a data file for the host with the race off
         ' in two minutes.
         FreshProgramFolder()
@@ -53,12 +54,14 @@ Public Class BettingLoopTests
         profilesettings1 = getautosettings(profile)
         getflags(profile)
         system1variables = getsettings(profile, "System1")
-        ' System 1: d'Alembert (2% of 100 a level), its real stake, single bets in the WIN market,
-        ' bets within five minutes of the off, and Bold Harrier as its selection.
-        system1variables.selectedplan = "D alembert"
+        ' System 1: d'Alembert or Lay Level (2% of 100 a level), its real stake, single bets in the
+        ' WIN market (0) or split 25% WIN, 75% PLACE (3), bets within five minutes of the off, and
+        ' Bold Harrier as its selection.
+        system1variables.selectedplan = plan
+        system1variables.laylevelper = 2
         system1variables.useteststake = False
         system1variables.betplacement = 300
-        system1variables.criteria5market = 0
+        system1variables.criteria5market = split
         system1variables.autosystem1 = True
         userselections1.Clear()
         userselections1.Add("BOLD HARRIER")
@@ -76,7 +79,8 @@ Public Class BettingLoopTests
             Assert.Equal(2.0, system1nextstake)
 
             Assert.True(PumpUntil(Function() CLng(Logged("SELECT COUNT(*) FROM log")) > 0, 30), "no bet placed")
-            Assert.Equal("Bold Harrier|Awaits|2.0|WIN|System1", Logged("SELECT Selection || '|' || Result || '|' || CAST(Stake AS REAL) || '|' || BetType || '|' || Mastersystem FROM log"))
+            ' The WIN bet (the first) at the price the system takes: the back price, or a lay's lay price.
+            Assert.Equal("Bold Harrier|Awaits|" & winbet & "|WIN|System1", Logged("SELECT Selection || '|' || Result || '|' || CAST(Stake AS REAL) || '|' || Odds || '|' || BetType || '|' || Mastersystem FROM log"))
             Assert.Contains(recordtable.Rows.Cast(Of DataRow), Function(r) CStr(r("Selection")) = "Bold Harrier" And CStr(r("Result")) = "Awaits")
             Assert.Contains("Bet Added to database", File.ReadAllText(Path.Combine(dblink, "betlogs", DateTime.Now.ToString("yyyy-MM-dd") & ".txt")))
 

@@ -61,6 +61,15 @@ Public Class TargetsTests
         Assert.Equal({True, True, False}, {saved.seriesstop, saved.seriesstopfixed, saved.seriesstopdo})
         Assert.Equal(3.0, saved.seriesfixstop)
 
+        ' System 2's lost bets earlier today, in its series: a dutch on the 14:30 Ascot (two legs of one
+        ' batch) whose second leg was recorded after a single on the 14:35 York.
+        Dim today As String = DateTime.Today.ToString("yyyy-MM-dd")
+        For Each bet As String() In {New String() {"00:00:01", "14:30 Ascot", "1.1", "1700000000#DS", "Bold Harrier"},
+                                     New String() {"00:00:02", "14:35 York", "1.2", "1700000001", "Red Fox"},
+                                     New String() {"00:00:03", "14:30 Ascot", "1.1", "1700000000#DS", "Copper Lantern"}}
+            addrow(today & " " & bet(0), "System2", bet(1), bet(2), bet(3), "T-" & bet(4), "BACK", bet(4), 4.5, 2, "Lost", "WIN", CStr(system2flag), "", "", 0, 0, "System2", 1)
+        Next
+
         ' Connected to the host (a race two hours off) with System 2 switched on and no selections.
         Dim datafile As String = Path.Combine(dblink, "bahost.xml")
         Dim start As String = DateTime.Now.AddHours(2).ToString("yyyy-MM-ddTHH:mm:ss")

@@ -99,6 +99,12 @@ Public Class HistoryTests
             Assert.Equal("System 1|2|2|100%|4|14|34.2|0|0", breakdown(0))
             Assert.Equal("System 2|0|0|0%|0|0|0|1|8", breakdown(1))
 
+            ' Two backs on one race that loses overall (20 won, 25 lost): no commission, the winner keeps its 20.
+            addrow(today & " 16:00:00", "System1", "16:00 Ripon", "1.3", "1", "H-4", "BACK", "Gold Cup", 3, 10, "Won", "WIN", "", "", "", 0, 0, "System1", 1)
+            addrow(today & " 16:00:05", "System1", "16:00 Ripon", "1.3", "1", "H-5", "BACK", "Silver Lad", 2, 25, "Lost", "WIN", "", "", "", 0, 0, "System1", 1)
+            fetch.PerformClick()
+            Assert.Equal({"19", "15.2", "0", "20", "-25"}, Column(form.record, "Profit"))
+
             ' The commission is kept for the profile when the ledger closes.
             Find(Of DevComponents.Editors.DoubleInput)(form, "comm").Value = 2
             form.Close()

@@ -131,8 +131,41 @@ Public Class BettingLoopTests
             data.Save(datafile)
             Assert.True(PumpUntil(Function() suitable1.Contains("Copper Lantern"), 10), "the drifter was not picked")
             Assert.Equal({"Copper Lantern"}, suitable1.Cast(Of String).ToArray())
+            ' The name-text type with string 1 on and left empty: every runner's name matches.
+            system1variables.autotypemaster = 2
+            system1variables.usestring1v = True
+            system1variables.string1v = ""
+            Assert.True(PumpUntil(Function() suitable1.Count = 4, 10), "not every runner was picked: " & String.Join(", ", suitable1.Cast(Of String)))
         Finally
             screen.connection.Value = False
+            Environment.SetEnvironmentVariable("BAHOST_DATA", Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HostOlderThanTheMinimumVersionIsRefused()
+        ' A Betdaq host of version 2.0.3.1, one below the minimum 2.0.3.2.
+        FreshProgramFolder()
+        Dim datafile As String = Path.Combine(dblink, "bahost.xml")
+        Dim betdaq As XElement = Race("betdaq", "9000", {100004, 300001, 310001, 3100001}, {"UK Racing", "Win Market", "Place Market"}, DateTime.Now.AddMinutes(2).ToString("yyyy-MM-ddTHH:mm:ss"))
+        betdaq.SetAttributeValue("version", "2.0.3.1")
+        Call <bahost><%= betdaq %></bahost>.Save(datafile)
+        Environment.SetEnvironmentVariable("BAHOST_DATA", datafile)
+        Dim screen As mainscreen = Global.LANTAVAN.My.MyProject.Forms.mainscreen
+        screen.Show()
+        profilesettings1 = getautosettings(profile)
+        Dim message As String = Nothing
+        Answer(Of customdia)(Sub(f)
+                                 message = f.desc.Text
+                                 f.Close()
+                             End Sub)
+        Try
+            screen.connection2.Value = True
+            Assert.Equal("You are using Gruss Betting Assistant for Betdaq Version 2.0.3.1. Unable to connect. Minimum Gruss Version Required is 2.0.3.2.", message)
+            Assert.False(con)
+            Assert.False(screen.connection2.Value)
+        Finally
+            screen.connection2.Value = False
             Environment.SetEnvironmentVariable("BAHOST_DATA", Nothing)
         End Try
     End Sub

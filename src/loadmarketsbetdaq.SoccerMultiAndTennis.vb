@@ -13,8 +13,8 @@ Partial Module loadmarketsbetdaq
 
         ' The first list decides which competitions are loaded. The second list removes
         ' competitions even if they are in the first.
-        allplacedraces = globallaodmarkets.convertsoccerracecoursetobetdaq(profilesettings1.soccercourselist)
-        allplacedracesx = globallaodmarkets.convertsoccerracecoursetobetdaq(profilesettings1.soccercourselistx)
+        allplacedraces = globalloadmarkets.convertsoccerracecoursetobetdaq(profilesettings1.soccercourselist)
+        allplacedracesx = globalloadmarkets.convertsoccerracecoursetobetdaq(profilesettings1.soccercourselistx)
 
         Dim errormsg = ""
 
@@ -148,7 +148,7 @@ Partial Module loadmarketsbetdaq
                                 ' Rows for soccer go to allracesNEW. The Event column holds the
                                 ' parent match name, while Date and EventID come from the market
                                 ' itself.
-                                Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                 row("Course") = country
                                 row("Event") = ev2.eventName
@@ -158,7 +158,7 @@ Partial Module loadmarketsbetdaq
                                 row("4 TBP") = 0
                                 row("EventID_BSP") = ev3.bspMarket
 
-                                globallaodmarkets.allracesNEW.Rows.Add(row)
+                                globalloadmarkets.allracesNEW.Rows.Add(row)
                                 ' Continue For applies to the ev3 loop. A matched market is
                                 ' recorded against its parent's name and is never expanded
                                 ' further.
@@ -170,7 +170,7 @@ Partial Module loadmarketsbetdaq
                             ' Three spellings of this market name are accepted. Any other spelling
                             ' is expanded as a container instead.
                             If ev3.eventName = "Both Teams To Score" Or ev3.eventName = "Both teams to Score?" Or ev3.eventName = "Both Teams to Score" Then
-                                Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                 row("Course") = country
                                 row("Event") = ev2.eventName
@@ -180,7 +180,7 @@ Partial Module loadmarketsbetdaq
                                 row("4 TBP") = 0
                                 row("EventID_BSP") = ev3.bspMarket
 
-                                globallaodmarkets.allracesNEW.Rows.Add(row)
+                                globalloadmarkets.allracesNEW.Rows.Add(row)
                                 Continue For
                             End If
                         End If
@@ -189,7 +189,7 @@ Partial Module loadmarketsbetdaq
                             ' Either label counts as the 1.5 goals line. The 2.5 checks below
                             ' follow the same pattern.
                             If ev3.eventName = "Under/Over - Goals (1.5)" Or ev3.eventName = "Total (1.5)" Then
-                                Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                 row("Course") = country
                                 row("Event") = ev2.eventName
@@ -199,14 +199,14 @@ Partial Module loadmarketsbetdaq
                                 row("4 TBP") = 0
                                 row("EventID_BSP") = ev3.bspMarket
 
-                                globallaodmarkets.allracesNEW.Rows.Add(row)
+                                globalloadmarkets.allracesNEW.Rows.Add(row)
                                 Continue For
                             End If
                         End If
 
                         If selallsoccerou25 = True Then
                             If ev3.eventName = "Under/Over - Goals (2.5)" Or ev3.eventName = "Total (2.5)" Then
-                                Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                 row("Course") = country
                                 row("Event") = ev2.eventName
@@ -216,7 +216,7 @@ Partial Module loadmarketsbetdaq
                                 row("4 TBP") = 0
                                 row("EventID_BSP") = ev3.bspMarket
 
-                                globallaodmarkets.allracesNEW.Rows.Add(row)
+                                globalloadmarkets.allracesNEW.Rows.Add(row)
                                 Continue For
                             End If
                         End If
@@ -228,7 +228,7 @@ Partial Module loadmarketsbetdaq
 
                             If selallsoccermo = True Then
                                 If ev4.eventName = "Match Odds" Then
-                                    Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                    Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                     row("Course") = country
                                     row("Event") = ev3.eventName
@@ -238,14 +238,14 @@ Partial Module loadmarketsbetdaq
                                     row("4 TBP") = 0
                                     row("EventID_BSP") = ev4.bspMarket
 
-                                    globallaodmarkets.allracesNEW.Rows.Add(row)
+                                    globalloadmarkets.allracesNEW.Rows.Add(row)
                                     Continue For
                                 End If
                             End If
 
                             If selallsoccerbts = True Then
                                 If ev4.eventName = "Both Teams To Score" Or ev4.eventName = "Both teams to Score?" Or ev4.eventName = "Both Teams to Score" Then
-                                    Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                    Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                     row("Course") = country
                                     row("Event") = ev3.eventName
@@ -255,14 +255,14 @@ Partial Module loadmarketsbetdaq
                                     row("4 TBP") = 0
                                     row("EventID_BSP") = ev4.bspMarket
 
-                                    globallaodmarkets.allracesNEW.Rows.Add(row)
+                                    globalloadmarkets.allracesNEW.Rows.Add(row)
                                     Continue For
                                 End If
                             End If
 
                             If selallsoccerou15 = True Then
                                 If ev4.eventName = "Under/Over - Goals (1.5)" Or ev4.eventName = "Total (1.5)" Then
-                                    Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                    Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                     row("Course") = country
                                     row("Event") = ev3.eventName
@@ -272,14 +272,14 @@ Partial Module loadmarketsbetdaq
                                     row("4 TBP") = 0
                                     row("EventID_BSP") = ev4.bspMarket
 
-                                    globallaodmarkets.allracesNEW.Rows.Add(row)
+                                    globalloadmarkets.allracesNEW.Rows.Add(row)
                                     Continue For
                                 End If
                             End If
 
                             If selallsoccerou25 = True Then
                                 If ev4.eventName = "Under/Over - Goals (2.5)" Or ev4.eventName = "Total (2.5)" Then
-                                    Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                    Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                     row("Course") = country
                                     row("Event") = ev3.eventName
@@ -289,7 +289,7 @@ Partial Module loadmarketsbetdaq
                                     row("4 TBP") = 0
                                     row("EventID_BSP") = ev4.bspMarket
 
-                                    globallaodmarkets.allracesNEW.Rows.Add(row)
+                                    globalloadmarkets.allracesNEW.Rows.Add(row)
                                     Continue For
                                 End If
                             End If
@@ -302,7 +302,7 @@ Partial Module loadmarketsbetdaq
 
                                 If selallsoccermo = True Then
                                     If ev5.eventName = "Match Odds" Then
-                                        Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                        Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                         row("Course") = country
                                         row("Event") = ev4.eventName
@@ -312,7 +312,7 @@ Partial Module loadmarketsbetdaq
                                         row("4 TBP") = 0
                                         row("EventID_BSP") = ev5.bspMarket
 
-                                        globallaodmarkets.allracesNEW.Rows.Add(row)
+                                        globalloadmarkets.allracesNEW.Rows.Add(row)
                                         ' Continue For moves on to the next sibling market, as at
                                         ' the other levels.
                                         Continue For
@@ -321,7 +321,7 @@ Partial Module loadmarketsbetdaq
 
                                 If selallsoccerbts = True Then
                                     If ev5.eventName = "Both Teams To Score" Or ev5.eventName = "Both teams to Score?" Or ev5.eventName = "Both Teams to Score" Then
-                                        Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                        Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                         row("Course") = country
                                         row("Event") = ev4.eventName
@@ -331,14 +331,14 @@ Partial Module loadmarketsbetdaq
                                         row("4 TBP") = 0
                                         row("EventID_BSP") = ev5.bspMarket
 
-                                        globallaodmarkets.allracesNEW.Rows.Add(row)
+                                        globalloadmarkets.allracesNEW.Rows.Add(row)
                                         Continue For
                                     End If
                                 End If
 
                                 If selallsoccerou15 = True Then
                                     If ev5.eventName = "Under/Over - Goals (1.5)" Or ev5.eventName = "Total (1.5)" Then
-                                        Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                        Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                         row("Course") = country
                                         row("Event") = ev4.eventName
@@ -348,14 +348,14 @@ Partial Module loadmarketsbetdaq
                                         row("4 TBP") = 0
                                         row("EventID_BSP") = ev5.bspMarket
 
-                                        globallaodmarkets.allracesNEW.Rows.Add(row)
+                                        globalloadmarkets.allracesNEW.Rows.Add(row)
                                         Continue For
                                     End If
                                 End If
 
                                 If selallsoccerou25 = True Then
                                     If ev5.eventName = "Under/Over - Goals (2.5)" Or ev5.eventName = "Total (2.5)" Then
-                                        Dim row As DataRow = globallaodmarkets.allracesNEW.NewRow
+                                        Dim row As DataRow = globalloadmarkets.allracesNEW.NewRow
 
                                         row("Course") = country
                                         row("Event") = ev4.eventName
@@ -365,7 +365,7 @@ Partial Module loadmarketsbetdaq
                                         row("4 TBP") = 0
                                         row("EventID_BSP") = ev5.bspMarket
 
-                                        globallaodmarkets.allracesNEW.Rows.Add(row)
+                                        globalloadmarkets.allracesNEW.Rows.Add(row)
                                     End If
                                 End If
                             Next
@@ -401,8 +401,8 @@ skipsplit:
         Dim allplacedraces = ""
         Dim allplacedracesx = ""
 
-        allplacedraces = globallaodmarkets.converttennistobetdaq(profilesettings1.tennislist)
-        allplacedracesx = globallaodmarkets.converttennistobetdaq(profilesettings1.tennislistx)
+        allplacedraces = globalloadmarkets.converttennistobetdaq(profilesettings1.tennislist)
+        allplacedracesx = globalloadmarkets.converttennistobetdaq(profilesettings1.tennislistx)
 
         Dim errormsg = ""
 
@@ -526,7 +526,7 @@ skipsplit:
 
                             ' Placed and 4 TBP always start at zero for tennis rows, as they do
                             ' for soccer.
-                            Dim row As DataRow = globallaodmarkets.allraces.NewRow
+                            Dim row As DataRow = globalloadmarkets.allraces.NewRow
 
                             row("Course") = country
                             row("Event") = ev2.eventName
@@ -536,7 +536,7 @@ skipsplit:
                             row("4 TBP") = 0
                             row("EventID_BSP") = ev3.bspMarket
 
-                            globallaodmarkets.allraces.Rows.Add(row)
+                            globalloadmarkets.allraces.Rows.Add(row)
                             Exit For
                         End If
 
@@ -561,7 +561,7 @@ skipsplit:
                                     End If
                                 End If
 
-                                Dim row As DataRow = globallaodmarkets.allraces.NewRow
+                                Dim row As DataRow = globalloadmarkets.allraces.NewRow
 
                                 row("Course") = country
                                 row("Event") = ev3.eventName
@@ -571,7 +571,7 @@ skipsplit:
                                 row("4 TBP") = 0
                                 row("EventID_BSP") = ev4.bspMarket
 
-                                globallaodmarkets.allraces.Rows.Add(row)
+                                globalloadmarkets.allraces.Rows.Add(row)
                                 Exit For
                             End If
 
@@ -594,7 +594,7 @@ skipsplit:
                                         End If
                                     End If
 
-                                    Dim row As DataRow = globallaodmarkets.allraces.NewRow
+                                    Dim row As DataRow = globalloadmarkets.allraces.NewRow
 
                                     row("Course") = country
                                     row("Event") = ev4.eventName
@@ -604,7 +604,7 @@ skipsplit:
                                     row("4 TBP") = 0
                                     row("EventID_BSP") = ev5.bspMarket
 
-                                    globallaodmarkets.allraces.Rows.Add(row)
+                                    globalloadmarkets.allraces.Rows.Add(row)
                                     Exit For
                                 End If
                             Next

@@ -5,7 +5,7 @@ Partial Module loadmarketsbetdaq
     ''' the meetings kept by TRPtracks.
     ''' </summary>
     Public Sub loadgreyhoundRaces3betdaq()
-        loadgreyhoundRaces2betdaq(globallaodmarkets.TRPtracks)
+        loadgreyhoundRaces2betdaq(globalloadmarkets.TRPtracks)
     End Sub
 
     ''' <summary>
@@ -13,7 +13,7 @@ Partial Module loadmarketsbetdaq
     ''' SIStracks.
     ''' </summary>
     Public Sub loadukforecastgreyhoundbetdaqsis()
-        loadukforecastgreyhoundbetdaqtrp(globallaodmarkets.SIStracks)
+        loadukforecastgreyhoundbetdaqtrp(globalloadmarkets.SIStracks)
     End Sub
 
     ''' <summary>
@@ -21,7 +21,7 @@ Partial Module loadmarketsbetdaq
     ''' the meetings kept by SIStracks as loadgreyhoundRaces1betdaq does.
     ''' </summary>
     Public Sub loadukforecastgreyhoundbetdaqrpgtv()
-        loadukforecastgreyhoundbetdaqtrp(globallaodmarkets.SIStracks, "RPTV")
+        loadukforecastgreyhoundbetdaqtrp(globalloadmarkets.SIStracks, "RPTV")
     End Sub
 
 End Module

@@ -34,7 +34,7 @@ Partial Module loadmarketsbetdaq
 
             For Each rainevent1 As BettingAssistantBetdaqCom.Application.BfEvent In myraces
                 Dim cours1 As String = Nothing
-                Dim regionallaodmarketse As Boolean
+                Dim loadallmeetings As Boolean
                 Try
                     ' The course is the first space-separated word of the meeting name. For
                     ' example, "Meydan Card" gives "Meydan". A null name throws inside this Try,
@@ -50,9 +50,9 @@ Partial Module loadmarketsbetdaq
                 End Try
                 ' This flag is always True, so every meeting is loaded whatever checkarray
                 ' returns. Because Or does not short-circuit, checkarray is still called.
-                regionallaodmarketse = True
+                loadallmeetings = True
 
-                If checkarray(rainevent1.eventName, betdaquaecourses) Or regionallaodmarketse = True Then
+                If checkarray(rainevent1.eventName, betdaquaecourses) Or loadallmeetings = True Then
 
                     allmarkets = grussconnection.ba.getEvents(rainevent1.eventId)
 
@@ -204,7 +204,7 @@ Partial Module loadmarketsbetdaq
 
             For Each rainevent1 As BettingAssistantBetdaqCom.Application.BfEvent In myraces
                 Dim cours1 As String = Nothing
-                Dim regionallaodmarketse As Boolean
+                Dim loadallmeetings As Boolean
                 Try
                     Dim eventNames As String() = rainevent1.eventName.Split(" ")
                     If eventNames(0) = "" Or eventNames(0) Is Nothing Then
@@ -216,9 +216,9 @@ Partial Module loadmarketsbetdaq
                     cours1 = ""
                 End Try
                 ' Always True here as well, so every Singapore meeting is loaded.
-                regionallaodmarketse = True
+                loadallmeetings = True
 
-                If checkarray(rainevent1.eventName, betdaqsincourses) Or regionallaodmarketse = True Then
+                If checkarray(rainevent1.eventName, betdaqsincourses) Or loadallmeetings = True Then
 
                     allmarkets = grussconnection.ba.getEvents(rainevent1.eventId)
 
@@ -361,7 +361,7 @@ Partial Module loadmarketsbetdaq
             End If
             For Each rainevent1 As BettingAssistantBetdaqCom.Application.BfEvent In myraces
                 Dim cours1 As String = Nothing
-                Dim regionallaodmarketse As Boolean
+                Dim loadallmeetings As Boolean
                 Try
                     Dim eventNames As String() = rainevent1.eventName.Split(" ")
                     If eventNames(0) = "" Or eventNames(0) Is Nothing Then
@@ -373,10 +373,10 @@ Partial Module loadmarketsbetdaq
                     cours1 = ""
                 End Try
                 ' Always True, so every Swedish meeting is loaded.
-                regionallaodmarketse = True
+                loadallmeetings = True
 
 
-                If checkarray(rainevent1.eventName, betdaqswecourses) Or regionallaodmarketse = True Then
+                If checkarray(rainevent1.eventName, betdaqswecourses) Or loadallmeetings = True Then
 
                     allmarkets = grussconnection.ba.getEvents(rainevent1.eventId)
 

@@ -15,9 +15,9 @@ Partial Module loadmarketsbetdaq
         Dim ukdogsracecoursetextx As String = ""
 
 
-        ukdogsracecoursetext = globallaodmarkets.convertukdogsracecoursetobetdaq(profilesettings1.ukdogscourselist)
+        ukdogsracecoursetext = globalloadmarkets.convertukdogsracecoursetobetdaq(profilesettings1.ukdogscourselist)
         ' The second course list is converted the same way and is used only to exclude courses.
-        ukdogsracecoursetextx = globallaodmarkets.convertukdogsracecoursetobetdaq(profilesettings1.ukdogscourselistx)
+        ukdogsracecoursetextx = globalloadmarkets.convertukdogsracecoursetobetdaq(profilesettings1.ukdogscourselistx)
 
         Try
 
@@ -83,7 +83,7 @@ Partial Module loadmarketsbetdaq
 
                     ' Meetings not found in SIStracks are skipped before any further exchange
                     ' calls are made for them.
-                    If checkarray(q3.eventName, globallaodmarkets.SIStracks) = True Then
+                    If checkarray(q3.eventName, globalloadmarkets.SIStracks) = True Then
 
 
                     Else
@@ -283,8 +283,8 @@ Partial Module loadmarketsbetdaq
         Dim ukdogsracecoursetextx As String = ""
 
 
-        ukdogsracecoursetext = globallaodmarkets.convertukdogsracecoursetobetdaq(profilesettings1.ukdogscourselist)
-        ukdogsracecoursetextx = globallaodmarkets.convertukdogsracecoursetobetdaq(profilesettings1.ukdogscourselistx)
+        ukdogsracecoursetext = globalloadmarkets.convertukdogsracecoursetobetdaq(profilesettings1.ukdogscourselist)
+        ukdogsracecoursetextx = globalloadmarkets.convertukdogsracecoursetobetdaq(profilesettings1.ukdogscourselistx)
 
         Try
 
@@ -340,7 +340,7 @@ Partial Module loadmarketsbetdaq
                     End Try
 
 
-                    If checkarray(q3.eventName, If(tracks, globallaodmarkets.SIStracks)) = True Then
+                    If checkarray(q3.eventName, If(tracks, globalloadmarkets.SIStracks)) = True Then
 
 
                     Else

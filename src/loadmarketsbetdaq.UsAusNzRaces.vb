@@ -1,4 +1,4 @@
-Imports LANTAVAN.globallaodmarkets
+Imports LANTAVAN.globalloadmarkets
 Imports BettingAssistantBetdaqCom.Application
 
 Partial Module loadmarketsbetdaq

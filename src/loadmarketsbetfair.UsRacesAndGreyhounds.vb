@@ -14,8 +14,8 @@ Partial Module loadmarketsbetfair
         ' The converted course names are joined to the user's own list, so a course matches in
         ' either form. If conversion returns nothing, the list stays empty and the original list
         ' is not used.
-        usacourses = globallaodmarkets.convertUSAtoNEWbetfair(profilesettings1.usacourselist)
-        usacoursesx = globallaodmarkets.convertUSAtoNEWbetfair(profilesettings1.usacourselistx)
+        usacourses = globalloadmarkets.convertUSAtoNEWbetfair(profilesettings1.usacourselist)
+        usacoursesx = globalloadmarkets.convertUSAtoNEWbetfair(profilesettings1.usacourselistx)
 
         If usacourses <> "" Then
             usacourses = usacourses + "," + profilesettings1.usacourselist
@@ -79,12 +79,12 @@ Partial Module loadmarketsbetfair
                 If InStr(y.eventName, "US") Then
                     ' The course must be in the include list; the exclusion check after it
                     ' overrides a match.
-                    If globallaodmarkets.checkcoursedets(y.eventName, usacourses) = True Then
+                    If globalloadmarkets.checkcoursedets(y.eventName, usacourses) = True Then
                     Else
                         Continue For
                     End If
 
-                    If globallaodmarkets.checkcoursedets(y.eventName, usacoursesx) = True Then
+                    If globalloadmarkets.checkcoursedets(y.eventName, usacoursesx) = True Then
                         Continue For
                     End If
 
@@ -127,7 +127,7 @@ Partial Module loadmarketsbetfair
 
                         For ka = 0 To ks
 
-                            Dim dr As DataRow = globallaodmarkets.allraces.NewRow
+                            Dim dr As DataRow = globalloadmarkets.allraces.NewRow
 
                             dr("Date") = datearray(ka)
                             dr("Course") = sportname
@@ -147,7 +147,7 @@ Partial Module loadmarketsbetfair
                                 If CDate(datearray(ka)) = rdate(mo) Then
                                     ' Markets in othermarketlist never set Event, but the checks
                                     ' below can still take them as Placed or 4 TBP.
-                                    If globallaodmarkets.checkarray(reventnamelist(mo), globallaodmarkets.othermarketlist) = True Then
+                                    If globalloadmarkets.checkarray(reventnamelist(mo), globalloadmarkets.othermarketlist) = True Then
                                     Else
                                         dr("Event") = reventnamelist(mo)
                                         dr("EventID") = reventidlist(mo)
@@ -190,12 +190,12 @@ Partial Module loadmarketsbetfair
 
                                 ' Include and exclude lists are matched against the market name,
                                 ' and the exclusion wins.
-                                If globallaodmarkets.checkeventdets(rawmarketname, profilesettings1.usahorselist) = True Then
+                                If globalloadmarkets.checkeventdets(rawmarketname, profilesettings1.usahorselist) = True Then
                                 Else
                                     Continue For
                                 End If
 
-                                If globallaodmarkets.checkeventdets(rawmarketname, profilesettings1.usahorselistx) = True Then
+                                If globalloadmarkets.checkeventdets(rawmarketname, profilesettings1.usahorselistx) = True Then
                                     Continue For
                                 End If
 
@@ -214,18 +214,18 @@ Partial Module loadmarketsbetfair
                                     distance = "NK"
                                 End If
 
-                                If globallaodmarkets.checkdistancematch(distance, profilesettings1.usadistancelist) = True Then
+                                If globalloadmarkets.checkdistancematch(distance, profilesettings1.usadistancelist) = True Then
                                 Else
                                     Continue For
                                 End If
 
-                                If globallaodmarkets.checkdistancematch(distance, profilesettings1.usadistancelistx) = True Then
+                                If globalloadmarkets.checkdistancematch(distance, profilesettings1.usadistancelistx) = True Then
                                     Continue For
                                 End If
 
                                 ' The row joins the shared table only after every filter passes.
                                 ' Continue For leaves a rejected row detached and unused.
-                                globallaodmarkets.allraces.Rows.Add(dr)
+                                globalloadmarkets.allraces.Rows.Add(dr)
                             End If
 
                         Next
@@ -259,8 +259,8 @@ Partial Module loadmarketsbetfair
         Dim courses As String = ""
         Dim coursesx As String = ""
 
-        courses = globallaodmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselist)
-        coursesx = globallaodmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselistx)
+        courses = globalloadmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselist)
+        coursesx = globalloadmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselistx)
 
         If courses <> "" Then
             courses = courses + "," + profilesettings1.ukdogscourselist
@@ -316,15 +316,15 @@ Partial Module loadmarketsbetfair
 
                 ' A meeting whose own name is in othermarketlist is skipped as a whole, before the
                 ' course filters are applied.
-                If globallaodmarkets.checkarray(y.eventName, globallaodmarkets.othermarketlist) Then
+                If globalloadmarkets.checkarray(y.eventName, globalloadmarkets.othermarketlist) Then
                 Else
                     ' The course must be in the include list, and the exclusion list overrides it.
-                    If globallaodmarkets.checkcoursedets(y.eventName, courses) = True Then
+                    If globalloadmarkets.checkcoursedets(y.eventName, courses) = True Then
                     Else
                         Continue For
                     End If
 
-                    If globallaodmarkets.checkcoursedets(y.eventName, coursesx) = True Then
+                    If globalloadmarkets.checkcoursedets(y.eventName, coursesx) = True Then
                         Continue For
                     End If
 
@@ -363,7 +363,7 @@ Partial Module loadmarketsbetfair
 
                         For ka = 0 To ms
 
-                            Dim dr As DataRow = globallaodmarkets.allraces.NewRow
+                            Dim dr As DataRow = globalloadmarkets.allraces.NewRow
 
                             dr("Date") = datearray(ka)
                             dr("Course") = sportname
@@ -376,7 +376,7 @@ Partial Module loadmarketsbetfair
 
                             For mo = 0 To rdate.Length - 1
                                 If CDate(datearray(ka)) = rdate(mo) Then
-                                    If globallaodmarkets.checkarray(reventnamelist(mo), globallaodmarkets.othermarketlist) = True Then
+                                    If globalloadmarkets.checkarray(reventnamelist(mo), globalloadmarkets.othermarketlist) = True Then
                                     Else
                                         dr("Event") = reventnamelist(mo)
                                         dr("EventID") = reventidlist(mo)
@@ -406,12 +406,12 @@ Partial Module loadmarketsbetfair
                             Else
                                 Dim rawmarketname As String = dr("Event")
 
-                                If globallaodmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslist) = True Then
+                                If globalloadmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslist) = True Then
                                 Else
                                     Continue For
                                 End If
 
-                                If globallaodmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslistx) = True Then
+                                If globalloadmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslistx) = True Then
                                     Continue For
                                 End If
 
@@ -427,16 +427,16 @@ Partial Module loadmarketsbetfair
 
                                 ' Greyhound distances are matched with checkdistancematchaus, not
                                 ' with the US distance matcher.
-                                If globallaodmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelist) = True Then
+                                If globalloadmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelist) = True Then
                                 Else
                                     Continue For
                                 End If
 
-                                If globallaodmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelistx) = True Then
+                                If globalloadmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelistx) = True Then
                                     Continue For
                                 End If
 
-                                globallaodmarkets.allraces.Rows.Add(dr)
+                                globalloadmarkets.allraces.Rows.Add(dr)
                             End If
 
                         Next
@@ -468,8 +468,8 @@ Partial Module loadmarketsbetfair
         Dim courses As String = ""
         Dim coursesx As String = ""
 
-        courses = globallaodmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselist)
-        coursesx = globallaodmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselistx)
+        courses = globalloadmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselist)
+        coursesx = globalloadmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselistx)
 
         If courses <> "" Then
             courses = courses + "," + profilesettings1.ukdogscourselist
@@ -523,14 +523,14 @@ Partial Module loadmarketsbetfair
                     sportname = ""
                 End Try
 
-                If globallaodmarkets.checkarray(y.eventName, globallaodmarkets.othermarketlist) Then
+                If globalloadmarkets.checkarray(y.eventName, globalloadmarkets.othermarketlist) Then
                 Else
-                    If globallaodmarkets.checkcoursedets(y.eventName, courses) = True Then
+                    If globalloadmarkets.checkcoursedets(y.eventName, courses) = True Then
                     Else
                         Continue For
                     End If
 
-                    If globallaodmarkets.checkcoursedets(y.eventName, coursesx) = True Then
+                    If globalloadmarkets.checkcoursedets(y.eventName, coursesx) = True Then
                         Continue For
                     End If
 
@@ -568,7 +568,7 @@ Partial Module loadmarketsbetfair
 
                         For ka = 0 To ms
 
-                            Dim dr As DataRow = globallaodmarkets.allraces.NewRow
+                            Dim dr As DataRow = globalloadmarkets.allraces.NewRow
 
                             dr("Date") = datearray(ka)
                             dr("Course") = sportname
@@ -581,7 +581,7 @@ Partial Module loadmarketsbetfair
 
                             For mo = 0 To rdate.Length - 1
                                 If CDate(datearray(ka)) = rdate(mo) Then
-                                    If globallaodmarkets.checkarray(reventnamelist(mo), globallaodmarkets.othermarketlist) = True Then
+                                    If globalloadmarkets.checkarray(reventnamelist(mo), globalloadmarkets.othermarketlist) = True Then
                                     Else
                                         dr("Event") = reventnamelist(mo)
                                         dr("EventID") = reventidlist(mo)
@@ -608,12 +608,12 @@ Partial Module loadmarketsbetfair
                             Else
                                 Dim rawmarketname As String = dr("Event")
 
-                                If globallaodmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslist) = True Then
+                                If globalloadmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslist) = True Then
                                 Else
                                     Continue For
                                 End If
 
-                                If globallaodmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslistx) = True Then
+                                If globalloadmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslistx) = True Then
                                     Continue For
                                 End If
 
@@ -625,16 +625,16 @@ Partial Module loadmarketsbetfair
                                     distance = "NK"
                                 End If
 
-                                If globallaodmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelist) = True Then
+                                If globalloadmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelist) = True Then
                                 Else
                                     Continue For
                                 End If
 
-                                If globallaodmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelistx) = True Then
+                                If globalloadmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelistx) = True Then
                                     Continue For
                                 End If
 
-                                globallaodmarkets.allraces.Rows.Add(dr)
+                                globalloadmarkets.allraces.Rows.Add(dr)
                             End If
 
                         Next
@@ -666,8 +666,8 @@ Partial Module loadmarketsbetfair
         Dim courses As String = ""
         Dim coursesx As String = ""
 
-        courses = globallaodmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselist)
-        coursesx = globallaodmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselistx)
+        courses = globalloadmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselist)
+        coursesx = globalloadmarkets.convertdogstoNEWbetfair(profilesettings1.ukdogscourselistx)
 
         If courses <> "" Then
             courses = courses + "," + profilesettings1.ukdogscourselist
@@ -721,14 +721,14 @@ Partial Module loadmarketsbetfair
                     sportname = ""
                 End Try
 
-                If globallaodmarkets.checkarray(y.eventName, globallaodmarkets.othermarketlist) Then
+                If globalloadmarkets.checkarray(y.eventName, globalloadmarkets.othermarketlist) Then
                 Else
-                    If globallaodmarkets.checkcoursedets(y.eventName, courses) = True Then
+                    If globalloadmarkets.checkcoursedets(y.eventName, courses) = True Then
                     Else
                         Continue For
                     End If
 
-                    If globallaodmarkets.checkcoursedets(y.eventName, coursesx) = True Then
+                    If globalloadmarkets.checkcoursedets(y.eventName, coursesx) = True Then
                         Continue For
                     End If
 
@@ -766,7 +766,7 @@ Partial Module loadmarketsbetfair
 
                         For ka = 0 To ms
 
-                            Dim dr As DataRow = globallaodmarkets.allraces.NewRow
+                            Dim dr As DataRow = globalloadmarkets.allraces.NewRow
 
                             dr("Date") = datearray(ka)
                             dr("Course") = sportname
@@ -779,7 +779,7 @@ Partial Module loadmarketsbetfair
 
                             For mo = 0 To rdate.Length - 1
                                 If CDate(datearray(ka)) = rdate(mo) Then
-                                    If globallaodmarkets.checkarray(reventnamelist(mo), globallaodmarkets.othermarketlist) = True Then
+                                    If globalloadmarkets.checkarray(reventnamelist(mo), globalloadmarkets.othermarketlist) = True Then
                                     Else
                                         dr("Event") = reventnamelist(mo)
                                         dr("EventID") = reventidlist(mo)
@@ -806,12 +806,12 @@ Partial Module loadmarketsbetfair
                             Else
                                 Dim rawmarketname As String = dr("Event")
 
-                                If globallaodmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslist) = True Then
+                                If globalloadmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslist) = True Then
                                 Else
                                     Continue For
                                 End If
 
-                                If globallaodmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslistx) = True Then
+                                If globalloadmarkets.checkeventdets(rawmarketname, profilesettings1.ukdogslistx) = True Then
                                     Continue For
                                 End If
 
@@ -823,16 +823,16 @@ Partial Module loadmarketsbetfair
                                     distance = "NK"
                                 End If
 
-                                If globallaodmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelist) = True Then
+                                If globalloadmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelist) = True Then
                                 Else
                                     Continue For
                                 End If
 
-                                If globallaodmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelistx) = True Then
+                                If globalloadmarkets.checkdistancematchaus(distance, profilesettings1.ukdogsdistancelistx) = True Then
                                     Continue For
                                 End If
 
-                                globallaodmarkets.allraces.Rows.Add(dr)
+                                globalloadmarkets.allraces.Rows.Add(dr)
                             End If
 
                         Next

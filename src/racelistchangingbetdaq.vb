@@ -2,25 +2,25 @@ Module racelistchangingbetdaq
 
 	Public Sub allracesonechangedbetdaq(ByVal row As Integer)
 
-		Dim openeventdate1 As String = globallaodmarkets.allraces.Rows(row)("Date")
+		Dim openeventdate1 As String = globalloadmarkets.allraces.Rows(row)("Date")
 		Dim openEventID1 As String = ""
 		' A missing id becomes "0" so the CInt check below takes the NONE branch. A non-numeric
 		' value makes that CInt throw outside any Try.
-		If globallaodmarkets.allraces.Rows(row)("EventID") Is DBNull.Value Then
+		If globalloadmarkets.allraces.Rows(row)("EventID") Is DBNull.Value Then
 			openEventID1 = "0"
 		Else
-			openEventID1 = globallaodmarkets.allraces.Rows(row)("EventID")
+			openEventID1 = globalloadmarkets.allraces.Rows(row)("EventID")
 		End If
 
-		Dim openEventTxt1 As String = globallaodmarkets.allraces.Rows(row)("Event")
+		Dim openEventTxt1 As String = globalloadmarkets.allraces.Rows(row)("Event")
 		' The exchange id is fixed at 1 for win, place and extra markets.
 		Dim openEventExchangeId1 As Integer = 1
 		Dim openEventBspId1 As String = ""
 		' A missing starting-price id is stored as an empty string, not "0".
-		If globallaodmarkets.allraces.Rows(row)("EventID_BSP") Is DBNull.Value Then
+		If globalloadmarkets.allraces.Rows(row)("EventID_BSP") Is DBNull.Value Then
 			openEventBspId1 = ""
 		Else
-			openEventBspId1 = globallaodmarkets.allraces.Rows(row)("EventID_BSP")
+			openEventBspId1 = globalloadmarkets.allraces.Rows(row)("EventID_BSP")
 		End If
 
 		' Even with no market, the row's date and name are stored, so the connection fields always
@@ -75,21 +75,21 @@ Module racelistchangingbetdaq
 	''' </summary>
 	Public Sub allracestwochangedbetdaq(ByVal row As Integer)
 
-		Dim openeventdate1 As String = globallaodmarkets.allraces.Rows(row)("Date")
+		Dim openeventdate1 As String = globalloadmarkets.allraces.Rows(row)("Date")
 		Dim openEventID1 As String = ""
-		If globallaodmarkets.allraces.Rows(row)("Placed") Is DBNull.Value Then
+		If globalloadmarkets.allraces.Rows(row)("Placed") Is DBNull.Value Then
 			openEventID1 = "0"
 		Else
-			openEventID1 = globallaodmarkets.allraces.Rows(row)("Placed")
+			openEventID1 = globalloadmarkets.allraces.Rows(row)("Placed")
 		End If
 
-		Dim openEventTxt1 As String = globallaodmarkets.allraces.Rows(row)("Event")
+		Dim openEventTxt1 As String = globalloadmarkets.allraces.Rows(row)("Event")
 		Dim openEventExchangeId1 As Integer = 1
 		Dim openEventBspId1 As String = ""
-		If globallaodmarkets.allraces.Rows(row)("Placed_BSP") Is DBNull.Value Then
+		If globalloadmarkets.allraces.Rows(row)("Placed_BSP") Is DBNull.Value Then
 			openEventBspId1 = ""
 		Else
-			openEventBspId1 = globallaodmarkets.allraces.Rows(row)("Placed_BSP")
+			openEventBspId1 = globalloadmarkets.allraces.Rows(row)("Placed_BSP")
 		End If
 
 		If CInt(openEventID1) = 0 Then
@@ -170,21 +170,21 @@ Module racelistchangingbetdaq
 	''' </summary>
 	Public Sub allracesthreechangedbetdaq(ByVal row As Integer)
 
-		Dim openeventdate1 As String = globallaodmarkets.allraces.Rows(row)("Date")
+		Dim openeventdate1 As String = globalloadmarkets.allraces.Rows(row)("Date")
 		Dim openEventID1 As String = ""
-		If globallaodmarkets.allraces.Rows(row)("4 TBP") Is DBNull.Value Then
+		If globalloadmarkets.allraces.Rows(row)("4 TBP") Is DBNull.Value Then
 			openEventID1 = "0"
 		Else
-			openEventID1 = globallaodmarkets.allraces.Rows(row)("4 TBP")
+			openEventID1 = globalloadmarkets.allraces.Rows(row)("4 TBP")
 		End If
 
-		Dim openEventTxt1 As String = globallaodmarkets.allraces.Rows(row)("Event")
+		Dim openEventTxt1 As String = globalloadmarkets.allraces.Rows(row)("Event")
 		Dim openEventExchangeId1 As Integer = 1
 		Dim openEventBspId1 As String = ""
-		If globallaodmarkets.allraces.Rows(row)("4 TBP_BSP") Is DBNull.Value Then
+		If globalloadmarkets.allraces.Rows(row)("4 TBP_BSP") Is DBNull.Value Then
 			openEventBspId1 = ""
 		Else
-			openEventBspId1 = globallaodmarkets.allraces.Rows(row)("4 TBP_BSP")
+			openEventBspId1 = globalloadmarkets.allraces.Rows(row)("4 TBP_BSP")
 		End If
 
 		If CInt(openEventID1) = 0 Then

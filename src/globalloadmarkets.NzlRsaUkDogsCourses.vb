@@ -1,4 +1,4 @@
-Partial Module globallaodmarkets
+Partial Module globalloadmarkets
 
     ''' <summary>
     ''' Converts a comma-separated list of New Zealand venue codes into a comma-separated list of

@@ -6,7 +6,7 @@ Imports Newtonsoft.Json
 Imports BetfairNG
 Imports BettingAssistantBetdaqCom
 Imports System.Web
-Partial Module globallaodmarkets
+Partial Module globalloadmarkets
 
 
     ''' <summary>

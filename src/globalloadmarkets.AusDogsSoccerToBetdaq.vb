@@ -1,4 +1,4 @@
-Partial Module globallaodmarkets
+Partial Module globalloadmarkets
     ''' <summary>
     ''' Maps each comma-separated track abbreviation to the exchange's track name, keeping input
     ''' order. Unrecognised entries are dropped without error, and a repeated abbreviation yields a

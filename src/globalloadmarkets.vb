@@ -1,4 +1,4 @@
-Module globallaodmarkets
+Module globalloadmarkets
 
     Public justchanged As Boolean = False
     Public allraces As New DataTable

@@ -4,7 +4,7 @@ Imports BettingAssistantCom
 Imports Newtonsoft.Json
 Imports System.Windows.Forms
 
-Partial Module globallaodmarkets
+Partial Module globalloadmarkets
 
     ''' <summary>
     ''' Turns a comma-separated list of short venue codes into a comma-separated list of venue

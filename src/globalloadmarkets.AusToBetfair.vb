@@ -1,4 +1,4 @@
-Partial Module globallaodmarkets
+Partial Module globalloadmarkets
 
 
     ''' <summary>

@@ -1,4 +1,4 @@
-Partial Module globallaodmarkets
+Partial Module globalloadmarkets
 
 
     Public Function convertukracecoursetoNEWbetfair(toconvert As String) As String

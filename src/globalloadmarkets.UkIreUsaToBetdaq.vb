@@ -1,4 +1,4 @@
-Partial Module globallaodmarkets
+Partial Module globalloadmarkets
 
     ''' <summary>
     ''' Maps each comma-separated code to a venue name and returns them comma-joined in input order.

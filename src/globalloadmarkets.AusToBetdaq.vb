@@ -1,4 +1,4 @@
-Partial Module globallaodmarkets
+Partial Module globalloadmarkets
     ''' <summary>
     ''' Maps each comma-separated course code to its exchange venue name and returns the names
     ''' joined by commas, in input order. Codes with no entry below are dropped without error, so

@@ -1,4 +1,0 @@
-Partial Class Multiplebetsadv
-    Inherits System.Windows.Forms.Form
-
-End Class

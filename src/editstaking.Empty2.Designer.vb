@@ -1,4 +1,0 @@
-Partial Class editstaking
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,7 +1,7 @@
 Imports Microsoft.AspNet.SignalR.Client
 
 ''' <summary>
-''' State of the Fast Results SignalR client (mainscreen.10.vb) shared with the FastResults form.
+''' State of the Fast Results SignalR client (mainscreen.FastResultsTimer.vb) shared with the FastResults form.
 ''' </summary>
 Module FastResultsVariables
     ''' <summary>

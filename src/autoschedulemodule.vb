@@ -2,7 +2,7 @@ Imports System.Data.SQLite
 ''' <summary>
 ''' The Selection Hunter's query building and its auto schedule. The helpers turn a slot's criterion,
 ''' operators and value into the race-card API's "filter=Column,op,value" terms for runquery and
-''' runqueryback (hunter.8.vb, hunter.9.vb). The schedule runs the saved queries of the `schedule`
+''' runqueryback (hunter.RunQuery.vb, hunter.RunQueryBack.vb). The schedule runs the saved queries of the `schedule`
 ''' table at their time through runquery(False) and adds the runners found to the chosen systems.
 ''' </summary>
 Module autoschedulemodule
@@ -105,7 +105,7 @@ Module autoschedulemodule
     End Function
 
     ''' <summary>
-    ''' Asks for the columns finaldisplay lays out (hunter.5.vb); each must come back.
+    ''' Asks for the columns finaldisplay lays out (hunter.FinalDisplay.vb); each must come back.
     ''' </summary>
     Public Function addincludes(url As String) As String
         Return url & "&include=Horse,RaceMeet,DateTime,Jockey,Trainer,Number,Stall,Age,WeightLBs,Claiming,DSLR,Sex,Form,C,Di,CD,BF," &
@@ -118,7 +118,7 @@ Module autoschedulemodule
     End Function
 
     ''' <summary>
-    ''' The full back-test set: what finaldisplayback lays out (hunter.6.vb), with the win, place,
+    ''' The full back-test set: what finaldisplayback lays out (hunter.FinalDisplayBack.vb), with the win, place,
     ''' result and result_place columns the profit loop of runqueryback reads.
     ''' </summary>
     Public Function addincludesback(parameterstring As String) As String
@@ -126,7 +126,7 @@ Module autoschedulemodule
     End Function
 
     ''' <summary>
-    ''' The abbreviated back-test set finaldisplaybackabbrev lays out (hunter.7.vb).
+    ''' The abbreviated back-test set finaldisplaybackabbrev lays out (hunter.SchemaAndGraph.vb).
     ''' </summary>
     Public Function addincludesbackabbrev(parameterstring As String) As String
         Return parameterstring & "&include=Horse,DateTime,RaceMeet,result,win,result_place,place,Jockey,Trainer,Age,RaceRunners," &
@@ -136,7 +136,7 @@ Module autoschedulemodule
 
     ''' <summary>
     ''' Runs each active schedule once in its minute (UK clock, Hours and Minutes of its row), as
-    ''' the daily refreshes of mainscreen.6.vb do. Meant to be called repeatedly from the main
+    ''' the daily refreshes of mainscreen.DailyRefresh.vb do. Meant to be called repeatedly from the main
     ''' screen's timer. Like the hunter's Run button, it works for registered users only.
     ''' </summary>
     Public Sub checkforautoschedule()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Flags of the daily checks in mainscreen.6.vb. Each one re-arms outside its scheduled minute or
+''' Flags of the daily checks in mainscreen.DailyRefresh.vb. Each one re-arms outside its scheduled minute or
 ''' hour, so a check runs once per slot.
 ''' </summary>
 Module dailyrefresh

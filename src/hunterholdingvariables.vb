@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Values the Selection Hunter holds between runs, and its pick lists. The hunter form loads them
-''' (hunter.3.vb, hunter.4.vb), and runquery(False) / runqueryback(False) build their query from the
+''' (hunter.FormLoad.vb, hunter.CriteriaLists.vb), and runquery(False) / runqueryback(False) build their query from the
 ''' slot fields instead of the form's controls when a saved query runs from the schedule
 ''' (autoschedulemodule). The slot fields and their defaults are those of the hunter table
 ''' (hunterdatabasework.vb) and of presets.vb.
@@ -80,7 +80,7 @@ Module hunterholdingvariables
     Public u7v As Boolean = False
     Public u8v As Boolean = False
 
-    ' Back-test settings. An unset date falls back to the picker's range edge (hunter.3.vb). The
+    ' Back-test settings. An unset date falls back to the picker's range edge (hunter.FormLoad.vb). The
     ' odds, favourite-rank and commission defaults are those of presets.vb and the form's designer.
     Public date1v As Date
     Public date2v As Date
@@ -97,7 +97,7 @@ Module hunterholdingvariables
     Public comv As Double = 1.0
     Public dupv As Boolean = False
 
-    ' Pick lists of the hunter form (hunter.4.vb adds them in this order: numerical, true/false,
+    ' Pick lists of the hunter form (hunter.CriteriaLists.vb adds them in this order: numerical, true/false,
     ' string, special string). The numerical and string lists are the shown names of the race-card
     ' columns below; returncriteria turns a shown name into its column.
     Public numericalfields As New Dictionary(Of String, String) From {
@@ -148,7 +148,7 @@ Module hunterholdingvariables
         "RaceType Selling", "RaceType Sprint", "RaceType Stakes", "RaceCountry IRE", "RaceSurface AW"}
     Public stringarray As String() = {"Horse", "Jockey", "Trainer", "Race Meet", "Race Ground", "Sex", "Form",
         "Previous Course Winner", "Previous Distance Winner", "Previous Winner Over Course & Distance", "Beaten Favourite Last Time Out"}
-    ' Race Name takes the list operators one filter per item (hunter.8.vb).
+    ' Race Name takes the list operators one filter per item (hunter.RunQuery.vb).
     Public stringarrayspecial As String() = {"Race Name"}
 
     ' Operators, turned into the race-card API's tokens by returnop. BETWEEN takes "min,max".

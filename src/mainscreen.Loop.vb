@@ -186,7 +186,7 @@ Partial Public Class mainscreen
     End Function
 
     ''' <summary>
-    ''' Same steps as switch 2 (mainscreen.3.vb), applied to system 1.
+    ''' Same steps as switch 2 (mainscreen.SystemSwitches.vb), applied to system 1.
     ''' </summary>
     Private Sub switch1_ValueChanged(sender As Object, e As EventArgs) Handles switch1.ValueChanged
         If switch1.Value = False Then

@@ -30,7 +30,7 @@ Partial Public Class mainscreen
     End Sub
 
     ''' <summary>
-    ''' Selection Hunter: a Tag of 0 keeps the system boxes the hunter last had (hunter.4.vb).
+    ''' Selection Hunter: a Tag of 0 keeps the system boxes the hunter last had (hunter.CriteriaLists.vb).
     ''' </summary>
     Private Sub ButtonItem29_Click(sender As Object, e As EventArgs) Handles ButtonItem29.Click
         hunter.Tag = 0

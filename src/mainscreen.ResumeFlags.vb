@@ -2,8 +2,8 @@ Partial Public Class mainscreen
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' One per system: its daily restart by checkfordailyresume (mainscreen.7.vb) is done for
-    ''' the scheduled minute. The switch handlers (mainscreen.3.vb) set it too.
+    ''' One per system: its daily restart by checkfordailyresume (mainscreen.DailyResume.vb) is done for
+    ''' the scheduled minute. The switch handlers (mainscreen.SystemSwitches.vb) set it too.
     ''' </summary>
     Dim resumerefresh1done As Boolean = False
     Dim resumerefresh2done As Boolean = False

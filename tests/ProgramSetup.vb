@@ -79,7 +79,7 @@ Friend Module ProgramSetup
 
     ''' <summary>
     ''' Points the program at a new empty folder and makes its databases there as its start-up
-    ''' does (mainscreen.2.vb), and lets it past the licence check as a registered user.
+    ''' does (mainscreen.FormLoad.vb), and lets it past the licence check as a registered user.
     ''' </summary>
     Public Sub FreshProgramFolder()
         dblink = Path.Combine(Path.GetTempPath(), "lantavan-tests-" & Guid.NewGuid().ToString("N"))

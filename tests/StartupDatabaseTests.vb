@@ -1,4 +1,4 @@
-' The main screen's start-up (mainscreen_Load, mainscreen.2.vb) on a fresh folder: it makes the five
+' The main screen's start-up (mainscreen_Load, mainscreen.FormLoad.vb) on a fresh folder: it makes the five
 ' databases with their tables (databasecreates and its siblings), seeds the Default profile and reads
 ' the settings back into profilesettings1 and the eight systems' variables.
 Imports System.Data.SQLite

@@ -1,5 +1,5 @@
 ' Stand-in for AutoUpdater.NET (namespace AutoUpdaterDotNET), which the program starts at
-' start-up (mainscreen.2.vb). Start reads the update file at the url, <item><version/><url/>
+' start-up (mainscreen.FormLoad.vb). Start reads the update file at the url, <item><version/><url/>
 ' <changelog/></item>, in the background and, only when its version is newer than the running
 ' program's, offers the update in a form of UpdateFormSize: Update opens the download url; Skip
 ' and Remind Later, when shown, close the form. No answer or an unreadable file offers nothing.

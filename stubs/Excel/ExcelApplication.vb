@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft Excel's automation object "Excel.Application", which the program drives
-' by late binding: it links a workbook's sheet (masterselections.6.vb ButtonX21) and reads a
+' by late binding: it links a workbook's sheet (masterselections.TipsterFeeds.vb ButtonX21) and reads a
 ' system's cell or range from it (excelselections.vb checksheet). There is no COM under Mono:
 ' its CreateObject("Excel.Application") makes the class whose ProgId fits from the assemblies in
 ' the program's folder, so this assembly must be copied there (src references the project).

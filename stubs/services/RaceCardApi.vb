@@ -1,5 +1,5 @@
 ' Stand-in for the race-card and race-data record API (records/daily, records/H082020, ...) that
-' the Selection Hunter queries (hunter.8.vb, hunter.9.vb). The records are the "records" array of
+' the Selection Hunter queries (hunter.RunQuery.vb, hunter.RunQueryBack.vb). The records are the "records" array of
 ' data/records/<table>.json; each request's parameters are evaluated over them:
 '   filter=Col,op,value   every plain "filter" must hold;
 '   filterN=Col,op,value  numbered filters hold together per number, and one number must hold;

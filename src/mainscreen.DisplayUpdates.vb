@@ -110,8 +110,7 @@ Partial Public Class mainscreen
         recordtablebreak.Columns.Add("Pending Bets", GetType(String))
         recordtablebreak.Columns.Add("Pending Stakes", GetType(String))
 
-        Dim dvrecord2 As New DataView(recordtablebreak)
-        record2.DataSource = dvrecord2
+        record2.DataSource = New DataView(recordtablebreak)
 
         finalrecorddisplay2()
     End Sub

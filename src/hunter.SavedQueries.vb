@@ -274,8 +274,7 @@ Partial Public Class hunter
         End If
         Dim hits As New DataTable
         For Each query As String In queries
-            Dim found As Boolean = loadhunterquery(selectedgroup(), query, querytable)
-            If found = False Then Continue For
+            If loadhunterquery(selectedgroup(), query, querytable) = False Then Continue For
             hits.Merge(If(backswitch.Value, runqueryback(False), runquery(False)), False, MissingSchemaAction.Add)
         Next
         If dupc.Checked And hits.Columns.Contains(runnercolumn) And hits.Columns.Contains("DateTime") Then

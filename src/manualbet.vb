@@ -19,8 +19,7 @@ Public Class manualbet
             Exit Sub
         End If
         Dim system As String = systembox.Text
-        Dim settings As stakingvar = systemvariables(systembox.SelectedIndex + 1)
-        Dim master As String = settings.mastersystem
+        Dim master As String = systemvariables(systembox.SelectedIndex + 1).mastersystem
         addrow(Date.Now.ToString("yyyy-MM-dd HH:mm:ss"), system, racebox.Text, "", "Manual-" & getunixtimestamp(), "Manual-" & getunixtimestamp(), typebox.Text, selectionbox.Text.Trim, oddsbox.Value, stakebox.Value, resultbox.Text, marketbox.Text, getflag(master), profilesettings1.grussgmt, " - Manual Bet", getunixtimestamp(), whichgruss, master, 1)
         mainscreen.updaterec()
         Me.Close()

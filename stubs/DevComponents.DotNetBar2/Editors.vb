@@ -80,8 +80,8 @@ Namespace DevComponents.Editors
         End Property
 
         ' Mono's UpDownBase leaves ChangingText set when the text shown is already the value's (Windows
-        ' Forms clears it once the text is set), so the next edit typed in one keystroke was taken for
-        ' the box's own and Value kept the number before it.
+        ' Forms clears it once the text is set), so without this the next edit typed in one keystroke
+        ' would be taken for the box's own and Value would keep the number before it.
         Protected Overrides Sub UpdateEditText()
             MyBase.UpdateEditText()
             ChangingText = False

@@ -4,7 +4,7 @@ Imports Microsoft.AspNet.SignalR.Client
 ''' Fast Results: the handlers connectAsync (mainscreen.FastResultsTimer.vb) gives the SimpleHub connection. A
 ''' result ("AddResult") settles the matching bets still awaiting their result as Assume Won or
 ''' Assume Lost, before the exchange reports; a message ("AddMessage") is shown as the latest
-''' update. The message form is in fastresults-format.md beside the hub stand-in's notes.
+''' update. The message form is under "Fast Results messages" in stubs/services/README.md.
 ''' </summary>
 Partial Public Class mainscreen
     Inherits Form

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The conditioned selections of each system, beside the plain lists of userinput. Each key is a
-''' runner name and its value is "stake~maxbet", e.g. "1~1000".
+''' runner name and its value is the odds range "min~max" the runner is taken in, e.g. "1~1000".
 ''' </summary>
 Module userinputandconditions
     Public userconditions1 As New Dictionary(Of String, String)

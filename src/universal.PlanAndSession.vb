@@ -114,60 +114,60 @@ Partial Public Class universal
             ' The warning opens 120 pixels left of the button and 5 pixels below its bottom edge.
             ' For a button at screen (500, 300) that is 30 high, it lands at (380, 335).
             Dim pointx As Integer = p.X - 120
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheight)
             ' This is modal, so nothing changes until the user closes the warning. The plan, grid
             ' and labels stay as they were.
             lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 2 And system2 = True Then
             lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheight)
             lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 3 And system3 = True Then
             lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheight)
             lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 4 And system4 = True Then
             lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheight)
             lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 5 And system5 = True Then
             lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheight)
             lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 6 And system6 = True Then
             lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheight)
             lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 7 And system7 = True Then
             lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheight)
             lockdownlink.ShowDialog()
         ElseIf selectedsystemview = 8 And system8 = True Then
             lockdownlink.info.Text = "System " & selectedsystemview & " is currently switched on. If you change staking plans now the calculated next stake may change. Please switch off System " & selectedsystemview & " before changing the linked staking plan."
             Dim pointx As Integer = p.X - 120
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             Dim pointy As Integer = p.Y
-            lockdownlink.Location = New Point(pointx, pointy + pointheigth)
+            lockdownlink.Location = New Point(pointx, pointy + pointheight)
             lockdownlink.ShowDialog()
         Else
             ' The system is off, or the view number is outside 1 to 8, so the plan picker opens.
@@ -175,12 +175,12 @@ Partial Public Class universal
             ' button that is (453, 335).
             Dim pointy As Integer = p.Y
             Dim pointx As Integer = p.X - 47
-            Dim pointheigth As Integer = currentplanbutton.Height + 5
+            Dim pointheight As Integer = currentplanbutton.Height + 5
             pointy = p.Y
             ' The picker's Tag is reset to 0 before every opening, so a value left from an earlier
             ' use does not carry over.
             spselect.Tag = 0
-            spselect.Location = New Point(pointx, pointy + pointheigth)
+            spselect.Location = New Point(pointx, pointy + pointheight)
             ' ShowDialog blocks until the picker closes. The code below therefore reads
             ' selectedplan only after any choice has been made. It runs even when the picker is
             ' closed without a choice, which just redraws the current plan.

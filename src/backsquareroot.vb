@@ -3,7 +3,7 @@ Module backsquareroot
     ''' Stakes a flat rootper percent of rootstart, plus the square root of profit after each bet.
     ''' The returned properties match runbacksecure's.
     ''' </summary>
-    Public Function runbacksqaureroot(system As String, data As DataTable, settings As stakingvar, live As Boolean) As DataTable
+    Public Function runbacksquareroot(system As String, data As DataTable, settings As stakingvar, live As Boolean) As DataTable
         If live = True Then resetsessionstats(system)
         Dim dt As New DataTable
         dt.Columns.Clear()

@@ -508,7 +508,7 @@ Module systemcalcs
             ddd = runbackkelly(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
 
         ElseIf plan = "Square Root" Then
-            ddd = runbacksqaureroot(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbacksquareroot(system, backlaydtdisplay, settings, newbacktruefanlse)
 
         ElseIf plan = "Labouchere" Then
             ddd = runbacklabouchere(system, backlaydtdisplay, settings, newbacktruefanlse)

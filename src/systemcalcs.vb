@@ -442,45 +442,45 @@ Module systemcalcs
 
         ' True only when the named system is switched on. It is passed to the plan runner and
         ' gates copying the session figures back further down.
-        Dim newbacktruefanlse As Boolean = False
+        Dim live As Boolean = False
         If system = "System1" And system1 = True Then
 
-            newbacktruefanlse = True
+            live = True
         End If
 
         If system = "System2" And system2 = True Then
 
-            newbacktruefanlse = True
+            live = True
         End If
 
         If system = "System3" And system3 = True Then
 
-            newbacktruefanlse = True
+            live = True
         End If
 
         If system = "System4" And system4 = True Then
 
-            newbacktruefanlse = True
+            live = True
         End If
 
         If system = "System5" And system5 = True Then
 
-            newbacktruefanlse = True
+            live = True
         End If
 
         If system = "System6" And system6 = True Then
 
-            newbacktruefanlse = True
+            live = True
         End If
 
         If system = "System7" And system7 = True Then
 
-            newbacktruefanlse = True
+            live = True
         End If
 
         If system = "System8" And system8 = True Then
 
-            newbacktruefanlse = True
+            live = True
         End If
 
         Dim ddd As New DataTable
@@ -490,105 +490,105 @@ Module systemcalcs
         ' as an empty table. Each ExtendedProperties read below then yields Nothing, which
         ' converts to 0 for the numeric locals.
         If plan = "Level/Perc." Then
-            ddd = runbackpercentage(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackpercentage(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "D alembert" Then
-            ddd = runbackdalembert(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackdalembert(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Parlay" Then
-            ddd = runbackparlay(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackparlay(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Pro" Then
-            ddd = runbackpro(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackpro(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Secure" Then
-            ddd = runbacksecure(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runbacksecure(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Fixed" Then
-            ddd = runbackfixed(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runbackfixed(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Kelly" Then
-            ddd = runbackkelly(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runbackkelly(system, backlaydtdisplay, settings, live, odds)
 
         ElseIf plan = "Square Root" Then
-            ddd = runbacksquareroot(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbacksquareroot(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Labouchere" Then
-            ddd = runbacklabouchere(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbacklabouchere(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Retirement" Then
-            ddd = runbackretirement(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackretirement(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Bookies Bank" Then
-            ddd = runbackbookies(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackbookies(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Bookies Bank V2" Then
-            ddd = runbackbookies2(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runbackbookies2(system, backlaydtdisplay, settings, live, odds)
 
 
         ElseIf plan = "XYZ" Then
-            ddd = runbackxyz(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackxyz(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Up X Down Y" Then
-            ddd = runbackupxdowny(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackupxdowny(system, backlaydtdisplay, settings, live)
         ElseIf plan = "LP 28" Then
-            ddd = runbacklp28(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbacklp28(system, backlaydtdisplay, settings, live)
 
 
         ElseIf plan = "Recovery" Then
-            ddd = runbackrecovery(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackrecovery(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Recovery Type 2" Then
-            ddd = runbackrecovery2(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackrecovery2(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Recovery Type 3" Then
-            ddd = runbackrecovery3(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runbackrecovery3(system, backlaydtdisplay, settings, live, odds)
 
         ElseIf plan = "SAW" Then
-            ddd = runbacksaw(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runbacksaw(system, backlaydtdisplay, settings, live, odds)
 
 
         ElseIf plan = "Rolling Doubles" Then
-            ddd = runbackrolling(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackrolling(system, backlaydtdisplay, settings, live)
 
 
         ElseIf plan = "Coup Master" Then
-            ddd = runbackcoup(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackcoup(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "1 Point" Then
-            ddd = runback1point(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runback1point(system, backlaydtdisplay, settings, live)
         ElseIf plan = "i-TSM Plan" Then
-            ddd = runbackitsm(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runbackitsm(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay Level/Perc." Then
-            ddd = runlaylevel(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlaylevel(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay Liability" Then
-            ddd = runlayliability(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runlayliability(system, backlaydtdisplay, settings, live, odds)
 
         ElseIf plan = "Lay Mixed" Then
-            ddd = runlaymixed(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runlaymixed(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Lay Maria" Then
-            ddd = runlaymaria(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runlaymaria(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Lay Ladder" Then
-            ddd = runlayladder(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlayladder(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay Kelly" Then
-            ddd = runlaykelly(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runlaykelly(system, backlaydtdisplay, settings, live, odds)
 
         ElseIf plan = "Lay 1-4" Then
-            ddd = runlay14(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlay14(system, backlaydtdisplay, settings, live)
 
 
         ElseIf plan = "Lay HiPro86 SP4" Then
-            ddd = runlayhipro(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlayhipro(system, backlaydtdisplay, settings, live)
 
 
         ElseIf plan = "Lay % Recovery" Then
-            ddd = runlayperrecovery(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlayperrecovery(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay % Rec Liab" Then
-            ddd = runlayperrecoveryliab(system, backlaydtdisplay, settings, newbacktruefanlse, odds)
+            ddd = runlayperrecoveryliab(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Lay XYZ" Then
-            ddd = runlayxyz(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlayxyz(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Lay % Up Down" Then
-            ddd = runlayupdown(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlayupdown(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay Goff" Then
-            ddd = runlaygoff(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlaygoff(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Lay 1 Point" Then
-            ddd = runlay1point(system, backlaydtdisplay, settings, newbacktruefanlse)
+            ddd = runlay1point(system, backlaydtdisplay, settings, live)
         End If
 
         ' The plan runner's nextstake has two special values. 0 is shown as Pending Result, and
@@ -813,7 +813,7 @@ Module systemcalcs
         ' Session figures overwrite the per-system globals only when the system is switched on, so
         ' a switched-off system keeps its last session values.
         If system = "System1" Then
-            If newbacktruefanlse = True Then
+            If live = True Then
                 system1bets = ddd.ExtendedProperties.Item("systembets")
                 system1sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
                 system1sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
@@ -835,7 +835,7 @@ Module systemcalcs
             setextralabels(plan, coupodds1)
 
         ElseIf system = "System2" Then
-            If newbacktruefanlse = True Then
+            If live = True Then
                 system2bets = ddd.ExtendedProperties.Item("systembets")
                 system2sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
                 system2sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
@@ -853,7 +853,7 @@ Module systemcalcs
             setextralabels(plan, coupodds2)
 
         ElseIf system = "System3" Then
-            If newbacktruefanlse = True Then
+            If live = True Then
                 system3bets = ddd.ExtendedProperties.Item("systembets")
                 system3sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
                 system3sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
@@ -871,7 +871,7 @@ Module systemcalcs
             setextralabels(plan, coupodds3)
 
         ElseIf system = "System4" Then
-            If newbacktruefanlse = True Then
+            If live = True Then
                 system4bets = ddd.ExtendedProperties.Item("systembets")
                 system4sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
                 system4sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
@@ -889,7 +889,7 @@ Module systemcalcs
             setextralabels(plan, coupodds4)
 
         ElseIf system = "System5" Then
-            If newbacktruefanlse = True Then
+            If live = True Then
                 system5bets = ddd.ExtendedProperties.Item("systembets")
                 system5sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
                 system5sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
@@ -908,7 +908,7 @@ Module systemcalcs
             setextralabels(plan, coupodds5)
 
         ElseIf system = "System6" Then
-            If newbacktruefanlse = True Then
+            If live = True Then
                 system6bets = ddd.ExtendedProperties.Item("systembets")
                 system6sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
                 system6sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
@@ -927,7 +927,7 @@ Module systemcalcs
             setextralabels(plan, coupodds6)
 
         ElseIf system = "System7" Then
-            If newbacktruefanlse = True Then
+            If live = True Then
                 system7bets = ddd.ExtendedProperties.Item("systembets")
                 system7sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
                 system7sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
@@ -946,7 +946,7 @@ Module systemcalcs
             setextralabels(plan, coupodds7)
 
         ElseIf system = "System8" Then
-            If newbacktruefanlse = True Then
+            If live = True Then
                 system8bets = ddd.ExtendedProperties.Item("systembets")
                 system8sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
                 system8sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")

@@ -7,7 +7,7 @@ Module databaselogadvanced
     ''' True even when no row matches betref.
     ''' </summary>
     Public Function editbetadvanced(betref As String, system As String, selection As String, odds As Double, result As String, connectionstring As String) As Boolean
-        Dim operationsuccesful As Boolean = True
+        Dim operationsuccessful As Boolean = True
 
 
         Dim m_dbconn = New SQLite.SQLiteConnection("Data Source=" + connectionstring + ";Version=3;")
@@ -29,7 +29,7 @@ Module databaselogadvanced
 
         Catch ex As SQLite.SQLiteException
             ' Handle the error
-            operationsuccesful = False
+            operationsuccessful = False
             logging.savelog("Update Result Error - ErrorCode = " & ex.ErrorCode & " - Message = " & ex.Message & " - Inner Exception = " & ex.Message & " - Query - " & sql)
         Finally
             ' Finally closes the connection on both success and failure.
@@ -39,14 +39,14 @@ Module databaselogadvanced
 
         m_dbconn.Close()
 
-        Return operationsuccesful
+        Return operationsuccessful
     End Function
 
     ''' <summary>
     ''' This deletes every row with this Betref and returns True even if none existed.
     ''' </summary>
     Public Function deleterowadvanced(betref As String, connectionstring As String) As Boolean
-        Dim operationsuccesful As Boolean = True
+        Dim operationsuccessful As Boolean = True
 
 
         Dim m_dbconn = New SQLite.SQLiteConnection("Data Source=" + connectionstring + ";Version=3;")
@@ -61,7 +61,7 @@ Module databaselogadvanced
             logging.savelog("Bet Deleted from database - query = " & sql)
         Catch ex As SQLite.SQLiteException
             ' Handle the error
-            operationsuccesful = False
+            operationsuccessful = False
             logging.savelog("Delete Row Error - ErrorCode = " & ex.ErrorCode & " - Message = " & ex.Message & " - Inner Exception = " & ex.Message & " - Query - " & sql)
         Finally
             command.Dispose()
@@ -70,7 +70,7 @@ Module databaselogadvanced
 
         m_dbconn.Close()
 
-        Return operationsuccesful
+        Return operationsuccessful
     End Function
 
 End Module

@@ -31,7 +31,7 @@ Module globalloadmarkets
     Public betdaqswecourses As String() = New String() {"Axev", "Aby", "Amal", "Are", "Arjang", "Arvika", "Berg", "Boden", "Boll", "Bro", "Dann", "Eskil", "Farje", "Gavle", "Gote", "Hagf", "Hagmy", "Halm", "Jager", "Kalmar", "Karls", "Klamp", "Lind", "Lyck", "Mant", "Orebro", "Oster", "Ovik", "Ratt", "Romme", "Skell", "Solan", "Solv", "Taby", "Ting", "Umea", "Uma", "Visby", "Vagg"}
     Public SIStracks As String() = New String() {"Hove", "Henlow", "Crayford", "Romford", "Central Park", "Doncaster", "Monmore", "Harlow", "Towcester", "Cork", "Suff", "Oxford", "Valley"}
     Public TRPtracks As String() = New String() {"Belle Vue", "Kinsley", "Newcastle", "Nottingham", "Perry Barr", "Pelaw Grange", "Peterborough", "Poole", "Sheffield", "Sunderland", "Swindon", "Yarmouth"}
-    Public nzlgrehoundtracks As String() = New String() {"Addington", "Ascot Park", "Cambridge", "Forbury Park", "Hatrick", "Manawatu", "Manukau", "New Zealand"}
+    Public nzlgreyhoundtracks As String() = New String() {"Addington", "Ascot Park", "Cambridge", "Forbury Park", "Hatrick", "Manawatu", "Manukau", "New Zealand"}
 
     ''' <summary>
     ''' Holds banned market keys in the same "date,course,event" form that removebanned builds.

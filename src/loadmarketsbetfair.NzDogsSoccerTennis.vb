@@ -57,7 +57,7 @@ Partial Module loadmarketsbetfair
                 End Try
 
                 ' Both tests must hold. The "(NZL)" check ignores case.
-                If checkarray(coln.eventName, globalloadmarkets.nzlgrehoundtracks) And coln.eventName.ToUpper.Contains("(NZL)") = True Then
+                If checkarray(coln.eventName, globalloadmarkets.nzlgreyhoundtracks) And coln.eventName.ToUpper.Contains("(NZL)") = True Then
 
                     racingevent = ba.getEvents(coln.eventId)
 

@@ -229,7 +229,7 @@ Module backrolling
         Dim systemsessionstrike As Double = 0
         Dim systemsessioncount As Integer = 0
         Dim systemsessionstop As Integer = 0
-        Dim systemsessionwinnners As Integer = 0
+        Dim systemsessionwinners As Integer = 0
         Dim systemprofit As Double = 0
         Dim systemprofitatstart As Double = 0
         Dim systemsessionwinrow As Integer = 0
@@ -320,7 +320,7 @@ Module backrolling
                 systembets = systembets + 1
 
                 If syresult(itt) = "Won" Or syresult(itt) = "Assume Won" Then
-                    systemsessionwinnners = systemsessionwinnners + 1
+                    systemsessionwinners = systemsessionwinners + 1
                 End If
 
                 ' Win and lose streaks hold the run at the end of the range. A result that is
@@ -354,10 +354,10 @@ tempyy:
             End If
 
             ' systembets includes "Awaits" rows, so they lower the session strike rate.
-            If systemsessionwinnners = 0 Then
+            If systemsessionwinners = 0 Then
                 systemsessionstrike = 0
             Else
-                systemsessionstrike = Math.Round((100 / systembets * systemsessionwinnners), 2)
+                systemsessionstrike = Math.Round((100 / systembets * systemsessionwinners), 2)
             End If
 
         End If
@@ -366,7 +366,7 @@ tempyy:
         fullanalysis.ExtendedProperties.Add("systemsessionstrike", systemsessionstrike)
         fullanalysis.ExtendedProperties.Add("systemsessioncount", systemsessioncount)
         fullanalysis.ExtendedProperties.Add("systemsessionstop", systemsessionstop)
-        fullanalysis.ExtendedProperties.Add("systemsessionwinners", systemsessionwinnners)
+        fullanalysis.ExtendedProperties.Add("systemsessionwinners", systemsessionwinners)
         fullanalysis.ExtendedProperties.Add("systemprofit", systemprofit)
         fullanalysis.ExtendedProperties.Add("systemprofitatstart", systemprofitatstart)
         fullanalysis.ExtendedProperties.Add("systemsessionwinrow", systemsessionwinrow)

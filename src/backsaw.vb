@@ -309,7 +309,7 @@ Module backsaw
         Dim systemsessionstrike As Double = 0
         Dim systemsessioncount As Integer = 0
         Dim systemsessionstop As Integer = 0
-        Dim systemsessionwinnners As Integer = 0
+        Dim systemsessionwinners As Integer = 0
         Dim systemprofit As Double = 0
         Dim systemprofitatstart As Double = 0
         Dim systemsessionwinrow As Integer = 0
@@ -397,7 +397,7 @@ Module backsaw
                 systembets = systembets + 1
 
                 If syresult(itt) = "Won" Or syresult(itt) = "Assume Won" Then
-                    systemsessionwinnners = systemsessionwinnners + 1
+                    systemsessionwinners = systemsessionwinners + 1
                 End If
 
                 If syresult(itt) = "Won" Or syresult(itt) = "Assume Won" Then
@@ -430,10 +430,10 @@ tempyy:
                 systemprofitatstart = Math.Round(sycprofit(systemstart - 2), 2)
             End If
 
-            If systemsessionwinnners = 0 Then
+            If systemsessionwinners = 0 Then
                 systemsessionstrike = 0
             Else
-                systemsessionstrike = Math.Round((100 / systembets * systemsessionwinnners), 2)
+                systemsessionstrike = Math.Round((100 / systembets * systemsessionwinners), 2)
             End If
 
         End If
@@ -442,7 +442,7 @@ tempyy:
         fullanalysis.ExtendedProperties.Add("systemsessionstrike", systemsessionstrike)
         fullanalysis.ExtendedProperties.Add("systemsessioncount", systemsessioncount)
         fullanalysis.ExtendedProperties.Add("systemsessionstop", systemsessionstop)
-        fullanalysis.ExtendedProperties.Add("systemsessionwinners", systemsessionwinnners)
+        fullanalysis.ExtendedProperties.Add("systemsessionwinners", systemsessionwinners)
         fullanalysis.ExtendedProperties.Add("systemprofit", systemprofit)
         fullanalysis.ExtendedProperties.Add("systemprofitatstart", systemprofitatstart)
         fullanalysis.ExtendedProperties.Add("systemsessionwinrow", systemsessionwinrow)

@@ -53,7 +53,7 @@ Module backrecovery
         Dim backitialstake As Boolean = settings.recinitialstake
 
         Dim diference As Single = 0
-        Dim diference2 As Single
+        Dim difference2 As Single
 
         ' The flat stake is recpercent percent of recstart, e.g. recstart 100 and recpercent 2
         ' give 2.00.
@@ -160,7 +160,7 @@ Module backrecovery
             Else
                 'lost bet
                 cprofit(rowcount) = -c1stake
-                diference2 = cprofit(rowcount) * -1
+                difference2 = cprofit(rowcount) * -1
 
                 ' backamount is negative while money is owed, and each loss adds to it.
                 backamount = backamount + cprofit(rowcount)

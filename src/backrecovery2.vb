@@ -46,7 +46,7 @@ Module backrecovery2
 
         backpc = settings.rt21
 
-        Dim diference2 As Single
+        Dim difference2 As Single
 
         ' The flat stake is rt22 percent of rt21, e.g. rt21 100 and rt22 2 give 2.00.
         c1stake = Math.Round((settings.rt21 / 100 * settings.rt22), 2)
@@ -105,12 +105,12 @@ Module backrecovery2
                 If rowcount = 0 Then
                     backcount0 = 0
                     backamount = 0
-                    diference2 = 0
+                    difference2 = 0
                     backamount2 = 2
                 Else
 
                     'underline controller
-                    If diference2 = 0 Then
+                    If difference2 = 0 Then
                         backamount = backamount
                     Else
                         'overline controller (added to cumulative)
@@ -121,7 +121,7 @@ Module backrecovery2
                     'reset counter based on underline
                     If backamount = 0 Then
                         backcount0 = 0
-                        diference2 = 0
+                        difference2 = 0
                     Else
                         backcount0 = backcount0 + 1
                     End If
@@ -129,7 +129,7 @@ Module backrecovery2
                     'reset counter based on controller
                     If backcount0 = settings.rt23 Then
                         backcount0 = 0
-                        diference2 = 0
+                        difference2 = 0
                         backamount = 0
                     Else
 
@@ -156,7 +156,7 @@ Module backrecovery2
                     If backcount0 < 1 Then
                     Else
                         backcount0 = 0
-                        diference2 = diference2 + 1
+                        difference2 = difference2 + 1
                     End If
 
                     backamount2 = 0
@@ -185,7 +185,7 @@ Module backrecovery2
                     ' The recovery stake is the whole deficit, e.g. -6.00 gives 6.00, which a win
                     ' at odds 2.0 recovers before commission.
                     c1stake2 = Math.Round(backamount * -1, 2)
-                    diference2 = diference2 + 1
+                    difference2 = difference2 + 1
                 Else
                     ' rt24 stakes from the re-based bank, otherwise the stake stays a fixed share
                     ' of rt21.

@@ -52,7 +52,7 @@ Module backrecovery
         Dim comflag As Boolean = settings.reccom
         Dim backitialstake As Boolean = settings.recinitialstake
 
-        Dim diference As Single = 0
+        Dim difference As Single = 0
         Dim difference2 As Single
 
         ' The flat stake is recpercent percent of recstart, e.g. recstart 100 and recpercent 2
@@ -101,10 +101,10 @@ Module backrecovery
 
             'check whether to revert to original % staking plan
             If rowcount = 0 Then
-                diference = c1stake
+                difference = c1stake
             Else
                 If backcount = 0 Then
-                    diference = c1stake
+                    difference = c1stake
                 End If
             End If
 
@@ -130,7 +130,7 @@ Module backrecovery
                 Else
                     'sort out the stake amount if the backitialstake setting is true
                     If backitialstake = True And backcount <> 0 Then
-                        backamount = backamount + (c1stake - diference)
+                        backamount = backamount + (c1stake - difference)
                     Else
                         backamount = backamount + c1stake
                     End If
@@ -215,7 +215,7 @@ Module backrecovery
                     ' Adding the flat stake lets a winning recovery bet also earn the normal
                     ' profit.
                     If backitialstake = True Then
-                        c1stake2 = Math.Round(c1stake2 + diference, 2)
+                        c1stake2 = Math.Round(c1stake2 + difference, 2)
                     End If
 
                     'sort out commission

@@ -49,7 +49,7 @@ Module backpercentage
 
         ' This is the highest bank reached so far. It starts at the starting bank and only rises,
         ' so ratchet stakes never fall after losses.
-        Dim highlighbank As Double = cprofit
+        Dim highestbank As Double = cprofit
 
 
         'Work out the new stake
@@ -169,15 +169,15 @@ Module backpercentage
                         'This is the point to increase the stake
                         If settings.percentratchet = True Then
                             'Ratchet The stake up or keep the highest stake
-                            If cprofit > highlighbank Then
+                            If cprofit > highestbank Then
                                 ' In ratchet mode the stake is a percentage of the highest bank.
                                 ' For example, a peak of 250 at 4 percent keeps the stake at 10.00
                                 ' even after the bank drops to 200.
-                                highlighbank = cprofit
+                                highestbank = cprofit
 
                                 nextstake = Math.Round(cprofit / 100 * settings.percentagestakepercent, 2)
                             Else
-                                nextstake = Math.Round(highlighbank / 100 * settings.percentagestakepercent, 2)
+                                nextstake = Math.Round(highestbank / 100 * settings.percentagestakepercent, 2)
                             End If
                         Else
                             'Determine if the bank has gone below the threshold
@@ -201,14 +201,14 @@ Module backpercentage
                     'Work out the stake
                     If settings.percentratchet = True Then
                         'Ratchet The stake up or keep the highest stake
-                        If cprofit > highlighbank Then
+                        If cprofit > highestbank Then
                             ' Without day or bet-count recalculation, the stake is recalculated
                             ' after every bet.
-                            highlighbank = cprofit
+                            highestbank = cprofit
 
                             nextstake = Math.Round(cprofit / 100 * settings.percentagestakepercent, 2)
                         Else
-                            nextstake = Math.Round(highlighbank / 100 * settings.percentagestakepercent, 2)
+                            nextstake = Math.Round(highestbank / 100 * settings.percentagestakepercent, 2)
                         End If
                     Else
                         'Determine if the bank has gone below the threshold
@@ -234,8 +234,8 @@ Module backpercentage
 
                         If settings.percentratchet = True Then 'If the Ratchet mode is on
                             'Ratchet The stake up or keep the highest stake
-                            If cprofit > highlighbank Then 'If the profit is greater than the last reached highest point
-                                highlighbank = cprofit 'Set the new higehst point
+                            If cprofit > highestbank Then 'If the profit is greater than the last reached highest point
+                                highestbank = cprofit 'Set the new higehst point
 
                                 Dim cpbankstart As Double = settings.percentagestart
                                 If cprofit < settings.percentagestart And settings.permincheck = False Then
@@ -262,15 +262,15 @@ Module backpercentage
                                 'get the percentage of the bank
 
                                 Dim cpbankstart As Double = settings.percentagestart
-                                If highlighbank < settings.percentagestart And settings.permincheck = False Then
-                                    cpbankstart = highlighbank
+                                If highestbank < settings.percentagestart And settings.permincheck = False Then
+                                    cpbankstart = highestbank
                                 End If
 
                                 'Work out what percentage the last win is to the original bank
                                 Dim bc As Single = Math.Round(((cpbankstart / 100) * settings.percentagestakepercent), 2)
 
                                 'Work out what percentage the last win is to the original bank
-                                Dim bp As Single = Math.Round((highlighbank - settings.percentagestart), 2)
+                                Dim bp As Single = Math.Round((highestbank - settings.percentagestart), 2)
 
                                 'Now set the next stake
                                 If bp > 0 Then
@@ -279,7 +279,7 @@ Module backpercentage
                                     bp = 0
                                 End If
 
-                                ' Below the peak, bp comes from highlighbank, so the stake holds
+                                ' Below the peak, bp comes from highestbank, so the stake holds
                                 ' at the level set at the peak.
                                 nextstake = Math.Round(bc + bp, 2)
                             End If
@@ -313,8 +313,8 @@ Module backpercentage
                     'Work out the stake
                     If settings.percentratchet = True Then
                         'Ratchet The stake up or keep the highest stake
-                        If cprofit > highlighbank Then
-                            highlighbank = cprofit
+                        If cprofit > highestbank Then
+                            highestbank = cprofit
                             Dim cpbankstart As Double = settings.percentagestart
                             If cprofit < settings.percentagestart And settings.permincheck = False Then
                                 cpbankstart = cprofit
@@ -338,15 +338,15 @@ Module backpercentage
                         Else
                             'get the percentage of the bank
                             Dim cpbankstart As Double = settings.percentagestart
-                            If highlighbank < settings.percentagestart And settings.permincheck = False Then
-                                cpbankstart = highlighbank
+                            If highestbank < settings.percentagestart And settings.permincheck = False Then
+                                cpbankstart = highestbank
                             End If
 
                             'Work out what percentage the last win is to the original bank
                             Dim bc As Single = Math.Round(((cpbankstart / 100) * settings.percentagestakepercent), 2)
 
                             'Work out what percentage the last win is to the original bank
-                            Dim bp As Single = Math.Round((highlighbank - settings.percentagestart), 2)
+                            Dim bp As Single = Math.Round((highestbank - settings.percentagestart), 2)
 
                             'Now set the next stake
                             If bp > 0 Then

@@ -55,7 +55,7 @@ Module backretirement
         Dim lastamount As Single
         Dim difference As Single
         Dim smallestdiff As Single
-        Dim smallesindex As Integer
+        Dim smallestindex As Integer
         Dim targetbump As Single
 
         ' retireodds 3 gives a base divisor of 6.
@@ -216,12 +216,12 @@ Module backretirement
 
                             If difference <= smallestdiff Then
                                 smallestdiff = difference
-                                smallesindex = x
+                                smallestindex = x
                             End If
                         Next
                     Catch ex As Exception
                     End Try
-                    divresult = divisorparray(smallesindex)
+                    divresult = divisorparray(smallestindex)
                     trail = CInt(divresult)
                 End If
 

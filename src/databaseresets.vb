@@ -1,12 +1,12 @@
 Imports System.Data.SQLite
 Module databaseresets
     Public Sub dropsystemtable()
-        Dim dropstatment As String
+        Dim dropstatement As String
         Dim MyConnection As SQLiteConnection
         MyConnection = New SQLiteConnection("Data Source=" & dblink & "\settings\ustaking.db3;Version=3;")
         ' IF EXISTS makes dropping an absent table harmless.
-        dropstatment = " DROP TABLE IF EXISTS Ustaking;"
-        Dim MyCommand = New SQLiteCommand(dropstatment, MyConnection)
+        dropstatement = " DROP TABLE IF EXISTS Ustaking;"
+        Dim MyCommand = New SQLiteCommand(dropstatement, MyConnection)
         Try
             MyConnection.Open()
             MyCommand.ExecuteNonQuery()

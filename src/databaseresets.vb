@@ -34,12 +34,12 @@ Module databaseresets
     ''' </summary>
     Public Function getallprofiles() As ArrayList
         Dim allprofiles As New ArrayList
-        Dim Sqlstatment As String
+        Dim Sqlstatement As String
         Dim MyConnection As SQLiteConnection
         MyConnection = New SQLiteConnection("Data Source=" & dblink & "\settings\ustaking.db3;Version=3;")
-        Sqlstatment = "SELECT DISTINCT profile FROM Ustaking"
-        Sqlstatment = Sqlstatment & ";"
-        Dim MyCommand = New SQLiteCommand(Sqlstatment, MyConnection)
+        Sqlstatement = "SELECT DISTINCT profile FROM Ustaking"
+        Sqlstatement = Sqlstatement & ";"
+        Dim MyCommand = New SQLiteCommand(Sqlstatement, MyConnection)
 
         Try
             MyConnection.Open()

@@ -41,7 +41,7 @@ Module userinput
     Public unnamedselections8 As New ArrayList
 
     ''' <summary>
-    ''' Output of checkunamedjson for each strategy. These are kept apart from the lists above so
+    ''' Output of checkunnamedjson for each strategy. These are kept apart from the lists above so
     ''' both sources can be active at once.
     ''' </summary>
     Public unnamedselections1b As New ArrayList
@@ -95,14 +95,14 @@ Module userinput
 
         ' autosystem5 controls the feed-driven lists independently of autosystem1, and both may be
         ' on for the same strategy.
-        If system1variables.autosystem5 = True Then unnamedselections1b = checkunamedjson(system1variables, jsonselections1)
-        If system2variables.autosystem5 = True Then unnamedselections2b = checkunamedjson(system2variables, jsonselections2)
-        If system3variables.autosystem5 = True Then unnamedselections3b = checkunamedjson(system3variables, jsonselections3)
-        If system4variables.autosystem5 = True Then unnamedselections4b = checkunamedjson(system4variables, jsonselections4)
-        If system5variables.autosystem5 = True Then unnamedselections5b = checkunamedjson(system5variables, jsonselections5)
-        If system6variables.autosystem5 = True Then unnamedselections6b = checkunamedjson(system6variables, jsonselections6)
-        If system7variables.autosystem5 = True Then unnamedselections7b = checkunamedjson(system7variables, jsonselections7)
-        If system8variables.autosystem5 = True Then unnamedselections8b = checkunamedjson(system8variables, jsonselections8)
+        If system1variables.autosystem5 = True Then unnamedselections1b = checkunnamedjson(system1variables, jsonselections1)
+        If system2variables.autosystem5 = True Then unnamedselections2b = checkunnamedjson(system2variables, jsonselections2)
+        If system3variables.autosystem5 = True Then unnamedselections3b = checkunnamedjson(system3variables, jsonselections3)
+        If system4variables.autosystem5 = True Then unnamedselections4b = checkunnamedjson(system4variables, jsonselections4)
+        If system5variables.autosystem5 = True Then unnamedselections5b = checkunnamedjson(system5variables, jsonselections5)
+        If system6variables.autosystem5 = True Then unnamedselections6b = checkunnamedjson(system6variables, jsonselections6)
+        If system7variables.autosystem5 = True Then unnamedselections7b = checkunnamedjson(system7variables, jsonselections7)
+        If system8variables.autosystem5 = True Then unnamedselections8b = checkunnamedjson(system8variables, jsonselections8)
     End Sub
     ''' <summary>
     ''' For every user entry "N#HH:mm#course" whose time and course match the loaded race, adds the
@@ -177,7 +177,7 @@ Module userinput
     ''' Feed-driven counterpart of checkunamed, for entries "count#yyyy-MM-dd HH:mm#course". Any
     ''' exception returns whatever was collected before it.
     ''' </summary>
-    Public Function checkunamedjson(ByVal settings As Object, ByVal current As ArrayList) As ArrayList
+    Public Function checkunnamedjson(ByVal settings As Object, ByVal current As ArrayList) As ArrayList
         Dim selections As New ArrayList
         Try
             ' An empty feed list, or a first item of "NO SELECTIONS", means there is nothing to
@@ -274,7 +274,7 @@ Module userinput
         If course = "Aint" Then Return "Aintree"
         ' Checks run top to bottom, and the first equal key returns. Several values are only the
         ' first word of a longer course name, such as "Newton" or "Market". That is enough because
-        ' checkunamedjson matches by containment.
+        ' checkunnamedjson matches by containment.
         If course = "Ascot" Then Return "Ascot"
         If course = "Ayr" Then Return "Ayr"
         If course = "Bang" Then Return "Bangor"

@@ -48,7 +48,7 @@ Partial Public Class masterselections
 
     ''' <summary>
     ''' Adds "rank#HH:mm#COURSE" for the race and favourite rank picked, the entry
-    ''' userinput.checkunamed turns into the first rank runners of that race.
+    ''' userinput.checkunnamed turns into the first rank runners of that race.
     ''' </summary>
     Private Sub ButtonX15_Click(sender As Object, e As EventArgs) Handles ButtonX15.Click
         Dim race As String() = quadraces.Text.Split("#"c)

@@ -15,7 +15,7 @@ Imports Newtonsoft.Json.Linq
 ''' </summary>
 Module userinput
     ''' <summary>
-    ''' User-entered selections for strategy 1; the other seven follow the same pattern. checkunamed
+    ''' User-entered selections for strategy 1; the other seven follow the same pattern. checkunnamed
     ''' reads each entry as "count#HH:mm#course".
     ''' </summary>
     Public userselections1 As New ArrayList
@@ -28,7 +28,7 @@ Module userinput
     Public userselections8 As New ArrayList
 
     ''' <summary>
-    ''' Output of checkunamed for each strategy: upper-cased runner entries to back. getunnamed
+    ''' Output of checkunnamed for each strategy: upper-cased runner entries to back. getunnamed
     ''' replaces these lists; it does not append to them.
     ''' </summary>
     Public unnamedselections1 As New ArrayList
@@ -84,14 +84,14 @@ Module userinput
         clearunnamed()
         ' The assignment swaps in a new ArrayList, so code still holding the previous list object
         ' sees the cleared old one.
-        If system1variables.autosystem1 = True Then unnamedselections1 = checkunamed(system1variables, userselections1)
-        If system2variables.autosystem1 = True Then unnamedselections2 = checkunamed(system2variables, userselections2)
-        If system3variables.autosystem1 = True Then unnamedselections3 = checkunamed(system3variables, userselections3)
-        If system4variables.autosystem1 = True Then unnamedselections4 = checkunamed(system4variables, userselections4)
-        If system5variables.autosystem1 = True Then unnamedselections5 = checkunamed(system5variables, userselections5)
-        If system6variables.autosystem1 = True Then unnamedselections6 = checkunamed(system6variables, userselections6)
-        If system7variables.autosystem1 = True Then unnamedselections7 = checkunamed(system7variables, userselections7)
-        If system8variables.autosystem1 = True Then unnamedselections8 = checkunamed(system8variables, userselections8)
+        If system1variables.autosystem1 = True Then unnamedselections1 = checkunnamed(system1variables, userselections1)
+        If system2variables.autosystem1 = True Then unnamedselections2 = checkunnamed(system2variables, userselections2)
+        If system3variables.autosystem1 = True Then unnamedselections3 = checkunnamed(system3variables, userselections3)
+        If system4variables.autosystem1 = True Then unnamedselections4 = checkunnamed(system4variables, userselections4)
+        If system5variables.autosystem1 = True Then unnamedselections5 = checkunnamed(system5variables, userselections5)
+        If system6variables.autosystem1 = True Then unnamedselections6 = checkunnamed(system6variables, userselections6)
+        If system7variables.autosystem1 = True Then unnamedselections7 = checkunnamed(system7variables, userselections7)
+        If system8variables.autosystem1 = True Then unnamedselections8 = checkunnamed(system8variables, userselections8)
 
         ' autosystem5 controls the feed-driven lists independently of autosystem1, and both may be
         ' on for the same strategy.
@@ -109,7 +109,7 @@ Module userinput
     ''' first N runners. Returns an empty list when the race details have fewer than two words or
     ''' nothing matches.
     ''' </summary>
-    Public Function checkunamed(ByVal settings As Object, ByVal current As ArrayList) As ArrayList
+    Public Function checkunnamed(ByVal settings As Object, ByVal current As ArrayList) As ArrayList
         Dim selections As New ArrayList
         Dim originalstakes As New ArrayList
         ' Entries containing "<NR>" are left out, so N counts only the remaining entries, in the
@@ -174,7 +174,7 @@ Module userinput
     End Function
 
     ''' <summary>
-    ''' Feed-driven counterpart of checkunamed, for entries "count#yyyy-MM-dd HH:mm#course". Any
+    ''' Feed-driven counterpart of checkunnamed, for entries "count#yyyy-MM-dd HH:mm#course". Any
     ''' exception returns whatever was collected before it.
     ''' </summary>
     Public Function checkunnamedjson(ByVal settings As Object, ByVal current As ArrayList) As ArrayList
@@ -186,7 +186,7 @@ Module userinput
             If current.Item(0) = "NO SELECTIONS" Then Return selections
 
             Dim originalstakes As New ArrayList
-            ' The "<NR>" entries are skipped as in checkunamed, and the count indexes this
+            ' The "<NR>" entries are skipped as in checkunnamed, and the count indexes this
             ' filtered list.
             For Each entry As String In loopinstructions.selectcopy
                 If entry.Contains("<NR>") Then Continue For
@@ -194,10 +194,10 @@ Module userinput
             Next
             Dim gruss As DateTime = grussconnection.markettimeoff
             If gruss.Second = 30 Then gruss = gruss.AddSeconds(30)
-            ' Unlike checkunamed, the date is part of the key, so a feed entry must carry the same
+            ' Unlike checkunnamed, the date is part of the key, so a feed entry must carry the same
             ' day and minute as the loaded race.
             Dim grusstimeselection As String = gruss.ToString("yyyy-MM-dd HH:mm")
-            ' Course candidates come from the first two words, as in checkunamed. Fewer than two
+            ' Course candidates come from the first two words, as in checkunnamed. Fewer than two
             ' words returns the empty list.
             Dim racedetails As String() = grussconnection.racedets.Split(" ")
             Dim grusscourse1 As String = ""
@@ -230,7 +230,7 @@ Module userinput
                 End If
 
 
-                ' Matching is looser than in checkunamed because either name may contain the
+                ' Matching is looser than in checkunnamed because either name may contain the
                 ' other. "DOWN ROYAL" matches a race whose first word is "Down", and both "SANTA
                 ' ROSA" and "SANTA ANITA" match a first word of "Santa". Table values that end in
                 ' a space still match through the second test. Both Contains tests are
@@ -238,7 +238,7 @@ Module userinput
                 ' ignores case.
                 If grusstimeselection = marketdets And (grusscourse1.ToUpper.Contains(split(2)) Or split(2).Contains(grusscourse1.ToUpper) Or grusscourse2.ToUpper = split(2).ToUpper) Then
                     Dim firstnumber As Integer = split(0)
-                    ' The count rule is the same as in checkunamed: a count above the number of
+                    ' The count rule is the same as in checkunnamed: a count above the number of
                     ' remaining entries skips the entry.
                     If firstnumber - 1 > originalstakes.Count - 1 Then
                         Continue For

@@ -50,7 +50,7 @@ Module backrecovery
         Dim backamount2 As Single = 0
         Dim backcount0 As Integer = 0
         Dim comflag As Boolean = settings.reccom
-        Dim backitialstake As Boolean = settings.recinitialstake
+        Dim backinitialstake As Boolean = settings.recinitialstake
 
         Dim difference As Single = 0
         Dim difference2 As Single
@@ -128,8 +128,8 @@ Module backrecovery
                     backamount = 0
                     backamount2 = 0
                 Else
-                    'sort out the stake amount if the backitialstake setting is true
-                    If backitialstake = True And backcount <> 0 Then
+                    'sort out the stake amount if the backinitialstake setting is true
+                    If backinitialstake = True And backcount <> 0 Then
                         backamount = backamount + (c1stake - difference)
                     Else
                         backamount = backamount + c1stake
@@ -214,7 +214,7 @@ Module backrecovery
 
                     ' Adding the flat stake lets a winning recovery bet also earn the normal
                     ' profit.
-                    If backitialstake = True Then
+                    If backinitialstake = True Then
                         c1stake2 = Math.Round(c1stake2 + difference, 2)
                     End If
 

@@ -141,21 +141,21 @@ Module backfixed
 
 
             'checking next staking
-            Dim datertocheck As Date
+            Dim datetocheck As Date
 
-            datertocheck = datearray(counter)
+            datetocheck = datearray(counter)
 
             ' The day flag compares each row with the next input row, so rows are expected in date
             ' order. The last row is compared with the shifted current time.
             If counter < rows Then
                 Dim nextdate As Date = data.Rows(counter + 1).Item("Date")
 
-                If nextdate.Date > datertocheck.Date Then
+                If nextdate.Date > datetocheck.Date Then
                     newday(counter) = "New Day"
                 End If
             Else
 
-                If nowdate.Date > datertocheck.Date Then
+                If nowdate.Date > datetocheck.Date Then
                     newday(counter) = "New Day"
                 End If
 

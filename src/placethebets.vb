@@ -1882,8 +1882,8 @@ Module placethebets
     Public Function getunixtimestamp() As Integer
         Dim sinceintdatetime As New DateTime
         sinceintdatetime = New DateTime(1970, 1, 1)
-        Dim daterightnoww As DateTime = DateTime.UtcNow
-        Dim tspan As TimeSpan = daterightnoww - sinceintdatetime
+        Dim daterightnow As DateTime = DateTime.UtcNow
+        Dim tspan As TimeSpan = daterightnow - sinceintdatetime
 
         Dim tstampdouble As Double = tspan.TotalSeconds
         Dim unixtimestmp As Integer = CType(tstampdouble, Integer)

@@ -130,7 +130,7 @@ Module databasecreates
     `winningbetstargetv` INTEGER DEFAULT 2
     );"
 
-    Public Sub createbetlogsfolderifnotexits()
+    Public Sub createbetlogsfolderifnotexists()
         If Not IO.Directory.Exists(dblink & "\betlogs") Then IO.Directory.CreateDirectory(dblink & "\betlogs")
     End Sub
 

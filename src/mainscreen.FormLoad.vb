@@ -54,7 +54,7 @@ Partial Public Class mainscreen
             System.Threading.Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalDigits = 2
         End If
         'do we have logfolder?
-        createbetlogsfolderifnotexits()
+        createbetlogsfolderifnotexists()
         'do we have database?
         'databasework
         createdatabasefolderifnotexist()

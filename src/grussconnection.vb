@@ -203,10 +203,10 @@ Module grussconnection
                 '   gruss betdaq comversion
 
                 Try
-                    Dim betadaqversionislatest As Boolean = (comversion = "2.0.3.2") Or (comversion = "2.0.3.3") Or (comversion = "2.0.3.4") Or (comversion = "2.0.3.5") Or (comversion = "2.0.3.6") Or (comversion = "2.0.3.7") Or (comversion = "2.0.3.8") Or (comversion = "2.0.3.9") Or (comversion = "2.0.4.0") Or (comversion = "2.0.4.1") Or (comversion = "2.0.4.2") Or (comversion = "2.0.4.3") Or (comversion = "2.0.4.4")
+                    Dim betdaqversionislatest As Boolean = (comversion = "2.0.3.2") Or (comversion = "2.0.3.3") Or (comversion = "2.0.3.4") Or (comversion = "2.0.3.5") Or (comversion = "2.0.3.6") Or (comversion = "2.0.3.7") Or (comversion = "2.0.3.8") Or (comversion = "2.0.3.9") Or (comversion = "2.0.4.0") Or (comversion = "2.0.4.1") Or (comversion = "2.0.4.2") Or (comversion = "2.0.4.3") Or (comversion = "2.0.4.4")
 
                     ' A listed head "2" version returns True without enabling comtimer.
-                    If betadaqversionislatest = True Then
+                    If betdaqversionislatest = True Then
                         sessionstarttime = Date.Now
                         Return True
 

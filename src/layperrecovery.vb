@@ -72,7 +72,7 @@ Module layperrecovery
         Dim profitarray(totalrecords) As Double
         Dim straightdeficitarray(totalrecords) As Double
         Dim cumprofitarray(totalrecords) As Double
-        Dim flasblankarray(totalrecords) As String
+        Dim flagblankarray(totalrecords) As String
 
 
         Dim I As Integer = 0
@@ -266,7 +266,7 @@ Module layperrecovery
             nextstake = nextstakereq
             ' Flags written here are always "0", so the Stop Loss and Target counters below stay
             ' at 0 for this plan.
-            flasblankarray(I) = "0"
+            flagblankarray(I) = "0"
 
             Dim row2 As DataRow = processdata.NewRow()
             row2.Item("No.") = I + 1
@@ -282,7 +282,7 @@ Module layperrecovery
             row2.Item("Profit") = (profitarray(I))
             row2.Item("S.Deficit") = (straightdeficitarray(I))
             row2.Item("C.Profit") = (cumprofitarray(I))
-            row2.Item("Flag") = (flasblankarray(I))
+            row2.Item("Flag") = (flagblankarray(I))
             processdata.Rows.Add(row2)
             I = I + 1
         Next
@@ -394,11 +394,11 @@ Module layperrecovery
             For Loopy As Integer = session - 1 To I - 1
                 If resultarray(Loopy) = "Awaits" Then
                 Else
-                    If flasblankarray(Loopy) = "Stop Loss" Then
+                    If flagblankarray(Loopy) = "Stop Loss" Then
                         systemsessionstop = systemsessionstop + 1
                     End If
 
-                    If flasblankarray(Loopy) = "Target" Then
+                    If flagblankarray(Loopy) = "Target" Then
                         systemsessioncount = systemsessioncount + 1
                     End If
                 End If

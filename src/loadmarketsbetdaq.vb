@@ -9,11 +9,11 @@ Partial Module loadmarketsbetdaq
     ''' </summary>
     Public Sub loadallUkwinbetdaq()
         Dim sport As String = "UK Horse"
-        Dim ukgreykingcourcestoinc As String = ""
+        Dim ukgreykingcoursestoinc As String = ""
         Dim ukgreykingcourcestoexc As String = ""
         ' Both include and exclude lists come from the profile, converted into the naming used by
         ' the exchange tool.
-        ukgreykingcourcestoinc = convertukracecoursetobetdaq(profilesettings1.ukcourselist)
+        ukgreykingcoursestoinc = convertukracecoursetobetdaq(profilesettings1.ukcourselist)
         ukgreykingcourcestoexc = convertukracecoursetobetdaq(profilesettings1.ukcourselistx)
         Try
             ' Paired with setdefault in Finally, which runs on every exit, including the early
@@ -57,7 +57,7 @@ Partial Module loadmarketsbetdaq
                 ' exclude check. Failing any one of these skips it before any further events are
                 ' fetched.
                 If checkarray(raceSeled.eventName, betdaqukcourses) = False Then Continue For
-                If checkcoursedets(raceSeled.eventName, ukgreykingcourcestoinc) = False Then Continue For
+                If checkcoursedets(raceSeled.eventName, ukgreykingcoursestoinc) = False Then Continue For
                 If checkcoursedets(raceSeled.eventName, ukgreykingcourcestoexc) = True Then Continue For
                 selectCourse = ba.getEvents(raceSeled.eventId)
                 Dim faf As Integer = selectCourse.Length - 1
@@ -257,9 +257,9 @@ Partial Module loadmarketsbetdaq
     ''' </summary>
     Public Sub loadallirewinbetdaq()
         Dim sport As String = "UK Horse"
-        Dim ukgreykingcourcestoinc As String = ""
+        Dim ukgreykingcoursestoinc As String = ""
         Dim ukgreykingcourcestoexc As String = ""
-        ukgreykingcourcestoinc = convertireracecoursetobetdaq(profilesettings1.irecourselist)
+        ukgreykingcoursestoinc = convertireracecoursetobetdaq(profilesettings1.irecourselist)
         ukgreykingcourcestoexc = convertireracecoursetobetdaq(profilesettings1.irecourselistx)
         Try
             setoriginal()
@@ -297,7 +297,7 @@ Partial Module loadmarketsbetdaq
                 ' A course must be in betdaqirecourses, pass the include check, and fail the
                 ' exclude check to be loaded.
                 If checkarray(raceSeled.eventName, betdaqirecourses) = False Then Continue For
-                If checkcoursedets(raceSeled.eventName, ukgreykingcourcestoinc) = False Then Continue For
+                If checkcoursedets(raceSeled.eventName, ukgreykingcoursestoinc) = False Then Continue For
                 If checkcoursedets(raceSeled.eventName, ukgreykingcourcestoexc) = True Then Continue For
                 selectCourse = ba.getEvents(raceSeled.eventId)
                 Dim faf As Integer = selectCourse.Length - 1

@@ -10,11 +10,11 @@ Partial Module loadmarketsbetdaq
     Public Sub loadallUkwinbetdaq()
         Dim sport As String = "UK Horse"
         Dim ukgreykingcoursestoinc As String = ""
-        Dim ukgreykingcourcestoexc As String = ""
+        Dim ukgreykingcoursestoexc As String = ""
         ' Both include and exclude lists come from the profile, converted into the naming used by
         ' the exchange tool.
         ukgreykingcoursestoinc = convertukracecoursetobetdaq(profilesettings1.ukcourselist)
-        ukgreykingcourcestoexc = convertukracecoursetobetdaq(profilesettings1.ukcourselistx)
+        ukgreykingcoursestoexc = convertukracecoursetobetdaq(profilesettings1.ukcourselistx)
         Try
             ' Paired with setdefault in Finally, which runs on every exit, including the early
             ' Return and any exception.
@@ -58,7 +58,7 @@ Partial Module loadmarketsbetdaq
                 ' fetched.
                 If checkarray(raceSeled.eventName, betdaqukcourses) = False Then Continue For
                 If checkcoursedets(raceSeled.eventName, ukgreykingcoursestoinc) = False Then Continue For
-                If checkcoursedets(raceSeled.eventName, ukgreykingcourcestoexc) = True Then Continue For
+                If checkcoursedets(raceSeled.eventName, ukgreykingcoursestoexc) = True Then Continue For
                 selectCourse = ba.getEvents(raceSeled.eventId)
                 Dim faf As Integer = selectCourse.Length - 1
                 Dim awinmarketdate As New ArrayList
@@ -258,9 +258,9 @@ Partial Module loadmarketsbetdaq
     Public Sub loadallirewinbetdaq()
         Dim sport As String = "UK Horse"
         Dim ukgreykingcoursestoinc As String = ""
-        Dim ukgreykingcourcestoexc As String = ""
+        Dim ukgreykingcoursestoexc As String = ""
         ukgreykingcoursestoinc = convertireracecoursetobetdaq(profilesettings1.irecourselist)
-        ukgreykingcourcestoexc = convertireracecoursetobetdaq(profilesettings1.irecourselistx)
+        ukgreykingcoursestoexc = convertireracecoursetobetdaq(profilesettings1.irecourselistx)
         Try
             setoriginal()
             Dim eventTypeDets() As Object = Nothing
@@ -298,7 +298,7 @@ Partial Module loadmarketsbetdaq
                 ' exclude check to be loaded.
                 If checkarray(raceSeled.eventName, betdaqirecourses) = False Then Continue For
                 If checkcoursedets(raceSeled.eventName, ukgreykingcoursestoinc) = False Then Continue For
-                If checkcoursedets(raceSeled.eventName, ukgreykingcourcestoexc) = True Then Continue For
+                If checkcoursedets(raceSeled.eventName, ukgreykingcoursestoexc) = True Then Continue For
                 selectCourse = ba.getEvents(raceSeled.eventId)
                 Dim faf As Integer = selectCourse.Length - 1
                 Dim awinmarketdate As New ArrayList

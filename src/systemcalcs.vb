@@ -483,117 +483,117 @@ Module systemcalcs
             live = True
         End If
 
-        Dim ddd As New DataTable
+        Dim planresult As New DataTable
 
 
-        ' Plan names must match exactly, case included. A name that matches no branch leaves ddd
+        ' Plan names must match exactly, case included. A name that matches no branch leaves planresult
         ' as an empty table. Each ExtendedProperties read below then yields Nothing, which
         ' converts to 0 for the numeric locals.
         If plan = "Level/Perc." Then
-            ddd = runbackpercentage(system, backlaydtdisplay, settings, live)
+            planresult = runbackpercentage(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "D alembert" Then
-            ddd = runbackdalembert(system, backlaydtdisplay, settings, live)
+            planresult = runbackdalembert(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Parlay" Then
-            ddd = runbackparlay(system, backlaydtdisplay, settings, live)
+            planresult = runbackparlay(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Pro" Then
-            ddd = runbackpro(system, backlaydtdisplay, settings, live)
+            planresult = runbackpro(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Secure" Then
-            ddd = runbacksecure(system, backlaydtdisplay, settings, live, odds)
+            planresult = runbacksecure(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Fixed" Then
-            ddd = runbackfixed(system, backlaydtdisplay, settings, live, odds)
+            planresult = runbackfixed(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Kelly" Then
-            ddd = runbackkelly(system, backlaydtdisplay, settings, live, odds)
+            planresult = runbackkelly(system, backlaydtdisplay, settings, live, odds)
 
         ElseIf plan = "Square Root" Then
-            ddd = runbacksquareroot(system, backlaydtdisplay, settings, live)
+            planresult = runbacksquareroot(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Labouchere" Then
-            ddd = runbacklabouchere(system, backlaydtdisplay, settings, live)
+            planresult = runbacklabouchere(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Retirement" Then
-            ddd = runbackretirement(system, backlaydtdisplay, settings, live)
+            planresult = runbackretirement(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Bookies Bank" Then
-            ddd = runbackbookies(system, backlaydtdisplay, settings, live)
+            planresult = runbackbookies(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Bookies Bank V2" Then
-            ddd = runbackbookies2(system, backlaydtdisplay, settings, live, odds)
+            planresult = runbackbookies2(system, backlaydtdisplay, settings, live, odds)
 
 
         ElseIf plan = "XYZ" Then
-            ddd = runbackxyz(system, backlaydtdisplay, settings, live)
+            planresult = runbackxyz(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Up X Down Y" Then
-            ddd = runbackupxdowny(system, backlaydtdisplay, settings, live)
+            planresult = runbackupxdowny(system, backlaydtdisplay, settings, live)
         ElseIf plan = "LP 28" Then
-            ddd = runbacklp28(system, backlaydtdisplay, settings, live)
+            planresult = runbacklp28(system, backlaydtdisplay, settings, live)
 
 
         ElseIf plan = "Recovery" Then
-            ddd = runbackrecovery(system, backlaydtdisplay, settings, live)
+            planresult = runbackrecovery(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Recovery Type 2" Then
-            ddd = runbackrecovery2(system, backlaydtdisplay, settings, live)
+            planresult = runbackrecovery2(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Recovery Type 3" Then
-            ddd = runbackrecovery3(system, backlaydtdisplay, settings, live, odds)
+            planresult = runbackrecovery3(system, backlaydtdisplay, settings, live, odds)
 
         ElseIf plan = "SAW" Then
-            ddd = runbacksaw(system, backlaydtdisplay, settings, live, odds)
+            planresult = runbacksaw(system, backlaydtdisplay, settings, live, odds)
 
 
         ElseIf plan = "Rolling Doubles" Then
-            ddd = runbackrolling(system, backlaydtdisplay, settings, live)
+            planresult = runbackrolling(system, backlaydtdisplay, settings, live)
 
 
         ElseIf plan = "Coup Master" Then
-            ddd = runbackcoup(system, backlaydtdisplay, settings, live)
+            planresult = runbackcoup(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "1 Point" Then
-            ddd = runback1point(system, backlaydtdisplay, settings, live)
+            planresult = runback1point(system, backlaydtdisplay, settings, live)
         ElseIf plan = "i-TSM Plan" Then
-            ddd = runbackitsm(system, backlaydtdisplay, settings, live)
+            planresult = runbackitsm(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay Level/Perc." Then
-            ddd = runlaylevel(system, backlaydtdisplay, settings, live)
+            planresult = runlaylevel(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay Liability" Then
-            ddd = runlayliability(system, backlaydtdisplay, settings, live, odds)
+            planresult = runlayliability(system, backlaydtdisplay, settings, live, odds)
 
         ElseIf plan = "Lay Mixed" Then
-            ddd = runlaymixed(system, backlaydtdisplay, settings, live, odds)
+            planresult = runlaymixed(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Lay Maria" Then
-            ddd = runlaymaria(system, backlaydtdisplay, settings, live, odds)
+            planresult = runlaymaria(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Lay Ladder" Then
-            ddd = runlayladder(system, backlaydtdisplay, settings, live)
+            planresult = runlayladder(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay Kelly" Then
-            ddd = runlaykelly(system, backlaydtdisplay, settings, live, odds)
+            planresult = runlaykelly(system, backlaydtdisplay, settings, live, odds)
 
         ElseIf plan = "Lay 1-4" Then
-            ddd = runlay14(system, backlaydtdisplay, settings, live)
+            planresult = runlay14(system, backlaydtdisplay, settings, live)
 
 
         ElseIf plan = "Lay HiPro86 SP4" Then
-            ddd = runlayhipro(system, backlaydtdisplay, settings, live)
+            planresult = runlayhipro(system, backlaydtdisplay, settings, live)
 
 
         ElseIf plan = "Lay % Recovery" Then
-            ddd = runlayperrecovery(system, backlaydtdisplay, settings, live)
+            planresult = runlayperrecovery(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay % Rec Liab" Then
-            ddd = runlayperrecoveryliab(system, backlaydtdisplay, settings, live, odds)
+            planresult = runlayperrecoveryliab(system, backlaydtdisplay, settings, live, odds)
         ElseIf plan = "Lay XYZ" Then
-            ddd = runlayxyz(system, backlaydtdisplay, settings, live)
+            planresult = runlayxyz(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Lay % Up Down" Then
-            ddd = runlayupdown(system, backlaydtdisplay, settings, live)
+            planresult = runlayupdown(system, backlaydtdisplay, settings, live)
         ElseIf plan = "Lay Goff" Then
-            ddd = runlaygoff(system, backlaydtdisplay, settings, live)
+            planresult = runlaygoff(system, backlaydtdisplay, settings, live)
 
         ElseIf plan = "Lay 1 Point" Then
-            ddd = runlay1point(system, backlaydtdisplay, settings, live)
+            planresult = runlay1point(system, backlaydtdisplay, settings, live)
         End If
 
         ' The plan runner's nextstake has two special values. 0 is shown as Pending Result, and
         ' -10 is shown as Awaits Odds. Any other value is shown as the stake itself.
-        Dim nne As Double = ddd.ExtendedProperties.Item("nextstake")
+        Dim nne As Double = planresult.ExtendedProperties.Item("nextstake")
         If nne = 0 Then
             If system = "System1" Then system1nextstake = 0
             If system = "System2" Then system2nextstake = 0
@@ -753,9 +753,9 @@ Module systemcalcs
 
         ' Totals, strike rate and cumulative profit are stored whatever the system's on/off state;
         ' only the selected view's labels are updated.
-        Dim totalbets As Integer = ddd.ExtendedProperties.Item("totalbets")
-        Dim strikerate As Double = ddd.ExtendedProperties.Item("strikerate")
-        Dim cprofit As Double = ddd.ExtendedProperties.Item("cprofit")
+        Dim totalbets As Integer = planresult.ExtendedProperties.Item("totalbets")
+        Dim strikerate As Double = planresult.ExtendedProperties.Item("strikerate")
+        Dim cprofit As Double = planresult.ExtendedProperties.Item("cprofit")
 
 
         'Option for other bit of screen, strike and general option for separate summary
@@ -814,21 +814,21 @@ Module systemcalcs
         ' a switched-off system keeps its last session values.
         If system = "System1" Then
             If live = True Then
-                system1bets = ddd.ExtendedProperties.Item("systembets")
-                system1sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
-                system1sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
-                system1sessionstop = ddd.ExtendedProperties.Item("systemsessionstop")
-                system1sessionwinners = ddd.ExtendedProperties.Item("systemsessionwinners")
-                system1sessionprofit = ddd.ExtendedProperties.Item("systemprofit")
-                system1sessionprofitatstart = ddd.ExtendedProperties.Item("systemprofitatstart")
-                system1sessionwinrow = ddd.ExtendedProperties.Item("systemsessionwinrow")
-                system1sessionloserow = ddd.ExtendedProperties.Item("systemsessionloserow")
+                system1bets = planresult.ExtendedProperties.Item("systembets")
+                system1sessionstrike = planresult.ExtendedProperties.Item("systemsessionstrike")
+                system1sessioncount = planresult.ExtendedProperties.Item("systemsessioncount")
+                system1sessionstop = planresult.ExtendedProperties.Item("systemsessionstop")
+                system1sessionwinners = planresult.ExtendedProperties.Item("systemsessionwinners")
+                system1sessionprofit = planresult.ExtendedProperties.Item("systemprofit")
+                system1sessionprofitatstart = planresult.ExtendedProperties.Item("systemprofitatstart")
+                system1sessionwinrow = planresult.ExtendedProperties.Item("systemsessionwinrow")
+                system1sessionloserow = planresult.ExtendedProperties.Item("systemsessionloserow")
 
             End If
             ' coupodds1 to coupodds8 keep their previous value when the plan is not Coup Master;
             ' they are displayed only for Coup Master.
             If plan = "Coup Master" Then
-                coupodds1 = ddd.ExtendedProperties.Item("coupodds")
+                coupodds1 = planresult.ExtendedProperties.Item("coupodds")
             End If
             ' setextralabels writes the shared universal labels for whichever system was just
             ' processed, whether or not it is the selected view.
@@ -836,130 +836,130 @@ Module systemcalcs
 
         ElseIf system = "System2" Then
             If live = True Then
-                system2bets = ddd.ExtendedProperties.Item("systembets")
-                system2sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
-                system2sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
-                system2sessionstop = ddd.ExtendedProperties.Item("systemsessionstop")
-                system2sessionwinners = ddd.ExtendedProperties.Item("systemsessionwinners")
-                system2sessionprofit = ddd.ExtendedProperties.Item("systemprofit")
-                system2sessionprofitatstart = ddd.ExtendedProperties.Item("systemprofitatstart")
-                system2sessionwinrow = ddd.ExtendedProperties.Item("systemsessionwinrow")
-                system2sessionloserow = ddd.ExtendedProperties.Item("systemsessionloserow")
+                system2bets = planresult.ExtendedProperties.Item("systembets")
+                system2sessionstrike = planresult.ExtendedProperties.Item("systemsessionstrike")
+                system2sessioncount = planresult.ExtendedProperties.Item("systemsessioncount")
+                system2sessionstop = planresult.ExtendedProperties.Item("systemsessionstop")
+                system2sessionwinners = planresult.ExtendedProperties.Item("systemsessionwinners")
+                system2sessionprofit = planresult.ExtendedProperties.Item("systemprofit")
+                system2sessionprofitatstart = planresult.ExtendedProperties.Item("systemprofitatstart")
+                system2sessionwinrow = planresult.ExtendedProperties.Item("systemsessionwinrow")
+                system2sessionloserow = planresult.ExtendedProperties.Item("systemsessionloserow")
 
             End If
             If plan = "Coup Master" Then
-                coupodds2 = ddd.ExtendedProperties.Item("coupodds")
+                coupodds2 = planresult.ExtendedProperties.Item("coupodds")
             End If
             setextralabels(plan, coupodds2)
 
         ElseIf system = "System3" Then
             If live = True Then
-                system3bets = ddd.ExtendedProperties.Item("systembets")
-                system3sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
-                system3sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
-                system3sessionstop = ddd.ExtendedProperties.Item("systemsessionstop")
-                system3sessionwinners = ddd.ExtendedProperties.Item("systemsessionwinners")
-                system3sessionprofit = ddd.ExtendedProperties.Item("systemprofit")
-                system3sessionprofitatstart = ddd.ExtendedProperties.Item("systemprofitatstart")
-                system3sessionwinrow = ddd.ExtendedProperties.Item("systemsessionwinrow")
-                system3sessionloserow = ddd.ExtendedProperties.Item("systemsessionloserow")
+                system3bets = planresult.ExtendedProperties.Item("systembets")
+                system3sessionstrike = planresult.ExtendedProperties.Item("systemsessionstrike")
+                system3sessioncount = planresult.ExtendedProperties.Item("systemsessioncount")
+                system3sessionstop = planresult.ExtendedProperties.Item("systemsessionstop")
+                system3sessionwinners = planresult.ExtendedProperties.Item("systemsessionwinners")
+                system3sessionprofit = planresult.ExtendedProperties.Item("systemprofit")
+                system3sessionprofitatstart = planresult.ExtendedProperties.Item("systemprofitatstart")
+                system3sessionwinrow = planresult.ExtendedProperties.Item("systemsessionwinrow")
+                system3sessionloserow = planresult.ExtendedProperties.Item("systemsessionloserow")
 
             End If
             If plan = "Coup Master" Then
-                coupodds3 = ddd.ExtendedProperties.Item("coupodds")
+                coupodds3 = planresult.ExtendedProperties.Item("coupodds")
             End If
             setextralabels(plan, coupodds3)
 
         ElseIf system = "System4" Then
             If live = True Then
-                system4bets = ddd.ExtendedProperties.Item("systembets")
-                system4sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
-                system4sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
-                system4sessionstop = ddd.ExtendedProperties.Item("systemsessionstop")
-                system4sessionwinners = ddd.ExtendedProperties.Item("systemsessionwinners")
-                system4sessionprofit = ddd.ExtendedProperties.Item("systemprofit")
-                system4sessionprofitatstart = ddd.ExtendedProperties.Item("systemprofitatstart")
-                system4sessionwinrow = ddd.ExtendedProperties.Item("systemsessionwinrow")
-                system4sessionloserow = ddd.ExtendedProperties.Item("systemsessionloserow")
+                system4bets = planresult.ExtendedProperties.Item("systembets")
+                system4sessionstrike = planresult.ExtendedProperties.Item("systemsessionstrike")
+                system4sessioncount = planresult.ExtendedProperties.Item("systemsessioncount")
+                system4sessionstop = planresult.ExtendedProperties.Item("systemsessionstop")
+                system4sessionwinners = planresult.ExtendedProperties.Item("systemsessionwinners")
+                system4sessionprofit = planresult.ExtendedProperties.Item("systemprofit")
+                system4sessionprofitatstart = planresult.ExtendedProperties.Item("systemprofitatstart")
+                system4sessionwinrow = planresult.ExtendedProperties.Item("systemsessionwinrow")
+                system4sessionloserow = planresult.ExtendedProperties.Item("systemsessionloserow")
 
             End If
             If plan = "Coup Master" Then
-                coupodds4 = ddd.ExtendedProperties.Item("coupodds")
+                coupodds4 = planresult.ExtendedProperties.Item("coupodds")
             End If
             setextralabels(plan, coupodds4)
 
         ElseIf system = "System5" Then
             If live = True Then
-                system5bets = ddd.ExtendedProperties.Item("systembets")
-                system5sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
-                system5sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
-                system5sessionstop = ddd.ExtendedProperties.Item("systemsessionstop")
-                system5sessionwinners = ddd.ExtendedProperties.Item("systemsessionwinners")
-                system5sessionprofit = ddd.ExtendedProperties.Item("systemprofit")
-                system5sessionprofitatstart = ddd.ExtendedProperties.Item("systemprofitatstart")
-                system5sessionwinrow = ddd.ExtendedProperties.Item("systemsessionwinrow")
-                system5sessionloserow = ddd.ExtendedProperties.Item("systemsessionloserow")
+                system5bets = planresult.ExtendedProperties.Item("systembets")
+                system5sessionstrike = planresult.ExtendedProperties.Item("systemsessionstrike")
+                system5sessioncount = planresult.ExtendedProperties.Item("systemsessioncount")
+                system5sessionstop = planresult.ExtendedProperties.Item("systemsessionstop")
+                system5sessionwinners = planresult.ExtendedProperties.Item("systemsessionwinners")
+                system5sessionprofit = planresult.ExtendedProperties.Item("systemprofit")
+                system5sessionprofitatstart = planresult.ExtendedProperties.Item("systemprofitatstart")
+                system5sessionwinrow = planresult.ExtendedProperties.Item("systemsessionwinrow")
+                system5sessionloserow = planresult.ExtendedProperties.Item("systemsessionloserow")
 
 
             End If
             If plan = "Coup Master" Then
-                coupodds5 = ddd.ExtendedProperties.Item("coupodds")
+                coupodds5 = planresult.ExtendedProperties.Item("coupodds")
             End If
             setextralabels(plan, coupodds5)
 
         ElseIf system = "System6" Then
             If live = True Then
-                system6bets = ddd.ExtendedProperties.Item("systembets")
-                system6sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
-                system6sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
-                system6sessionstop = ddd.ExtendedProperties.Item("systemsessionstop")
-                system6sessionwinners = ddd.ExtendedProperties.Item("systemsessionwinners")
-                system6sessionprofit = ddd.ExtendedProperties.Item("systemprofit")
-                system6sessionprofitatstart = ddd.ExtendedProperties.Item("systemprofitatstart")
-                system6sessionwinrow = ddd.ExtendedProperties.Item("systemsessionwinrow")
-                system6sessionloserow = ddd.ExtendedProperties.Item("systemsessionloserow")
+                system6bets = planresult.ExtendedProperties.Item("systembets")
+                system6sessionstrike = planresult.ExtendedProperties.Item("systemsessionstrike")
+                system6sessioncount = planresult.ExtendedProperties.Item("systemsessioncount")
+                system6sessionstop = planresult.ExtendedProperties.Item("systemsessionstop")
+                system6sessionwinners = planresult.ExtendedProperties.Item("systemsessionwinners")
+                system6sessionprofit = planresult.ExtendedProperties.Item("systemprofit")
+                system6sessionprofitatstart = planresult.ExtendedProperties.Item("systemprofitatstart")
+                system6sessionwinrow = planresult.ExtendedProperties.Item("systemsessionwinrow")
+                system6sessionloserow = planresult.ExtendedProperties.Item("systemsessionloserow")
 
 
             End If
             If plan = "Coup Master" Then
-                coupodds6 = ddd.ExtendedProperties.Item("coupodds")
+                coupodds6 = planresult.ExtendedProperties.Item("coupodds")
             End If
             setextralabels(plan, coupodds6)
 
         ElseIf system = "System7" Then
             If live = True Then
-                system7bets = ddd.ExtendedProperties.Item("systembets")
-                system7sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
-                system7sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
-                system7sessionstop = ddd.ExtendedProperties.Item("systemsessionstop")
-                system7sessionwinners = ddd.ExtendedProperties.Item("systemsessionwinners")
-                system7sessionprofit = ddd.ExtendedProperties.Item("systemprofit")
-                system7sessionprofitatstart = ddd.ExtendedProperties.Item("systemprofitatstart")
-                system7sessionwinrow = ddd.ExtendedProperties.Item("systemsessionwinrow")
-                system7sessionloserow = ddd.ExtendedProperties.Item("systemsessionloserow")
+                system7bets = planresult.ExtendedProperties.Item("systembets")
+                system7sessionstrike = planresult.ExtendedProperties.Item("systemsessionstrike")
+                system7sessioncount = planresult.ExtendedProperties.Item("systemsessioncount")
+                system7sessionstop = planresult.ExtendedProperties.Item("systemsessionstop")
+                system7sessionwinners = planresult.ExtendedProperties.Item("systemsessionwinners")
+                system7sessionprofit = planresult.ExtendedProperties.Item("systemprofit")
+                system7sessionprofitatstart = planresult.ExtendedProperties.Item("systemprofitatstart")
+                system7sessionwinrow = planresult.ExtendedProperties.Item("systemsessionwinrow")
+                system7sessionloserow = planresult.ExtendedProperties.Item("systemsessionloserow")
 
 
             End If
             If plan = "Coup Master" Then
-                coupodds7 = ddd.ExtendedProperties.Item("coupodds")
+                coupodds7 = planresult.ExtendedProperties.Item("coupodds")
             End If
             setextralabels(plan, coupodds7)
 
         ElseIf system = "System8" Then
             If live = True Then
-                system8bets = ddd.ExtendedProperties.Item("systembets")
-                system8sessionstrike = ddd.ExtendedProperties.Item("systemsessionstrike")
-                system8sessioncount = ddd.ExtendedProperties.Item("systemsessioncount")
-                system8sessionstop = ddd.ExtendedProperties.Item("systemsessionstop")
-                system8sessionwinners = ddd.ExtendedProperties.Item("systemsessionwinners")
-                system8sessionprofit = ddd.ExtendedProperties.Item("systemprofit")
-                system8sessionprofitatstart = ddd.ExtendedProperties.Item("systemprofitatstart")
-                system8sessionwinrow = ddd.ExtendedProperties.Item("systemsessionwinrow")
-                system8sessionloserow = ddd.ExtendedProperties.Item("systemsessionloserow")
+                system8bets = planresult.ExtendedProperties.Item("systembets")
+                system8sessionstrike = planresult.ExtendedProperties.Item("systemsessionstrike")
+                system8sessioncount = planresult.ExtendedProperties.Item("systemsessioncount")
+                system8sessionstop = planresult.ExtendedProperties.Item("systemsessionstop")
+                system8sessionwinners = planresult.ExtendedProperties.Item("systemsessionwinners")
+                system8sessionprofit = planresult.ExtendedProperties.Item("systemprofit")
+                system8sessionprofitatstart = planresult.ExtendedProperties.Item("systemprofitatstart")
+                system8sessionwinrow = planresult.ExtendedProperties.Item("systemsessionwinrow")
+                system8sessionloserow = planresult.ExtendedProperties.Item("systemsessionloserow")
 
             End If
             If plan = "Coup Master" Then
-                coupodds8 = ddd.ExtendedProperties.Item("coupodds")
+                coupodds8 = planresult.ExtendedProperties.Item("coupodds")
             End If
             setextralabels(plan, coupodds8)
 
@@ -967,10 +967,10 @@ Module systemcalcs
 
         ' The plan name is attached after all reads so callers of the returned table can tell
         ' which plan produced it. Add throws if a \"plan\" key is already present.
-        ddd.ExtendedProperties.Add("plan", plan)
+        planresult.ExtendedProperties.Add("plan", plan)
 
 
-        Return ddd
+        Return planresult
 
     End Function
 

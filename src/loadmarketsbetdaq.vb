@@ -110,9 +110,9 @@ Partial Module loadmarketsbetdaq
                 For faf_loop1 = 0 To awinmarketdateRacefirst.Count - 1
                     ' NewRow only creates the row with the table's schema. Nothing is in allraces
                     ' until Rows.Add.
-                    Dim drawEtr As DataRow = allraces.NewRow
-                    drawEtr("Date") = awinmarketdateRacefirst.Item(faf_loop1)
-                    drawEtr("Course") = selectedCourse
+                    Dim raceRow As DataRow = allraces.NewRow
+                    raceRow("Date") = awinmarketdateRacefirst.Item(faf_loop1)
+                    raceRow("Course") = selectedCourse
                     Dim placedId = "0"
                     Dim _8Placed As String = "0"
                     Dim evenPlaced As String = "0"
@@ -130,14 +130,14 @@ Partial Module loadmarketsbetdaq
                             ' extra-place markets are matched with Contains, so "Place Market"
                             ' alone never matches them.
                             If awinmarketname(faf_loop) = "Win Market" Then
-                                drawEtr("Event") = "No Details"
-                                drawEtr("EventID") = awinmarketid(faf_loop)
-                                drawEtr("EventID_BSP") = awinmarketbsp(faf_loop)
-                                drawEtr("Sport") = sport
+                                raceRow("Event") = "No Details"
+                                raceRow("EventID") = awinmarketid(faf_loop)
+                                raceRow("EventID_BSP") = awinmarketbsp(faf_loop)
+                                raceRow("Sport") = sport
                             End If
                             If awinmarketname(faf_loop) = "Place Market" Then
-                                drawEtr("Placed") = awinmarketid(faf_loop)
-                                drawEtr("Placed_BSP") = awinmarketbsp(faf_loop)
+                                raceRow("Placed") = awinmarketid(faf_loop)
+                                raceRow("Placed_BSP") = awinmarketbsp(faf_loop)
                             End If
                             If awinmarketname(faf_loop).Contains("2 Place Market") Then
                                 placedId = awinmarketid(faf_loop)
@@ -172,33 +172,33 @@ Partial Module loadmarketsbetdaq
                         ' then "0".
                         If CInt(fivePlaced) <> 0 Then
                             If CInt(evenPlaced) = 0 Then
-                                drawEtr("4 TBP") = fivePlaced
-                                drawEtr("4 TBP_BSP") = fivePlaceDisplay
+                                raceRow("4 TBP") = fivePlaced
+                                raceRow("4 TBP_BSP") = fivePlaceDisplay
                             Else
                                 If CInt(_8Placed) <> 0 Then
-                                    drawEtr("4 TBP") = _8Placed
-                                    drawEtr("4 TBP_BSP") = _8PlaceDisplay
+                                    raceRow("4 TBP") = _8Placed
+                                    raceRow("4 TBP_BSP") = _8PlaceDisplay
                                 Else
                                     If CInt(evenPlaced) <> 0 Then
-                                        drawEtr("4 TBP") = evenPlaced
-                                        drawEtr("4 TBP_BSP") = evenPlaceDisplay
+                                        raceRow("4 TBP") = evenPlaced
+                                        raceRow("4 TBP_BSP") = evenPlaceDisplay
                                     Else
-                                        drawEtr("4 TBP") = fivePlaced
-                                        drawEtr("4 TBP_BSP") = fivePlaceDisplay
+                                        raceRow("4 TBP") = fivePlaced
+                                        raceRow("4 TBP_BSP") = fivePlaceDisplay
                                     End If
                                 End If
                             End If
                         Else
                             If CInt(_8Placed) <> 0 Then
-                                drawEtr("4 TBP") = _8Placed
-                                drawEtr("4 TBP_BSP") = _8PlaceDisplay
+                                raceRow("4 TBP") = _8Placed
+                                raceRow("4 TBP_BSP") = _8PlaceDisplay
                             Else
                                 If CInt(evenPlaced) <> 0 Then
-                                    drawEtr("4 TBP") = evenPlaced
-                                    drawEtr("4 TBP_BSP") = evenPlaceDisplay
+                                    raceRow("4 TBP") = evenPlaced
+                                    raceRow("4 TBP_BSP") = evenPlaceDisplay
                                 Else
-                                    drawEtr("4 TBP") = fivePlaced
-                                    drawEtr("4 TBP_BSP") = fivePlaceDisplay
+                                    raceRow("4 TBP") = fivePlaced
+                                    raceRow("4 TBP_BSP") = fivePlaceDisplay
                                 End If
                             End If
 
@@ -214,30 +214,30 @@ Partial Module loadmarketsbetdaq
                         If CDbl(placedId) = 0 Then
                         Else
                             Try
-                                marketNumbers = drawEtr("Placed").ToString
-                                marketDisplayNumbers = drawEtr("Placed_BSP").ToString
+                                marketNumbers = raceRow("Placed").ToString
+                                marketDisplayNumbers = raceRow("Placed_BSP").ToString
                             Catch ex As Exception
                                 marketNumbers = "0"
                                 marketDisplayNumbers = ""
                             End Try
-                            drawEtr("Placed") = placedId
-                            drawEtr("Placed_BSP") = placeDisplay
-                            drawEtr("4 TBP") = marketNumbers
-                            drawEtr("4 TBP_BSP") = marketDisplayNumbers
+                            raceRow("Placed") = placedId
+                            raceRow("Placed_BSP") = placeDisplay
+                            raceRow("4 TBP") = marketNumbers
+                            raceRow("4 TBP_BSP") = marketDisplayNumbers
                         End If
                     End If
                     Dim raceName As String
 
-                    If drawEtr("Event") Is DBNull.Value Then
+                    If raceRow("Event") Is DBNull.Value Then
                         raceName = "Unknown"
                     Else
-                        raceName = drawEtr("Event")
+                        raceName = raceRow("Event")
                     End If
 
                     ' EventID is set only from a "Win Market", so races without one are never
                     ' added. A row from NewRow that is not passed to Rows.Add is simply discarded.
-                    If drawEtr("EventID") Is DBNull.Value Then Continue For
-                    allraces.Rows.Add(drawEtr)
+                    If raceRow("EventID") Is DBNull.Value Then Continue For
+                    allraces.Rows.Add(raceRow)
                 Next
             Next
         Catch ex As Exception
@@ -340,9 +340,9 @@ Partial Module loadmarketsbetdaq
                 faf_loop = 0
                 faf_loop1 = 0
                 For faf_loop1 = 0 To awinmarketdateRacefirst.Count - 1
-                    Dim drawEtr As DataRow = allraces.NewRow
-                    drawEtr("Date") = awinmarketdateRacefirst.Item(faf_loop1)
-                    drawEtr("Course") = selectedCourse
+                    Dim raceRow As DataRow = allraces.NewRow
+                    raceRow("Date") = awinmarketdateRacefirst.Item(faf_loop1)
+                    raceRow("Course") = selectedCourse
                     Dim placedId = "0"
                     Dim _8Placed As String = "0"
                     Dim evenPlaced As String = "0"
@@ -356,14 +356,14 @@ Partial Module loadmarketsbetdaq
                         ' separate rows.
                         If CDate(awinmarketdateRacefirst.Item(faf_loop1)) = awinmarketdate(faf_loop) Then
                             If awinmarketname(faf_loop) = "Win Market" Then
-                                drawEtr("Event") = "No Details"
-                                drawEtr("EventID") = awinmarketid(faf_loop)
-                                drawEtr("EventID_BSP") = awinmarketbsp(faf_loop)
-                                drawEtr("Sport") = sport
+                                raceRow("Event") = "No Details"
+                                raceRow("EventID") = awinmarketid(faf_loop)
+                                raceRow("EventID_BSP") = awinmarketbsp(faf_loop)
+                                raceRow("Sport") = sport
                             End If
                             If awinmarketname(faf_loop) = "Place Market" Then
-                                drawEtr("Placed") = awinmarketid(faf_loop)
-                                drawEtr("Placed_BSP") = awinmarketbsp(faf_loop)
+                                raceRow("Placed") = awinmarketid(faf_loop)
+                                raceRow("Placed_BSP") = awinmarketbsp(faf_loop)
                             End If
                             If awinmarketname(faf_loop).Contains("2 Place Market") Then
                                 placedId = awinmarketid(faf_loop)
@@ -395,33 +395,33 @@ Partial Module loadmarketsbetdaq
                         ' ends the load.
                         If CInt(fivePlaced) <> 0 Then
                             If CInt(evenPlaced) = 0 Then
-                                drawEtr("4 TBP") = fivePlaced
-                                drawEtr("4 TBP_BSP") = fivePlaceDisplay
+                                raceRow("4 TBP") = fivePlaced
+                                raceRow("4 TBP_BSP") = fivePlaceDisplay
                             Else
                                 If CInt(_8Placed) <> 0 Then
-                                    drawEtr("4 TBP") = _8Placed
-                                    drawEtr("4 TBP_BSP") = _8PlaceDisplay
+                                    raceRow("4 TBP") = _8Placed
+                                    raceRow("4 TBP_BSP") = _8PlaceDisplay
                                 Else
                                     If CInt(evenPlaced) <> 0 Then
-                                        drawEtr("4 TBP") = evenPlaced
-                                        drawEtr("4 TBP_BSP") = evenPlaceDisplay
+                                        raceRow("4 TBP") = evenPlaced
+                                        raceRow("4 TBP_BSP") = evenPlaceDisplay
                                     Else
-                                        drawEtr("4 TBP") = fivePlaced
-                                        drawEtr("4 TBP_BSP") = fivePlaceDisplay
+                                        raceRow("4 TBP") = fivePlaced
+                                        raceRow("4 TBP_BSP") = fivePlaceDisplay
                                     End If
                                 End If
                             End If
                         Else
                             If CInt(_8Placed) <> 0 Then
-                                drawEtr("4 TBP") = _8Placed
-                                drawEtr("4 TBP_BSP") = _8PlaceDisplay
+                                raceRow("4 TBP") = _8Placed
+                                raceRow("4 TBP_BSP") = _8PlaceDisplay
                             Else
                                 If CInt(evenPlaced) <> 0 Then
-                                    drawEtr("4 TBP") = evenPlaced
-                                    drawEtr("4 TBP_BSP") = evenPlaceDisplay
+                                    raceRow("4 TBP") = evenPlaced
+                                    raceRow("4 TBP_BSP") = evenPlaceDisplay
                                 Else
-                                    drawEtr("4 TBP") = fivePlaced
-                                    drawEtr("4 TBP_BSP") = fivePlaceDisplay
+                                    raceRow("4 TBP") = fivePlaced
+                                    raceRow("4 TBP_BSP") = fivePlaceDisplay
                                 End If
                             End If
 
@@ -435,29 +435,29 @@ Partial Module loadmarketsbetdaq
                         If CDbl(placedId) = 0 Then
                         Else
                             Try
-                                marketNumbers = drawEtr("Placed").ToString
-                                marketDisplayNumbers = drawEtr("Placed_BSP").ToString
+                                marketNumbers = raceRow("Placed").ToString
+                                marketDisplayNumbers = raceRow("Placed_BSP").ToString
                             Catch ex As Exception
                                 marketNumbers = "0"
                                 marketDisplayNumbers = ""
                             End Try
-                            drawEtr("Placed") = placedId
-                            drawEtr("Placed_BSP") = placeDisplay
-                            drawEtr("4 TBP") = marketNumbers
-                            drawEtr("4 TBP_BSP") = marketDisplayNumbers
+                            raceRow("Placed") = placedId
+                            raceRow("Placed_BSP") = placeDisplay
+                            raceRow("4 TBP") = marketNumbers
+                            raceRow("4 TBP_BSP") = marketDisplayNumbers
                         End If
                     End If
                     Dim raceName As String
 
-                    If drawEtr("Event") Is DBNull.Value Then
+                    If raceRow("Event") Is DBNull.Value Then
                         raceName = "Unknown"
                     Else
-                        raceName = drawEtr("Event")
+                        raceName = raceRow("Event")
                     End If
 
                     ' Only races that have a "Win Market" are added.
-                    If drawEtr("EventID") Is DBNull.Value Then Continue For
-                    allraces.Rows.Add(drawEtr)
+                    If raceRow("EventID") Is DBNull.Value Then Continue For
+                    allraces.Rows.Add(raceRow)
                 Next
             Next
         Catch ex As Exception

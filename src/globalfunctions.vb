@@ -327,4 +327,15 @@ Module globalfunctions
 
     End Function
 
+    ''' <summary>
+    ''' A field of a CSV export: quoted, with its quotes doubled, when it holds the separator, a quote
+    ''' or a line break, so that each line keeps one field per column.
+    ''' </summary>
+    Public Function csvfield(ByVal text As String, ByVal separator As String) As String
+        If text.Contains(separator) OrElse text.Contains("""") OrElse text.Contains(vbCr) OrElse text.Contains(vbLf) Then
+            Return """" & text.Replace("""", """""") & """"
+        End If
+        Return text
+    End Function
+
 End Module

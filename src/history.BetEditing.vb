@@ -728,9 +728,7 @@ Partial Public Class history
                 If Not Convert.IsDBNull(row.Item(a)) Then
                     ' The value's text formats numbers and dates in the current culture, as the
                     ' same separator choice assumes.
-                    Dim fieldtext As String = row.Item(a).ToString
-                    If fieldtext.Contains(delimiter) Then fieldtext = """" & fieldtext.Replace("""", """""") & """"
-                    textoutput.Write(fieldtext)
+                    textoutput.Write(csvfield(row.Item(a).ToString, delimiter))
                 Else
                     textoutput.Write("")
                 End If

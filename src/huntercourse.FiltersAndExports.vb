@@ -287,7 +287,7 @@ Partial Public Class huntercourse
                     For i = 0 To c - 1
 
                         If Not Convert.IsDBNull(Row(i)) Then
-                            sw.Write(CsvField(Row(i).ToString(), separator))
+                            sw.Write(csvfield(Row(i).ToString(), separator))
                         Else
                             sw.Write("")
                         End If
@@ -368,12 +368,5 @@ Partial Public Class huntercourse
         End Try
 
     End Sub
-
-    Private Function CsvField(ByVal text As String, ByVal separator As String) As String
-        If text.Contains(separator) OrElse text.Contains("""") OrElse text.Contains(vbCr) OrElse text.Contains(vbLf) Then
-            Return """" & text.Replace("""", """""") & """"
-        End If
-        Return text
-    End Function
 
 End Class

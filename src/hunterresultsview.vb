@@ -192,7 +192,7 @@ Module hunterresultsview
             Using sw As New IO.StreamWriter(dialog.FileName)
                 sw.WriteLine(String.Join(separator, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)) & separator)
                 For Each row As DataRow In table.Rows
-                    sw.WriteLine(String.Join(separator, row.ItemArray.Select(Function(v) If(IsDBNull(v), "", If(v.ToString.Contains(separator) Or v.ToString.Contains("""") Or v.ToString.Contains(vbCr) Or v.ToString.Contains(vbLf), """" & v.ToString.Replace("""", """""") & """", v.ToString)))) & separator)
+                    sw.WriteLine(String.Join(separator, row.ItemArray.Select(Function(v) If(IsDBNull(v), "", csvfield(v.ToString, separator)))) & separator)
                 Next
             End Using
             MessageBox.Show("Back Test Data Saved Succesfully !")

@@ -326,11 +326,7 @@ Partial Public Class masterselections
                         ' DBNull becomes an empty field, so every line keeps one field per column
                         ' and stays aligned with the header.
                         If Not Convert.IsDBNull(row(ii)) Then
-                            Dim cell As String = row(ii).ToString
-                            If cell.Contains(SeparatorValue) Or cell.Contains("""") Or cell.Contains(vbCr) Or cell.Contains(vbLf) Then
-                                cell = """" & cell.Replace("""", """""") & """"
-                            End If
-                            swr.Write(cell)
+                            swr.Write(csvfield(row(ii).ToString, SeparatorValue))
                         Else
                             swr.Write("")
                         End If

@@ -176,7 +176,7 @@ Partial Public Class universal
             Using output As New IO.StreamWriter(SaveFileDialog1.FileName)
                 output.WriteLine(String.Join(delimiter, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
                 For Each row As DataRow In table.Rows
-                    output.WriteLine(String.Join(delimiter, row.ItemArray.Select(Function(v) If(Convert.IsDBNull(v), "", If(v.ToString.Contains(delimiter) Or v.ToString.Contains("""") Or v.ToString.Contains(vbCr) Or v.ToString.Contains(vbLf), """" & v.ToString.Replace("""", """""") & """", v.ToString)))))
+                    output.WriteLine(String.Join(delimiter, row.ItemArray.Select(Function(v) If(Convert.IsDBNull(v), "", csvfield(v.ToString, delimiter)))))
                 Next
             End Using
         Catch ex As IO.IOException

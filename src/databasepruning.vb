@@ -2,8 +2,6 @@ Imports System.Data.SQLite
 
 Module databasepruning
 
-    Private copysucceeded As Boolean = False
-
 
     ''' <summary>
     ''' The order matters. The rename frees the name usettings, the create builds the new schema,
@@ -14,8 +12,7 @@ Module databasepruning
 
         renamecurrentautotable()
         createnewautosettingstable()
-        copyovertonewautosettingstable()
-        If copysucceeded Then
+        If copyovertonewautosettingstable() Then
             dropoldtable()
         End If
 
@@ -80,7 +77,7 @@ Module databasepruning
 
     End Sub
 
-    Public Sub copyovertonewautosettingstable()
+    Public Function copyovertonewautosettingstable() As Boolean
         ' Columns are read from the new, empty usettings table. Each one must also exist in
         ' usettings2, or the INSERT fails and no data is copied.
         Dim columnnames As String = getcurrentcolumnnames()
@@ -93,19 +90,19 @@ Module databasepruning
 
         Dim command2 As SQLiteCommand = New SQLiteCommand(sql2, dataBase2)
 
-        copysucceeded = False
         Try
             dataBase2.Open()
             command2.ExecuteNonQuery()
-            copysucceeded = True
             dataBase2.Close()
+            Return True
         Catch ex As SQLiteException
             ' Handle the error
             MessageBox.Show(ex.Message, "SQL Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             dataBase2.Close()
         End Try
-    End Sub
+        Return False
+    End Function
 
     ''' <summary>
     ''' This returns the table's column names joined by ", ", e.g. "a, b, c". The WHERE filters only

@@ -162,8 +162,7 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            End Using
+            comm.ExecuteNonQuery()
             savelog("Bet Updated in database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
@@ -246,8 +245,7 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            End Using
+            comm.ExecuteNonQuery()
             savelog("Bet Result Updated in database - query = " & sql & " - UpdateOdds = " & flag)
         Catch sqlError As SQLite.SQLiteException
             success = False
@@ -296,8 +294,7 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            End Using
+            comm.ExecuteNonQuery()
             savelog("Assumed Bet Result Updated in database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
@@ -362,8 +359,7 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            End Using
+            comm.ExecuteNonQuery()
             savelog("Bet Edited in database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
@@ -416,8 +412,7 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            End Using
+            comm.ExecuteNonQuery()
             savelog("Bet Deleted from database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
@@ -447,8 +442,7 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            End Using
+            comm.ExecuteNonQuery()
             savelog("Bet Deleted from database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
@@ -605,8 +599,7 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            End Using
+            comm.ExecuteNonQuery()
             savelog("Bet Result Updated in database via FastResults - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False
@@ -690,8 +683,7 @@ Module databaselogwork
 
         Try
             conn.Open()
-            Using reader As SQLite.SQLiteDataReader = comm.ExecuteReader
-            End Using
+            comm.ExecuteNonQuery()
             savelog("Increment updated in database - query = " & sql)
         Catch sqlError As SQLite.SQLiteException
             success = False

@@ -174,6 +174,7 @@ Module coursestrings
             If course = "Cork" Then course = course.ToUpper
             If course = "Down Royal" Then course = course.ToUpper
             If course = "Downpatrick" Then course = course.ToUpper
+            If course = "Down" Then course = course.ToUpper
             If course = "Dundalk" Then course = course.ToUpper
             If course = "Fairyhouse" Then course = course.ToUpper
             If course = "Galway" Then course = course.ToUpper
@@ -207,8 +208,7 @@ Module coursestrings
             If course = "NEWCASTLE" Then course = "NEWCASTLE (AW)"
             If course = "LINGFIELD" Then course = "LINGFIELD (AW)"
             ' Completes first-word-only names: "Market" becomes "MARKET" above and "MARKET RASEN"
-            ' here. Input "Down" in mixed case has no upper-casing test above, so only "DOWN"
-            ' reaches the next line.
+            ' here.
             If course = "MARKET" Then course = "MARKET RASEN"
             If course = "DOWN" Then course = "DOWN ROYAL"
             If course = "DUNDALK" Then course = "DUNDALK (AW)"

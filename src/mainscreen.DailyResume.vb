@@ -67,10 +67,10 @@ Partial Public Class mainscreen
 
                         If system1variables.resumearchive Then
 
+                            ' The result replaces the shared systembets table, which the
+                            ' series check below also reads.
+                            systembets = updatenextstakes("System1", system1variables, system1variables.selectedplan, system1flag, 0)
                             If system1variables.resumeupdate Then
-                                ' The result replaces the shared systembets table, which the
-                                ' series check below also reads.
-                                systembets = updatenextstakes("System1", system1variables, system1variables.selectedplan, system1flag, 0)
                                 If systembets.Rows.Count > 0 Then
                                     Dim lastrow As Integer = systembets.Rows.Count - 1
                                     ' The last row's C.Profit becomes the new start bank, rounded
@@ -101,9 +101,7 @@ Partial Public Class mainscreen
                                 End If
                             End If
                             ' Runs whenever the table has rows, even when the start bank was left
-                            ' unchanged above. When resumeupdate is off, systembets is not
-                            ' reloaded in this block, so the count comes from whatever table was
-                            ' last assigned to it.
+                            ' unchanged above.
                             If systembets.Rows.Count > 0 Then
 
                                 ' The in-memory series number is advanced before incrementflag is
@@ -173,8 +171,8 @@ Partial Public Class mainscreen
 
                         If system2variables.resumearchive Then
 
+                            systembets = updatenextstakes("System2", system2variables, system2variables.selectedplan, system2flag, 0)
                             If system2variables.resumeupdate Then
-                                systembets = updatenextstakes("System2", system2variables, system2variables.selectedplan, system2flag, 0)
                                 If systembets.Rows.Count > 0 Then
                                     Dim lastrow As Integer = systembets.Rows.Count - 1
                                     Dim startbank As Double = Math.Round(CDbl(systembets.Rows(lastrow).Item("C.Profit")), 2)
@@ -249,8 +247,8 @@ Partial Public Class mainscreen
 
                         If system3variables.resumearchive Then
 
+                            systembets = updatenextstakes("System3", system3variables, system3variables.selectedplan, system3flag, 0)
                             If system3variables.resumeupdate Then
-                                systembets = updatenextstakes("System3", system3variables, system3variables.selectedplan, system3flag, 0)
                                 If systembets.Rows.Count > 0 Then
                                     Dim lastrow As Integer = systembets.Rows.Count - 1
                                     Dim startbank As Double = Math.Round(CDbl(systembets.Rows(lastrow).Item("C.Profit")), 2)
@@ -326,8 +324,8 @@ Partial Public Class mainscreen
 
                         If system4variables.resumearchive Then
 
+                            systembets = updatenextstakes("System4", system4variables, system4variables.selectedplan, system4flag, 0)
                             If system4variables.resumeupdate Then
-                                systembets = updatenextstakes("System4", system4variables, system4variables.selectedplan, system4flag, 0)
                                 If systembets.Rows.Count > 0 Then
                                     Dim lastrow As Integer = systembets.Rows.Count - 1
                                     Dim startbank As Double = Math.Round(CDbl(systembets.Rows(lastrow).Item("C.Profit")), 2)
@@ -402,8 +400,8 @@ Partial Public Class mainscreen
 
                         If system5variables.resumearchive Then
 
+                            systembets = updatenextstakes("System5", system5variables, system5variables.selectedplan, system5flag, 0)
                             If system5variables.resumeupdate Then
-                                systembets = updatenextstakes("System5", system5variables, system5variables.selectedplan, system5flag, 0)
                                 If systembets.Rows.Count > 0 Then
                                     Dim lastrow As Integer = systembets.Rows.Count - 1
                                     Dim startbank As Double = Math.Round(CDbl(systembets.Rows(lastrow).Item("C.Profit")), 2)
@@ -478,8 +476,8 @@ Partial Public Class mainscreen
 
                         If system6variables.resumearchive Then
 
+                            systembets = updatenextstakes("System6", system6variables, system6variables.selectedplan, system6flag, 0)
                             If system6variables.resumeupdate Then
-                                systembets = updatenextstakes("System6", system6variables, system6variables.selectedplan, system6flag, 0)
                                 If systembets.Rows.Count > 0 Then
                                     Dim lastrow As Integer = systembets.Rows.Count - 1
                                     Dim startbank As Double = Math.Round(CDbl(systembets.Rows(lastrow).Item("C.Profit")), 2)
@@ -554,8 +552,8 @@ Partial Public Class mainscreen
 
                         If system7variables.resumearchive Then
 
+                            systembets = updatenextstakes("System7", system7variables, system7variables.selectedplan, system7flag, 0)
                             If system7variables.resumeupdate Then
-                                systembets = updatenextstakes("System7", system7variables, system7variables.selectedplan, system7flag, 0)
                                 If systembets.Rows.Count > 0 Then
                                     Dim lastrow As Integer = systembets.Rows.Count - 1
                                     Dim startbank As Double = Math.Round(CDbl(systembets.Rows(lastrow).Item("C.Profit")), 2)
@@ -631,8 +629,8 @@ Partial Public Class mainscreen
 
                         If system8variables.resumearchive Then
 
+                            systembets = updatenextstakes("System8", system8variables, system8variables.selectedplan, system8flag, 0)
                             If system8variables.resumeupdate Then
-                                systembets = updatenextstakes("System8", system8variables, system8variables.selectedplan, system8flag, 0)
                                 If systembets.Rows.Count > 0 Then
                                     Dim lastrow As Integer = systembets.Rows.Count - 1
                                     Dim startbank As Double = Math.Round(CDbl(systembets.Rows(lastrow).Item("C.Profit")), 2)

@@ -274,6 +274,38 @@ Public Class SettingsAndSeriesTests
     End Sub
 
     <Fact>
+    Public Sub DailyRefreshArchivesOnlyASeriesThatHasBets()
+        ' System 3 restarts this minute and archives its series, leaving its start bank as it is; it
+        ' has no bets, while the table last shown was System 2's.
+        Dim uk As Date = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(Date.UtcNow, "GMT Standard Time")
+        If uk.Second > 50 Then Threading.Thread.Sleep((61 - uk.Second) * 1000)
+        uk = TimeZoneInfo.ConvertTimeBySystemTimeZoneId(Date.UtcNow, "GMT Standard Time")
+        With system3variables
+            .resumerefresh = True
+            .resumearchive = True
+            .resumeupdate = False
+            .grusstimehours = uk.Hour
+            .grusstimeminutes = uk.Minute
+            .day1 = True : .day2 = True : .day3 = True : .day4 = True : .day5 = True : .day6 = True : .day7 = True
+        End With
+        AddLostBet("System2", "Quiet Storm", 4)
+        Dim series As Integer = system3flag
+        Try
+            screen.connection.Value = True
+            ' Loading the races asks the licence server again, which refuses here.
+            appvariables.isregistered = True
+            systembets = updatenextstakes("System2", system2variables, system2variables.selectedplan, system2flag, 0)
+            screen.checkfordailyresume()
+            Assert.True(system3)
+            Assert.Equal(series, system3flag)
+        Finally
+            system3variables.resumerefresh = False
+            screen.switch3.Value = False
+            screen.connection.Value = False
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PlanEditorShowsAndSavesTheSystemsPlan()
         selectedsystemview = 4
         system4variables.percentagestart = 150
